@@ -1,0 +1,278 @@
+Imports System.IO.Ports
+Imports System.Threading
+Imports IfaceConfig.Support
+Partial Public Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ConnectButton As Button
+    Friend WithEvents DisconnectButton As Button
+    Friend WithEvents SendButton As Button
+    Friend WithEvents ClearButton As Button
+    Friend WithEvents PortComboBox As ComboBox
+    Friend WithEvents ScanButton As Button
+    Friend WithEvents ResultsGrid As DataGridView
+    Friend WithEvents SaveButton As Button
+    Friend WithEvents OpenButton As Button
+    Friend WithEvents ResetButton As Button
+    Friend WithEvents PollTimer As System.Windows.Forms.Timer
+    Friend Shadows WithEvents HelpButton As Button
+    Friend WithEvents RefreshButton As Button
+    Friend WithEvents StopButton As Button
+    Friend WithEvents BaudRateBox As ComboBox
+    Friend WithEvents StatusLabel As Label
+    Friend WithEvents TestButton As Button
+    Friend WithEvents BrowseButton As Button
+    Friend WithEvents BoardIdTextBox As TextBox
+    Friend WithEvents TitleLabel As Label
+    Friend WithEvents ModeCombo As ComboBox
+
+    Private Sub OnExitClick(sender As Object, e As EventArgs) Handles btnExit.Click
+        Application.Exit()
+    End Sub
+
+    Private Sub ReceiveLoop()
+        Dim RxBuffer As [String] = ""
+        ' Runs until _autoConnectEnabled is cleared, either from outside or by a failed port read
+        ' below.
+        While _autoConnectEnabled
+            Try
+                If _serialPort.BytesToRead > EmbeddedData.ReadInt32(2076) Then RxBuffer = _serialPort.ReadExisting() Else RxBuffer = ""
+            Catch
+                ' A read error replaces the loop flag with a stored setting, so one failure can
+                ' end the loop.
+                _autoConnectEnabled = EmbeddedData.ReadInt32(2080) <> 0
+            End Try
+            ' _receivedData is shared, so every path between WaitOne and the next Continue While
+            ' must call ReleaseMutex exactly once.
+            _instanceMutex.WaitOne()
+            _receivedData = _receivedData & RxBuffer
+
+            ' Too little buffered data: release the lock and sleep, so the port is not polled in a
+            ' busy loop.
+            If (_receivedData.Length < EmbeddedData.ReadInt32(2084)) Then
+                _instanceMutex.ReleaseMutex()
+                System.Threading.Thread.Sleep(EmbeddedData.ReadInt32(2088))
+                Continue While
+            End If
+            Dim indexEOT As Short
+            ' No end marker yet means a partial frame, so the text stays buffered until more data
+            ' arrives.
+            indexEOT = CShort(_receivedData.IndexOf(ResourceStrings.ReadString(4161)))
+            If indexEOT < EmbeddedData.ReadInt32(2092) Then
+                _instanceMutex.ReleaseMutex()
+                System.Threading.Thread.Sleep(EmbeddedData.ReadInt32(2212))
+                Continue While
+            End If
+            Dim sbEOT As String
+            Try
+                ' Splits off one complete frame and keeps the rest for the next pass, so several
+                ' frames from one read are handled one at a time.
+                sbEOT = _receivedData.Substring(EmbeddedData.ReadInt32(2096), indexEOT + EmbeddedData.ReadInt32(2100))
+                _receivedData = _receivedData.Substring(indexEOT + EmbeddedData.ReadInt32(2104), _receivedData.Length - indexEOT - EmbeddedData.ReadInt32(2108))
+            Catch exSubString As Exception
+
+                ' A frame that cannot be cut is left in the buffer, and the lock is still released
+                ' before retrying.
+                _instanceMutex.ReleaseMutex()
+                Continue While
+            End Try
+            ' The lock is dropped before Invoke, so the UI thread never waits on it while the
+            ' receive thread waits on the UI.
+            _instanceMutex.ReleaseMutex()
+            If sbEOT.Length < EmbeddedData.ReadInt32(2112) Then
+                Continue While
+            End If
+
+            Dim setTextDlg As SetTextCallback
+            Dim args As Object()
+            If StrComp(sbEOT.Substring(EmbeddedData.ReadInt32(2116), EmbeddedData.ReadInt32(2120)), ResourceStrings.ReadString(4164), If(EmbeddedData.ReadInt32(2124) <> 0, CompareMethod.Text, CompareMethod.Binary)) = EmbeddedData.ReadInt32(2128) Then
+
+                setTextDlg = AddressOf HandleConnected
+                args = ObjectArrayFactory.CreateObjectArray(EmbeddedData.ReadInt32(2132))
+                args(EmbeddedData.ReadInt32(2136)) = sbEOT.Substring(EmbeddedData.ReadInt32(2140), sbEOT.Length - EmbeddedData.ReadInt32(2144))
+                ' Invoke runs the handler on the UI thread and blocks this loop until it returns,
+                ' so frames are applied in arrival order.
+                Invoke(setTextDlg, args)
+
+            ElseIf StrComp(sbEOT.Substring(EmbeddedData.ReadInt32(2148), EmbeddedData.ReadInt32(2152)), ResourceStrings.ReadString(4179), If(EmbeddedData.ReadInt32(2156) <> 0, CompareMethod.Text, CompareMethod.Binary)) = EmbeddedData.ReadInt32(2160) Then
+
+            ElseIf StrComp(sbEOT.Substring(EmbeddedData.ReadInt32(2164), EmbeddedData.ReadInt32(2168)), ResourceStrings.ReadString(4188), If(EmbeddedData.ReadInt32(2172) <> 0, CompareMethod.Text, CompareMethod.Binary)) = EmbeddedData.ReadInt32(2176) Then
+                setTextDlg = AddressOf ProcessMessage
+                args = ObjectArrayFactory.CreateObjectArray(EmbeddedData.ReadInt32(2180))
+                args(EmbeddedData.ReadInt32(2184)) = sbEOT
+                Invoke(setTextDlg, args)
+
+            ElseIf StrComp(sbEOT.Substring(EmbeddedData.ReadInt32(2188), EmbeddedData.ReadInt32(2192)), ResourceStrings.ReadString(4197), If(EmbeddedData.ReadInt32(2196) <> 0, CompareMethod.Text, CompareMethod.Binary)) = EmbeddedData.ReadInt32(2200) Then
+
+            Else
+                setTextDlg = AddressOf AppendLog
+                args = ObjectArrayFactory.CreateObjectArray(EmbeddedData.ReadInt32(2204))
+                args(EmbeddedData.ReadInt32(2208)) = sbEOT
+                Invoke(setTextDlg, args)
+            End If
+
+        End While
+
+    End Sub
+
+
+    Private Sub ProcessMessage(ByVal textReceived As String)
+
+
+        Dim pos As Short
+        Dim val As Integer
+        Dim msg, srdata As String
+
+        msg = ""
+        srdata = ""
+        textReceived = textReceived.Trim
+        ' Parses frames only while _isChecked is set. Otherwise the raw text is logged.
+        If _isChecked Then
+
+            ' The leading field must be numeric or CShort throws.
+            pos = CShort(textReceived.Substring(EmbeddedData.ReadInt32(2216), EmbeddedData.ReadInt32(2220)))
+
+            srdata = textReceived.Substring(EmbeddedData.ReadInt32(2224), textReceived.Length - EmbeddedData.ReadInt32(2228))
+            Select Case pos - EmbeddedData.ReadInt32(2232)
+
+
+                Case 0
+                    Exit Select
+
+
+                Case 1
+                    srdata = ExtractFrame(srdata, msg)
+                    ' msg is read after ExtractFrame has run, and it must be numeric for CInt.
+                    val = CInt(msg)
+
+
+                    Select Case val - EmbeddedData.ReadInt32(2236)
+
+                        Case 0
+                            Exit Select
+
+
+                        Case 1
+                            Exit Select
+
+
+                        Case 2
+                            SeventhTextBox.Text = srdata
+                            Exit Select
+
+
+                        Case 3
+                            DelayBox.Text = srdata
+                            Exit Select
+
+
+                        Case 4
+                            OffsetBox.Text = srdata
+                            Exit Select
+
+
+                        Case 5
+                            FrequencyBox.Text = srdata
+                            Exit Select
+
+
+                        Case 6
+                            EighthTextBox.Text = srdata
+                            Exit Select
+
+
+                        Case 7
+                            Exit Select
+
+
+                        Case 8
+                            Exit Select
+
+
+                        Case 9
+                            Exit Select
+
+
+                        Case 10
+                            AppendLog(textReceived)
+                            Exit Select
+
+
+                        Case 11
+                            FourthTextBox.Text = srdata
+                            Exit Select
+
+
+                        Case 12
+                            BoardIdTextBox.Text = srdata
+                            Exit Select
+
+
+                        Case Else
+                            AppendLog(textReceived)
+                            Exit Select
+
+                    End Select
+
+                Case 2
+                    AppendLog(ResourceStrings.ReadString(4206) & textReceived & ResourceStrings.ReadString(4245))
+                    Exit Select
+
+
+                Case 3
+                    AppendLog(ResourceStrings.ReadString(4248) & textReceived & ResourceStrings.ReadString(4245))
+                    Exit Select
+
+
+                Case 6
+                    FifthTextBox.Text = srdata
+                    Exit Select
+
+
+                Case 22
+                    SecondTextBox.Text = srdata
+                    Exit Select
+
+
+                Case Else
+                    AppendLog(textReceived)
+                    Exit Select
+
+            End Select
+
+            ' Resets _isChecked from a stored setting after each parsed frame, which can switch
+            ' parsing off for the frames that follow.
+            _isChecked = EmbeddedData.ReadInt32(2240) <> 0
+        Else
+            AppendLog(textReceived)
+
+        End If
+
+    End Sub
+
+    Private Sub AppendLog(ByVal text As [String])
+        ' Trims the text and adds a fixed suffix, so repeated calls give one entry each.
+        LogBox.AppendText(text.Trim & ResourceStrings.ReadString(4285))
+
+    End Sub
+
+    Private Sub HandleConnected(ByVal textReceived As String)
+
+
+        Dim textFreq As String
+        textFreq = ""
+        _isInitialized = EmbeddedData.ReadInt32(2244) <> 0
+        PollTimer.Enabled = EmbeddedData.ReadInt32(2248) <> 0
+        ' Logs the frame before ExtractFrame overwrites textReceived.
+        AppendLog(textReceived)
+        FirstGroupBox.Enabled = EmbeddedData.ReadInt32(2252) <> 0
+        OptionsGroup.Enabled = EmbeddedData.ReadInt32(2256) <> 0
+        ' textReceived now holds what ExtractFrame returns, and both boxes below show that value.
+        textReceived = ExtractFrame(textReceived, textFreq)
+        FirstInputTextBox.Text = textFreq
+        FirstGroupBox.Text = ResourceStrings.ReadString(4290) & textReceived
+        ThirdTextBox.Text = textReceived
+
+    End Sub
+
+End Class

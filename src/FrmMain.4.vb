@@ -1,0 +1,254 @@
+Imports System.Threading
+Imports IfaceConfig.Support
+
+Partial Public Class FrmMain
+    Inherits Form
+
+    Private Function ExtractFrame(rcvBuffer As String, ByRef msg As String) As String
+        Dim Loc As Integer
+        Dim False_Item As Integer
+        Dim c As String
+
+        Loc = Len(rcvBuffer)
+        msg = ""
+        ExtractFrame = ""
+
+        '   > extract start of the frame
+        If Loc > 20 Then
+            ' Only every 20th character is checked (1-based positions 20, 40, ...). Each one that
+            ' is not the resource 4305 marker is appended to msg.
+            For False_Item = 20 To Loc Step 20
+                c = Mid(rcvBuffer, False_Item, 1)
+                If (c <> ResourceStrings.ReadString(4305)) Then
+                    msg = msg + c
+                Else
+                    ' The start index works out to False_Item, so this returns everything after
+                    ' the marker. For example, with a length of 50 and the marker at 40, this is
+                    ' Substring(40, 10).
+                    ExtractFrame = rcvBuffer.Substring(rcvBuffer.Length - (Loc - False_Item), Loc - False_Item)
+                    Exit For
+                End If
+            Next
+        Else
+            ExtractFrame = rcvBuffer
+        End If
+    End Function
+
+    Private Sub OnMainFormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' The flag is cleared before the port is closed, the same order Disconnect uses.
+        _autoConnectEnabled = False
+        If _serialPort.IsOpen = True Then
+            _serialPort.DiscardInBuffer()
+            _serialPort.DiscardOutBuffer()
+            ' A failed Close is only logged, so Dispose and the log shutdown below still run and
+            ' the form still closes.
+            Try
+                _serialPort.Close()
+            Catch ex As Exception
+                Dim ErrMsg As String
+                ErrMsg = Err.Number & ControlChars.CrLf & ControlChars.CrLf & Err.Description
+                ErrorLog.LogMessage(ErrMsg)
+            End Try
+        End If
+        Application.DoEvents()
+        _serialPort.Dispose()
+        ' The log is closed last so that errors from closing the port can still be written.
+        ErrorLog.Close()
+    End Sub
+
+    Private Sub LoadPortSettings(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' The log is started first so that later failures can be recorded.
+        ErrorLog.Initialize(True, True)
+        Dim savedBaudRate, savedPortName, portName As String
+
+        With FirstComboBox
+            Dim ttyusbcount As Int32
+            ' The "USB" and "COM" entries are listed ahead of the real port names, and Connect
+            ' refuses "USB".
+            ttyusbcount = .Items.Add("USB")
+            Dim ttycomcount As Int32
+            ttycomcount = .Items.Add("COM")
+            'Populate SERIAL PORT status with values from serial port
+            For Each portName In IO.Ports.SerialPort.GetPortNames
+                FirstComboBox.Items.Add(portName)
+            Next
+        End With
+
+
+        With SecondComboBox
+            .Items.Add("9600")
+            Dim C14400 As Int32
+            C14400 = .Items.Add("14400")
+            Dim C19200 As Int32
+            C19200 = .Items.Add("19200")
+            .Items.Add("28800")
+            Dim C38400 As Int32
+            C38400 = .Items.Add("38400")
+            .Items.Add("57600")
+            Dim C115200 As Int32
+            C115200 = .Items.Add("115200")
+            ' Connect treats 9600 as "no rate chosen", so a connection is never opened at 9600.
+            .Text = CStr(9600)
+        End With
+
+        ThirdComboBox.SelectedIndex = 5
+        PortComboBox.SelectedIndex = 0
+        BaudRateBox.SelectedIndex = 3
+        savedPortName = GetSetting(Application.ProductName, "Devices", "PortName", "")
+        ' With nothing saved, the defaults "USB" and "9600" both make Connect stop and prompt.
+        If savedPortName = "" Then
+            FirstComboBox.Text = "USB"
+        Else
+            FirstComboBox.Text = savedPortName
+        End If
+        savedBaudRate = GetSetting(Application.ProductName, "Devices", "PortBaud", "")
+        If savedBaudRate = "" Then
+            SecondComboBox.Text = "9600"
+        Else
+            SecondComboBox.Text = savedBaudRate
+        End If
+
+        _instanceMutex = New Mutex(True)
+        _autoReadOnStart = True
+    End Sub
+
+    Private Sub ConnectButtonClick(sender As System.Object, e As System.EventArgs) Handles SecondActionButton.Click
+        ' The button caption holds the connected or disconnected state.
+        If (SecondActionButton.Text = "Connect") Then
+            If (FirstComboBox.Text = "") Then Return
+            If (FirstComboBox.Text = "USB") Then
+                MsgBox("Please select COM port to use instead of USB", MsgBoxStyle.Information)
+                Return
+            End If
+            If (SecondComboBox.Text = "9600") Then
+                MsgBox("Please select Baud rate to use.", MsgBoxStyle.Information)
+                Return
+            End If
+            'COM port parameters sets
+            With _serialPort
+                .PortName = FirstComboBox.Text
+                ' The text is converted to a number implicitly, so non-numeric text throws here,
+                ' outside the Try around Open.
+                .BaudRate = SecondComboBox.Text
+                ' These settings give 8 data bits, no parity, 1 stop bit and no handshake.
+                .Parity = 0 '0=None, 1=Odd, 2=Even, 3=Mark, 4=Space
+                .StopBits = 1
+                .DataBits = 8
+                .ReadBufferSize = 256
+                ' A threshold of 1 raises a receive event for every byte.
+                .ReceivedBytesThreshold = 1
+                .Handshake = 0
+            End With
+            Try
+                _serialPort.Open()
+            Catch ex As Exception
+                MsgBox("Open COM port failed:" & _
+                       ControlChars.NewLine & _
+                       " Error Number " & Err.Number & ": " & Err.Description, _
+                       MsgBoxStyle.Exclamation)
+                ' On failure the caption stays "Connect" and nothing is saved.
+                Return
+            End Try
+            _autoConnectEnabled = True
+            'AutoUpdate Thread started
+            _readThread = New Thread(AddressOf ReceiveLoop)
+            ' As a background thread, the reader does not keep the process alive after the form
+            ' closes.
+            _readThread.IsBackground = True
+            _readThread.Start()
+
+            _isInitialized = True
+            PollTimer.Enabled = True
+            'Set COMPort Settings
+            SaveSetting(Application.ProductName, "Devices", _
+            "PortName", FirstComboBox.Text)
+            SaveSetting(Application.ProductName, "Devices", _
+            "PortBaud", SecondComboBox.Text)
+            'Com port name and baud rate combo boxes set to disable
+            FirstComboBox.Enabled = False
+            SecondComboBox.Enabled = False
+            SecondActionButton.Text = "Disconnect"
+        Else
+            _autoConnectEnabled = False
+            _serialPort.Close()
+            FirstComboBox.Enabled = True
+            SecondComboBox.Enabled = True
+            PollTimer.Enabled = False
+            FirstGroupBox.Enabled = False
+            OptionsGroup.Enabled = False
+            FirstGroupBox.Text = "Select Port to start"
+            FirstInputTextBox.Clear()
+            ThirdTextBox.Clear()
+            SecondActionButton.Text = "Connect"
+        End If
+    End Sub
+
+    Private Sub SendButtonClick(sender As System.Object, e As System.EventArgs) Handles SendButton.Click
+        Dim txtCommand As String
+        ' Comparing with Nothing matches an empty string, so blank or whitespace-only input sends
+        ' nothing.
+        If ThirdTextBox.Text.Trim() <> Nothing Then
+            txtCommand = ResourceStrings.ReadString(4698) + ThirdTextBox.Text.Trim() + ResourceStrings.ReadString(4161)
+            WriteAsync(_serialPort, txtCommand)
+        End If
+
+    End Sub
+
+    Private Sub AddressComboChanged(sender As System.Object, e As System.EventArgs) Handles AddressButton.Click
+        If ThirdComboBox.Text.Trim() = Nothing Then Return
+
+        ' Empty or non-numeric text is ignored silently, and the untrimmed text is what gets sent.
+        If (Not IsNumeric(ThirdComboBox.Text)) Then Return
+
+        SendCommand("frequency", ThirdComboBox.Text)
+    End Sub
+
+    Private Sub ChannelTextValidated(sender As System.Object, e As System.EventArgs) Handles ChannelButton.Click
+        Dim retInt As Integer
+        If (InputValidator.ValidateNumericField(SecondTextBox, ResourceStrings.ReadString(4730)) = False) Then
+            Return
+        Else
+            retInt = CInt(SecondTextBox.Text)
+            ' The range 0 to 15 is inclusive. The trimmed text is sent, so "07" goes out as typed.
+            If (retInt > 15) Or (retInt < 0) Then
+                MsgBox(ResourceStrings.ReadString(4755), MsgBoxStyle.Information)
+                Exit Sub
+            End If
+            SendCommand("sb", SecondTextBox.Text.Trim())
+        End If
+    End Sub
+
+    Private Sub ValueTextChanged(sender As System.Object, e As System.EventArgs) Handles ValueButton.Click
+        If FourthTextBox.Text.Trim() = Nothing Then Return
+        If (Not IsNumeric(FourthTextBox.Text)) Then Return
+
+        SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4854) & FourthTextBox.Text.Trim())
+    End Sub
+
+    Private Sub ClearEditFlagAndSend(sender As System.Object, e As System.EventArgs) Handles ClearButton.Click
+        ' The flag is cleared before the command is sent.
+        _isChecked = False
+        SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4861))
+    End Sub
+
+    Private Sub TimeoutTextValidated(sender As System.Object, e As System.EventArgs) Handles TimeoutButton.Click
+        Dim retVal As Integer
+        If (Not InputValidator.ValidateNumericField(FifthTextBox, ResourceStrings.ReadString(4866))) Then Return
+        retVal = CInt(FifthTextBox.Text)
+        If (retVal < 20 Or retVal > 99) Then
+            MsgBox("VOP (Dec) >=20 <=99, Please check", MsgBoxStyle.Information)
+        Else
+            ' The range 20 to 99 always gives two uppercase hex digits, for example 20 becomes
+            ' "14" and 99 becomes "63".
+            SendCommand("vop", retVal.ToString("X2"))
+        End If
+    End Sub
+
+    Private Sub ResetEditFlag(sender As System.Object, e As System.EventArgs) Handles ResetButton.Click
+        _isChecked = False
+        ' Reset sends "vop" with an empty argument.
+        SendCommand("vop", "")
+    End Sub
+
+
+End Class

@@ -1,0 +1,47 @@
+Imports System.IO.Ports
+Imports IfaceConfig.Support
+
+Partial Public Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Delegate Sub SetTextCallback(ByVal [text] As String)
+
+    Private Sub OnPortChanged(sender As Object, e As EventArgs) Handles SetPortButton.Click
+
+        ' Index 0 and no selection (-1) both send nothing; only the second entry onward is sent.
+        If PortComboBox.SelectedIndex > 0 Then
+            Dim SpeedStr As String = PortComboBox.SelectedIndex.ToString()
+            ' The payload is "6" followed by the list index, so index 3 sends "63".
+            SendCommand(SerialSettingCommand, String.Format("6{0}", SpeedStr))
+        End If
+    End Sub
+
+    Private Sub OnModeChanged2(sender As Object, e As EventArgs) Handles SetModeButton.Click
+        ' Any index other than 0, including no selection (-1), sends "61".
+        If BaudRateBox.SelectedIndex = 0 Then
+            SendCommand(SerialSettingCommand, "60")
+        Else
+            SendCommand(SerialSettingCommand, "61")
+        End If
+    End Sub
+
+    Private Sub OnBoardIdValidating(sender As Object, e As EventArgs) Handles SetBoardIdButton.Click
+        ' Text that is not numeric is ignored with no message.
+        If IsNumeric(BoardIdTextBox.Text) Then
+            ' CInt rounds fractions, so "12.6" becomes 13, and a value too large for Integer
+            ' throws.
+            Dim MdlIdtxt As Integer = CInt(BoardIdTextBox.Text)
+            If MdlIdtxt > 255 Or MdlIdtxt < 0 Then
+                MsgBox("Неверный ID", MsgBoxStyle.Exclamation, ObjectHolder.Value)
+                Return
+            End If
+            ' Valid IDs are 0 to 255; ID 42 sends "642".
+            SendCommand(SerialSettingCommand, String.Format("6{0}", MdlIdtxt.ToString))
+        End If
+    End Sub
+
+    Private Sub OnEnabledChanged(sender As Object, e As EventArgs) Handles EnableButton.Click
+        _isChecked = True
+        SendCommand(SerialSettingCommand, "")
+    End Sub
+End Class

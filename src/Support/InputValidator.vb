@@ -1,0 +1,51 @@
+Namespace Support
+Module InputValidator
+    Public ShowErrors As Boolean
+
+    ''' <summary>
+    ''' Returns True when the field fails the check (blank or not numeric), False when it passes; on
+    ''' failure focus returns to the field.
+    ''' </summary>
+    Public Function ValidateNumericField(ByRef Conttrol As TextBox, ErrorMessage As String) As Boolean
+        ' Nothing compares equal to an empty string here, so whitespace-only text counts as
+        ' missing.
+        If Conttrol.Text.Trim = Nothing Then
+            MsgBox("Отсутствует " & ErrorMessage, _
+                  MsgBoxStyle.Exclamation, ObjectHolder.Value)
+            Conttrol.Focus()
+            Return True
+        ElseIf IsNumeric(Conttrol.Text) = False Then
+            MsgBox(ErrorMessage & " не число", _
+                  MsgBoxStyle.Exclamation, ObjectHolder.Value)
+            Conttrol.Focus()
+            Return True
+        Else
+            Return False
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Returns the text after the first CR, or "" if there is none; "OK" &amp; Cr &amp; "AB" gives
+    ''' "AB".
+    ''' </summary>
+    Public Function GetAfterMarker(ByVal Response As String) As String
+        Dim Pos As Integer = Response.IndexOf(ControlChars.Cr)
+        If Pos < 0 Then Return ""
+        Dim Value As String = Response.Substring(Pos + 1, Response.Length - Pos - 1)
+        Return Value
+    End Function
+    ''' <summary>
+    ''' Returns the text before the first CR and puts the rest in Prefix; "OK" &amp; Cr &amp; "12"
+    ''' returns "OK" with Prefix "12".
+    ''' </summary>
+    Public Function GetAfterMarker(ByVal Response As String, ByRef Prefix As String) As String
+        Dim Pos As Integer = Response.IndexOf(ControlChars.Cr)
+        If Pos < 0 Then
+            Prefix = ""
+            Return "ERR"
+        End If
+        Prefix = Response.Substring(Pos + 1, Response.Length - Pos - 1)
+        Return Response.Substring(0, Pos)
+    End Function
+End Module
+End Namespace
