@@ -26,7 +26,7 @@ Partial Public Class FrmMain
     Friend WithEvents TitleLabel As Label
     Friend WithEvents ModeCombo As ComboBox
 
-    Private Sub OnExitClick(sender As Object, e As EventArgs) Handles btnExit.Click
+    Private Sub OnExitClick(sender As Object, e As EventArgs) Handles FirstActionButton.Click
         Application.Exit()
     End Sub
 

@@ -183,7 +183,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub SendButtonClick(sender As System.Object, e As System.EventArgs) Handles SendButton.Click
+    Private Sub SendButtonClick(sender As System.Object, e As System.EventArgs) Handles FifthActionButton.Click
         Dim txtCommand As String
         ' Comparing with Nothing matches an empty string, so blank or whitespace-only input sends
         ' nothing.
@@ -194,7 +194,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub AddressComboChanged(sender As System.Object, e As System.EventArgs) Handles AddressButton.Click
+    Private Sub AddressComboChanged(sender As System.Object, e As System.EventArgs) Handles FourthActionButton.Click
         If ThirdComboBox.Text.Trim() = Nothing Then Return
 
         ' Empty or non-numeric text is ignored silently, and the untrimmed text is what gets sent.
@@ -203,7 +203,7 @@ Partial Public Class FrmMain
         SendCommand("frequency", ThirdComboBox.Text)
     End Sub
 
-    Private Sub ChannelTextValidated(sender As System.Object, e As System.EventArgs) Handles ChannelButton.Click
+    Private Sub ChannelTextValidated(sender As System.Object, e As System.EventArgs) Handles ThirdActionButton.Click
         Dim retInt As Integer
         If (InputValidator.ValidateNumericField(SecondTextBox, ResourceStrings.ReadString(4730)) = False) Then
             Return
@@ -218,20 +218,20 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub ValueTextChanged(sender As System.Object, e As System.EventArgs) Handles ValueButton.Click
+    Private Sub ValueTextChanged(sender As System.Object, e As System.EventArgs) Handles SixthActionButton.Click
         If FourthTextBox.Text.Trim() = Nothing Then Return
         If (Not IsNumeric(FourthTextBox.Text)) Then Return
 
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4854) & FourthTextBox.Text.Trim())
     End Sub
 
-    Private Sub ClearEditFlagAndSend(sender As System.Object, e As System.EventArgs) Handles ClearButton.Click
+    Private Sub ClearEditFlagAndSend(sender As System.Object, e As System.EventArgs) Handles NinthActionButton.Click
         ' The flag is cleared before the command is sent.
         _isChecked = False
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4861))
     End Sub
 
-    Private Sub TimeoutTextValidated(sender As System.Object, e As System.EventArgs) Handles TimeoutButton.Click
+    Private Sub TimeoutTextValidated(sender As System.Object, e As System.EventArgs) Handles SeventhActionButton.Click
         Dim retVal As Integer
         If (Not InputValidator.ValidateNumericField(FifthTextBox, ResourceStrings.ReadString(4866))) Then Return
         retVal = CInt(FifthTextBox.Text)
@@ -244,7 +244,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub ResetEditFlag(sender As System.Object, e As System.EventArgs) Handles ResetButton.Click
+    Private Sub ResetEditFlag(sender As System.Object, e As System.EventArgs) Handles EighthActionButton.Click
         _isChecked = False
         ' Reset sends "vop" with an empty argument.
         SendCommand("vop", "")

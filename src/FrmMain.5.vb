@@ -50,15 +50,15 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub ClearLogClicked(sender As Object, e As EventArgs) Handles ClearLogButton.Click
+    Private Sub ClearLogClicked(sender As Object, e As EventArgs) Handles ThirteenthActionButton.Click
         LogBox.Clear()
     End Sub
 
-    Private Sub OnToggleOptionsChanged(sender As Object, e As EventArgs) Handles OptionsToggle.Click
+    Private Sub OnToggleOptionsChanged(sender As Object, e As EventArgs) Handles FourteenthActionButton.Click
         OptionsGroup.Visible = EmbeddedData.ReadInt32(2548) <> 0
     End Sub
 
-    Private Sub OnInputKeyPress(sender As Object, e As KeyPressEventArgs) Handles InputBox.KeyPress
+    Private Sub OnInputKeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstInputTextBox.KeyPress
 
         If StrComp(CStr(e.KeyChar), ResourceStrings.ReadString(4161), If(EmbeddedData.ReadInt32(2552) <> 0, CompareMethod.Text, CompareMethod.Binary)) = EmbeddedData.ReadInt32(2556) Then
             ' Because this uses And, ShowErrors is read even when the text does not match.
@@ -75,24 +75,24 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub SendStartCommand(sender As Object, e As EventArgs) Handles StartButton.Click
+    Private Sub SendStartCommand(sender As Object, e As EventArgs) Handles EleventhActionButton.Click
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5027))
     End Sub
 
-    Private Sub SendStopCommand(sender As Object, e As EventArgs) Handles StopButton.Click
+    Private Sub SendStopCommand(sender As Object, e As EventArgs) Handles TwelfthActionButton.Click
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5036))
     End Sub
 
-    Private Sub SetFlagAndSendInit(sender As Object, e As EventArgs) Handles InitButton.Click
+    Private Sub SetFlagAndSendInit(sender As Object, e As EventArgs) Handles TenthActionButton.Click
         _isChecked = EmbeddedData.ReadInt32(2596) <> 0
         SendCommand(ResourceStrings.ReadString(4844), "")
     End Sub
 
-    Private Sub SendQueryCommand(sender As Object, e As EventArgs) Handles QueryButton.Click
+    Private Sub SendQueryCommand(sender As Object, e As EventArgs) Handles FifteenthActionButton.Click
         SendCommand(ResourceStrings.ReadString(5045), "")
     End Sub
 
-    Private Sub SendThresholdCommand(sender As Object, e As EventArgs) Handles ThresholdButton.Click
+    Private Sub SendThresholdCommand(sender As Object, e As EventArgs) Handles NineteenthActionButton.Click
         Dim Val As Integer
         ' Validation runs first, so the CInt below only sees text the validator accepted.
         If Not InputValidator.ValidateNumericField(SeventhTextBox, ResourceStrings.ReadString(5050)) Then
@@ -109,12 +109,12 @@ Partial Public Class FrmMain
         SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5233), SeventhTextBox.Text))
     End Sub
 
-    Private Sub SetFlagAndSendStatus(sender As Object, e As EventArgs) Handles StatusButton.Click
+    Private Sub SetFlagAndSendStatus(sender As Object, e As EventArgs) Handles EighteenthActionButton.Click
         _isChecked = EmbeddedData.ReadInt32(2612) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4725))
     End Sub
 
-    Private Sub SendDelayCommand(sender As Object, e As EventArgs) Handles DelayButton.Click
+    Private Sub SendDelayCommand(sender As Object, e As EventArgs) Handles SeventeenthActionButton.Click
         Dim Val As Integer
         If Not InputValidator.ValidateNumericField(DelayBox, ResourceStrings.ReadString(5240)) Then
             Exit Sub
@@ -127,19 +127,19 @@ Partial Public Class FrmMain
         SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5443), DelayBox.Text))
     End Sub
 
-    Private Sub SendReadCommand(sender As Object, e As EventArgs) Handles ReadButton.Click
+    Private Sub SendReadCommand(sender As Object, e As EventArgs) Handles SixteenthActionButton.Click
         _isChecked = EmbeddedData.ReadInt32(2628) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5045))
     End Sub
 
-    Private Sub SendInitIfIdle(sender As Object, e As EventArgs) Handles InitTimer.Tick
+    Private Sub SendInitIfIdle(sender As Object, e As EventArgs) Handles PollTimer.Tick
         ' The command repeats on every tick for as long as _isInitialized stays False.
         If Not _isInitialized Then
             SendCommand(ResourceStrings.ReadString(5450), "")
         End If
     End Sub
 
-    Private Sub SendFrequencyCommand(sender As Object, e As EventArgs) Handles FrequencyButton.Click
+    Private Sub SendFrequencyCommand(sender As Object, e As EventArgs) Handles ClearButton.Click
         ' Non-numeric text sends nothing and shows no message.
         If IsNumeric(FrequencyBox.Text) Then
             ' Text such as "1e20" passes IsNumeric but makes CInt throw OverflowException.
@@ -154,12 +154,12 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub SetFlagAndSendScan(sender As Object, e As EventArgs) Handles ScanButton.Click
+    Private Sub SetFlagAndSendScan(sender As Object, e As EventArgs) Handles SendButton.Click
         _isChecked = EmbeddedData.ReadInt32(2644) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5529))
     End Sub
 
-    Private Sub SendLevelCommand(sender As Object, e As EventArgs) Handles LevelButton.Click
+    Private Sub SendLevelCommand(sender As Object, e As EventArgs) Handles DisconnectButton.Click
         If IsNumeric(EighthTextBox.Text) Then
             Dim Val As Integer = CInt(EighthTextBox.Text)
             If Val < EmbeddedData.ReadInt32(2648) Or Val > EmbeddedData.ReadInt32(2652) Then
@@ -170,17 +170,17 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub SetFlagAndSendReset(sender As Object, e As EventArgs) Handles ResetButton.Click
+    Private Sub SetFlagAndSendReset(sender As Object, e As EventArgs) Handles ConnectButton.Click
         _isChecked = EmbeddedData.ReadInt32(2660) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4974))
     End Sub
 
-    Private Sub SetFlagAndSendHalt(sender As Object, e As EventArgs) Handles HaltButton.Click
+    Private Sub SetFlagAndSendHalt(sender As Object, e As EventArgs) Handles TwentyFirstActionButton.Click
         _isChecked = EmbeddedData.ReadInt32(2664) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5541))
     End Sub
 
-    Private Sub SendOffsetCommand(sender As Object, e As EventArgs) Handles OffsetButton.Click
+    Private Sub SendOffsetCommand(sender As Object, e As EventArgs) Handles TwentySecondActionButton.Click
         If IsNumeric(OffsetBox.Text) Then
             Dim Val As Integer = CInt(OffsetBox.Text)
             If Val < EmbeddedData.ReadInt32(2668) Or Val > EmbeddedData.ReadInt32(2672) Then
@@ -191,19 +191,19 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub SendTimestamp(sender As Object, e As EventArgs) Handles TimestampButton.Click
+    Private Sub SendTimestamp(sender As Object, e As EventArgs) Handles RefreshButton.Click
         ' Now is local time, so the device receives the PC's local clock rather than UTC.
         SendCommand(ResourceStrings.ReadString(5626), Now.ToString(ResourceStrings.ReadString(5631)))
     End Sub
 
-    Private Sub ResetGridAndSendQuery(sender As Object, e As EventArgs) Handles ResetGridButton.Click
+    Private Sub ResetGridAndSendQuery(sender As Object, e As EventArgs) Handles OpenButton.Click
         ' Existing rows are dropped before the request goes out.
         ResultsGrid.RowCount = EmbeddedData.ReadInt32(2680)
         SendCommand(ResourceStrings.ReadString(5541), "")
     End Sub
 
 
-    Private Sub ExportGridToFile(sender As Object, e As EventArgs) Handles ExportButton.Click
+    Private Sub ExportGridToFile(sender As Object, e As EventArgs) Handles ResetButton.Click
         ' A grid with too few rows returns before any dialog is shown.
         If ResultsGrid.RowCount < EmbeddedData.ReadInt32(2684) Then
             Exit Sub
@@ -242,11 +242,11 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub ResetRowCount(sender As Object, e As EventArgs) Handles ResetRowsButton.Click
+    Private Sub ResetRowCount(sender As Object, e As EventArgs) Handles HelpButton.Click
         ResultsGrid.RowCount = EmbeddedData.ReadInt32(2728)
     End Sub
 
-    Private Sub OnModeChanged(sender As Object, e As EventArgs) Handles ModeApplyButton.Click
+    Private Sub OnModeChanged(sender As Object, e As EventArgs) Handles TwentiethActionButton.Click
         Dim Val As Integer = ModeCombo.SelectedIndex
         If Val < EmbeddedData.ReadInt32(2732) Then
             Exit Sub
@@ -256,7 +256,7 @@ Partial Public Class FrmMain
         SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5812), Val.ToString(ResourceStrings.ReadString(4979))))
     End Sub
 
-    Private Sub SendCloseCommand(sender As Object, e As EventArgs) Handles CloseButton.Click
+    Private Sub SendCloseCommand(sender As Object, e As EventArgs) Handles SaveButton.Click
         SendCommand(ResourceStrings.ReadString(5819), "")
     End Sub
 End Class

@@ -6,7 +6,7 @@ Partial Public Class FrmMain
 
     Delegate Sub SetTextCallback(ByVal [text] As String)
 
-    Private Sub OnPortChanged(sender As Object, e As EventArgs) Handles SetPortButton.Click
+    Private Sub OnPortChanged(sender As Object, e As EventArgs) Handles ScanButton.Click
 
         ' Index 0 and no selection (-1) both send nothing; only the second entry onward is sent.
         If PortComboBox.SelectedIndex > 0 Then
@@ -16,7 +16,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub OnModeChanged2(sender As Object, e As EventArgs) Handles SetModeButton.Click
+    Private Sub OnModeChanged2(sender As Object, e As EventArgs) Handles StopButton.Click
         ' Any index other than 0, including no selection (-1), sends "61".
         If BaudRateBox.SelectedIndex = 0 Then
             SendCommand(SerialSettingCommand, "60")
@@ -25,7 +25,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub OnBoardIdValidating(sender As Object, e As EventArgs) Handles SetBoardIdButton.Click
+    Private Sub OnBoardIdValidating(sender As Object, e As EventArgs) Handles BrowseButton.Click
         ' Text that is not numeric is ignored with no message.
         If IsNumeric(BoardIdTextBox.Text) Then
             ' CInt rounds fractions, so "12.6" becomes 13, and a value too large for Integer
@@ -40,7 +40,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub OnEnabledChanged(sender As Object, e As EventArgs) Handles EnableButton.Click
+    Private Sub OnEnabledChanged(sender As Object, e As EventArgs) Handles TestButton.Click
         _isChecked = True
         SendCommand(SerialSettingCommand, "")
     End Sub
