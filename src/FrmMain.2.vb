@@ -819,7 +819,7 @@ Partial Public Class FrmMain
         Me.SecondActionButton.Name = "SecondActionButton"
         Me.SecondActionButton.Size = New System.Drawing.Size(56, 46)
         Me.SecondActionButton.TabIndex = 134
-        Me.SecondActionButton.Text = "W"
+        Me.SecondActionButton.Text = "Connect"
         Me.SecondActionButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.SecondActionButton.UseVisualStyleBackColor = True
         '

@@ -93,7 +93,7 @@ Partial Public Class FrmMain
 
         ThirdComboBox.SelectedIndex = 5
         PortComboBox.SelectedIndex = 0
-        BaudRateBox.SelectedIndex = 3
+        BaudRateBox.SelectedIndex = 0
         savedPortName = GetSetting(Application.ProductName, "Devices", "PortName", "")
         ' With nothing saved, the defaults "USB" and "9600" both make Connect stop and prompt.
         If savedPortName = "" Then
@@ -108,7 +108,7 @@ Partial Public Class FrmMain
             SecondComboBox.Text = savedBaudRate
         End If
 
-        _instanceMutex = New Mutex(True)
+        _instanceMutex = New Mutex(False)
         _autoReadOnStart = True
     End Sub
 
