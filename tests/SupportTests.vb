@@ -3,10 +3,10 @@ Public Class SupportTests
     ' Runs the validator while a Windows Forms timer closes every open form, so a message box
     ' the validator shows is counted and dismissed instead of waiting for a click.
     <Theory>
-    <InlineData("   ", True, 1)>
-    <InlineData("12a", True, 1)>
-    <InlineData("42", False, 0)>
-    Public Sub ValidateNumericFieldFlagsBlankAndNonNumericText(text As String, failed As Boolean, boxes As Integer)
+    <InlineData("   ", False, 1)>
+    <InlineData("12a", False, 1)>
+    <InlineData("42", True, 0)>
+    Public Sub ValidateNumericFieldPassesOnlyNumericText(text As String, passed As Boolean, boxes As Integer)
         Dim field As New TextBox With {.Text = text}
         Dim closed As Integer = 0
         Dim closer As New Timer With {.Interval = 300}
@@ -18,7 +18,7 @@ Public Class SupportTests
                                 End Sub
         closer.Start()
         Try
-            Assert.Equal(failed, InputValidator.ValidateNumericField(field, "Value"))
+            Assert.Equal(passed, InputValidator.ValidateNumericField(field, "Value"))
         Finally
             closer.Dispose()
         End Try

@@ -3,8 +3,8 @@ Module InputValidator
     Public ShowErrors As Boolean
 
     ''' <summary>
-    ''' Returns True when the field fails the check (blank or not numeric), False when it passes; on
-    ''' failure focus returns to the field.
+    ''' Returns True when the field passes the check (numeric), False when it is blank or not
+    ''' numeric; on failure focus returns to the field.
     ''' </summary>
     Public Function ValidateNumericField(ByRef Conttrol As TextBox, ErrorMessage As String) As Boolean
         ' Nothing compares equal to an empty string here, so whitespace-only text counts as
@@ -13,14 +13,14 @@ Module InputValidator
             MsgBox("Отсутствует " & ErrorMessage, _
                   MsgBoxStyle.Exclamation, ObjectHolder.Value)
             Conttrol.Focus()
-            Return True
+            Return False
         ElseIf IsNumeric(Conttrol.Text) = False Then
             MsgBox(ErrorMessage & " не число", _
                   MsgBoxStyle.Exclamation, ObjectHolder.Value)
             Conttrol.Focus()
-            Return True
-        Else
             Return False
+        Else
+            Return True
         End If
     End Function
 
