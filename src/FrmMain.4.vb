@@ -208,7 +208,7 @@ Partial Public Class FrmMain
         If (InputValidator.ValidateNumericField(SecondTextBox, ResourceStrings.ReadString(4730)) = False) Then
             Return
         Else
-            retInt = CInt(SecondTextBox.Text)
+            retInt = InputValidator.ToIntegerWithinRange(SecondTextBox.Text)
             ' The range 0 to 15 is inclusive. The trimmed text is sent, so "07" goes out as typed.
             If (retInt > 15) Or (retInt < 0) Then
                 MsgBox(ResourceStrings.ReadString(4755), MsgBoxStyle.Information)
@@ -234,7 +234,7 @@ Partial Public Class FrmMain
     Private Sub TimeoutTextValidated(sender As System.Object, e As System.EventArgs) Handles SeventhActionButton.Click
         Dim retVal As Integer
         If (Not InputValidator.ValidateNumericField(FifthTextBox, ResourceStrings.ReadString(4866))) Then Return
-        retVal = CInt(FifthTextBox.Text)
+        retVal = InputValidator.ToIntegerWithinRange(FifthTextBox.Text)
         If (retVal < 20 Or retVal > 99) Then
             MsgBox("VOP (Dec) >=20 <=99, Please check", MsgBoxStyle.Information)
         Else

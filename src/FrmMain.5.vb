@@ -94,11 +94,11 @@ Partial Public Class FrmMain
 
     Private Sub SendThresholdCommand(sender As Object, e As EventArgs) Handles NineteenthActionButton.Click
         Dim Val As Integer
-        ' Validation runs first, so the CInt below only sees text the validator accepted.
+        ' Validation runs first, so the conversion below only sees text the validator accepted.
         If Not InputValidator.ValidateNumericField(SeventhTextBox, ResourceStrings.ReadString(5050)) Then
             Exit Sub
         End If
-        Val = CInt(SeventhTextBox.Text)
+        Val = InputValidator.ToIntegerWithinRange(SeventhTextBox.Text)
         ' When the value is out of range, a message is shown and no command is sent.
         If Val > EmbeddedData.ReadInt32(2600) Or Val < EmbeddedData.ReadInt32(2604) Then
             MsgBox(ResourceStrings.ReadString(5101), CType(EmbeddedData.ReadInt32(2608), MsgBoxStyle), ObjectHolder.Value)
@@ -119,7 +119,7 @@ Partial Public Class FrmMain
         If Not InputValidator.ValidateNumericField(DelayBox, ResourceStrings.ReadString(5240)) Then
             Exit Sub
         End If
-        Val = CInt(DelayBox.Text)
+        Val = InputValidator.ToIntegerWithinRange(DelayBox.Text)
         If Val > EmbeddedData.ReadInt32(2616) Or Val < EmbeddedData.ReadInt32(2620) Then
             MsgBox(ResourceStrings.ReadString(5267), CType(EmbeddedData.ReadInt32(2624), MsgBoxStyle), ObjectHolder.Value)
             Exit Sub
@@ -142,8 +142,8 @@ Partial Public Class FrmMain
     Private Sub SendFrequencyCommand(sender As Object, e As EventArgs) Handles ClearButton.Click
         ' Non-numeric text sends nothing and shows no message.
         If IsNumeric(FrequencyBox.Text) Then
-            ' Text such as "1e20" passes IsNumeric but makes CInt throw OverflowException.
-            Dim Val As Integer = CInt(FrequencyBox.Text)
+            ' Text such as "1e20" passes IsNumeric and gets the range message.
+            Dim Val As Integer = InputValidator.ToIntegerWithinRange(FrequencyBox.Text)
             If Val < EmbeddedData.ReadInt32(2632) Or Val > EmbeddedData.ReadInt32(2636) Then
                 Dim Result As MsgBoxResult = MsgBox(ResourceStrings.ReadString(5455), CType(EmbeddedData.ReadInt32(2640), MsgBoxStyle), ObjectHolder.Value)
                 Exit Sub
@@ -161,7 +161,7 @@ Partial Public Class FrmMain
 
     Private Sub SendLevelCommand(sender As Object, e As EventArgs) Handles DisconnectButton.Click
         If IsNumeric(EighthTextBox.Text) Then
-            Dim Val As Integer = CInt(EighthTextBox.Text)
+            Dim Val As Integer = InputValidator.ToIntegerWithinRange(EighthTextBox.Text)
             If Val < EmbeddedData.ReadInt32(2648) Or Val > EmbeddedData.ReadInt32(2652) Then
                 Dim Result As MsgBoxResult = MsgBox(ResourceStrings.ReadString(5455), CType(EmbeddedData.ReadInt32(2656), MsgBoxStyle), ObjectHolder.Value)
                 Exit Sub
@@ -182,7 +182,7 @@ Partial Public Class FrmMain
 
     Private Sub SendOffsetCommand(sender As Object, e As EventArgs) Handles TwentySecondActionButton.Click
         If IsNumeric(OffsetBox.Text) Then
-            Dim Val As Integer = CInt(OffsetBox.Text)
+            Dim Val As Integer = InputValidator.ToIntegerWithinRange(OffsetBox.Text)
             If Val < EmbeddedData.ReadInt32(2668) Or Val > EmbeddedData.ReadInt32(2672) Then
                 Dim Result As MsgBoxResult = MsgBox(ResourceStrings.ReadString(5546), CType(EmbeddedData.ReadInt32(2676), MsgBoxStyle), ObjectHolder.Value)
                 Exit Sub

@@ -29,8 +29,8 @@ Partial Public Class FrmMain
         ' Text that is not numeric is ignored with no message.
         If IsNumeric(BoardIdTextBox.Text) Then
             ' CInt rounds fractions, so "12.6" becomes 13, and a value too large for Integer
-            ' throws.
-            Dim MdlIdtxt As Integer = CInt(BoardIdTextBox.Text)
+            ' gets the invalid-ID message.
+            Dim MdlIdtxt As Integer = InputValidator.ToIntegerWithinRange(BoardIdTextBox.Text)
             If MdlIdtxt > 255 Or MdlIdtxt < 0 Then
                 MsgBox("Неверный ID", MsgBoxStyle.Exclamation, ObjectHolder.Value)
                 Return

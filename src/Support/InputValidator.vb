@@ -25,6 +25,15 @@ Module InputValidator
     End Function
 
     ''' <summary>
+    ''' Converts text that IsNumeric accepts as CInt does, but a value beyond the Integer range
+    ''' gives Integer.MinValue or Integer.MaxValue instead of an OverflowException, so the
+    ''' caller's range check turns it down.
+    ''' </summary>
+    Public Function ToIntegerWithinRange(ByVal Text As String) As Integer
+        Return CInt(Math.Min(Math.Max(CDbl(Text), Integer.MinValue), Integer.MaxValue))
+    End Function
+
+    ''' <summary>
     ''' Returns the text after the first CR, or "" if there is none; "OK" &amp; Cr &amp; "AB" gives
     ''' "AB".
     ''' </summary>
