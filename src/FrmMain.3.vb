@@ -129,10 +129,16 @@ Partial Public Class FrmMain
         ' Parses frames only while _isChecked is set. Otherwise the raw text is logged.
         If _isChecked Then
 
-            ' The leading field must be numeric or CShort throws.
-            pos = CShort(textReceived.Substring(EmbeddedData.ReadInt32(2216), EmbeddedData.ReadInt32(2220)))
+            ' A frame too short for its fields, or whose leading field is not a number, is logged
+            ' unparsed instead of throwing back into the receive thread.
+            Try
+                pos = CShort(textReceived.Substring(EmbeddedData.ReadInt32(2216), EmbeddedData.ReadInt32(2220)))
 
-            srdata = textReceived.Substring(EmbeddedData.ReadInt32(2224), textReceived.Length - EmbeddedData.ReadInt32(2228))
+                srdata = textReceived.Substring(EmbeddedData.ReadInt32(2224), textReceived.Length - EmbeddedData.ReadInt32(2228))
+            Catch ex As Exception
+                AppendLog(textReceived)
+                Return
+            End Try
             Select Case pos - EmbeddedData.ReadInt32(2232)
 
 
@@ -142,8 +148,14 @@ Partial Public Class FrmMain
 
                 Case 1
                     srdata = ExtractFrame(srdata, msg)
-                    ' msg is read after ExtractFrame has run, and it must be numeric for CInt.
-                    val = CInt(msg)
+                    ' msg is read after ExtractFrame has run; when it is not a number the frame is
+                    ' logged, as an unknown value is.
+                    Try
+                        val = CInt(msg)
+                    Catch ex As Exception
+                        AppendLog(textReceived)
+                        Exit Select
+                    End Try
 
 
                     Select Case val - EmbeddedData.ReadInt32(2236)
