@@ -15,9 +15,9 @@ Partial Public Class FrmMain
 
         '   > extract start of the frame
         If Loc > 20 Then
-            ' Only every 20th character is checked (1-based positions 20, 40, ...). Each one that
-            ' is not the resource 4305 marker is appended to msg.
-            For False_Item = 20 To Loc Step 20
+            ' Each character is checked in turn. Those before the first resource 4305 marker are
+            ' appended to msg.
+            For False_Item = 1 To Loc
                 c = Mid(rcvBuffer, False_Item, 1)
                 If (c <> ResourceStrings.ReadString(4305)) Then
                     msg = msg + c
