@@ -222,10 +222,10 @@ Partial Public Class FrmMain
                 Stt = ""
                 For I2 = EmbeddedData.ReadInt32(2708) To ResultsGrid.ColumnCount - EmbeddedData.ReadInt32(2712) Step EmbeddedData.ReadInt32(2716)
                     Dim Temp = ResultsGrid.Item(I2, i).Value
-                    ' An empty cell is skipped without a separator, so later values in that row
-                    ' shift left and the columns of the text file stop lining up with the grid.
+                    ' An empty cell is written as an empty value after its separator, so the columns
+                    ' of the text file line up with the grid.
                     If IsNothing(Temp) Then
-                        Continue For
+                        Temp = ""
                     End If
                     ' The separator goes before each value, so every written line starts with it.
                     Stt = StringConcat3.Concat(Stt, ResourceStrings.ReadString(4305), Temp.ToString)
