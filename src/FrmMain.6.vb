@@ -19,9 +19,9 @@ Partial Public Class FrmMain
     Private Sub OnModeChanged2(sender As Object, e As EventArgs) Handles StopButton.Click
         ' Any index other than 0, including no selection (-1), sends "61".
         If BaudRateBox.SelectedIndex = 0 Then
-            SendCommand(SerialSettingCommand, "60")
+            SendCommand(OperationModeCommand, "60")
         Else
-            SendCommand(SerialSettingCommand, "61")
+            SendCommand(OperationModeCommand, "61")
         End If
     End Sub
 
@@ -36,7 +36,7 @@ Partial Public Class FrmMain
                 Return
             End If
             ' Valid IDs are 0 to 255; ID 42 sends "642".
-            SendCommand(SerialSettingCommand, String.Format("6{0}", MdlIdtxt.ToString))
+            SendCommand(BoardIdCommand, String.Format("6{0}", MdlIdtxt.ToString))
         End If
     End Sub
 

@@ -34,8 +34,8 @@ Module CommandCodes
     Public Const Code28 As String = "28"
     Public Const Code29 As String = "29"
     ''' <summary>
-    ''' FrmMain sends this command for port, mode, board ID and enable requests, so changing it
-    ''' changes all four.
+    ''' FrmMain sends this command for port and enable requests; mode and board ID requests have
+    ''' their own commands below, so their "6x" payloads cannot be taken for a port index.
     ''' </summary>
     Public Const SerialSettingCommand As String = "CMD_SRLSET"
     Public Const OperationModeCommand As String = "CMD_OPMODESET"
