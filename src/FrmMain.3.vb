@@ -41,6 +41,7 @@ Partial Public Class FrmMain
                 ' A read error replaces the loop flag with a stored setting, so one failure can
                 ' end the loop.
                 _autoConnectEnabled = EmbeddedData.ReadInt32(2080) <> 0
+                RxBuffer = ""
             End Try
             ' _receivedData is shared, so every path between WaitOne and the next Continue While
             ' must call ReleaseMutex exactly once.
