@@ -5,854 +5,854 @@ Partial Public Class FrmMain
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmMain))
-        Me.FirstComboBox = New System.Windows.Forms.ComboBox()
-        Me.SecondComboBox = New System.Windows.Forms.ComboBox()
-        Me.FirstLabel = New System.Windows.Forms.Label()
-        Me.SecondLabel = New System.Windows.Forms.Label()
-        Me.FirstInputTextBox = New System.Windows.Forms.TextBox()
-        Me.ThirdActionButton = New System.Windows.Forms.Button()
-        Me.SecondTextBox = New System.Windows.Forms.TextBox()
-        Me.FourthActionButton = New System.Windows.Forms.Button()
-        Me.ThirdLabel = New System.Windows.Forms.Label()
-        Me.ThirdTextBox = New System.Windows.Forms.TextBox()
-        Me.FifthActionButton = New System.Windows.Forms.Button()
-        Me.FourthTextBox = New System.Windows.Forms.TextBox()
-        Me.SixthActionButton = New System.Windows.Forms.Button()
-        Me.FifthTextBox = New System.Windows.Forms.TextBox()
-        Me.SeventhActionButton = New System.Windows.Forms.Button()
-        Me.FourthLabel = New System.Windows.Forms.Label()
-        Me.FifthLabel = New System.Windows.Forms.Label()
-        Me.SixthLabel = New System.Windows.Forms.Label()
-        Me.SeventhLabel = New System.Windows.Forms.Label()
-        Me.ThirdComboBox = New System.Windows.Forms.ComboBox()
-        Me.EighthLabel = New System.Windows.Forms.Label()
-        Me.EighthActionButton = New System.Windows.Forms.Button()
-        Me.NinthActionButton = New System.Windows.Forms.Button()
-        Me.TenthActionButton = New System.Windows.Forms.Button()
-        Me.FirstGroupBox = New System.Windows.Forms.GroupBox()
-        Me.TwentyFirstActionButton = New System.Windows.Forms.Button()
-        Me.RefreshButton = New System.Windows.Forms.Button()
-        Me.TwentySecondActionButton = New System.Windows.Forms.Button()
-        Me.HelpButton = New System.Windows.Forms.Button()
-        Me.ResetButton = New System.Windows.Forms.Button()
-        Me.ResultsGrid = New System.Windows.Forms.DataGridView()
-        Me.SaveButton = New System.Windows.Forms.Button()
-        Me.OpenButton = New System.Windows.Forms.Button()
-        Me.SixteenthActionButton = New System.Windows.Forms.Button()
-        Me.DelayBox = New System.Windows.Forms.TextBox()
-        Me.SeventeenthActionButton = New System.Windows.Forms.Button()
-        Me.TenthLabel = New System.Windows.Forms.Label()
-        Me.OffsetBox = New System.Windows.Forms.TextBox()
-        Me.EighteenthActionButton = New System.Windows.Forms.Button()
-        Me.FourteenthLabel = New System.Windows.Forms.Label()
-        Me.SeventhTextBox = New System.Windows.Forms.TextBox()
-        Me.NineteenthActionButton = New System.Windows.Forms.Button()
-        Me.EleventhLabel = New System.Windows.Forms.Label()
-        Me.OptionsGroup = New System.Windows.Forms.GroupBox()
-        Me.ModeCombo = New System.Windows.Forms.ComboBox()
-        Me.TestButton = New System.Windows.Forms.Button()
-        Me.BrowseButton = New System.Windows.Forms.Button()
-        Me.BoardIdTextBox = New System.Windows.Forms.TextBox()
-        Me.TitleLabel = New System.Windows.Forms.Label()
-        Me.StopButton = New System.Windows.Forms.Button()
-        Me.BaudRateBox = New System.Windows.Forms.ComboBox()
-        Me.StatusLabel = New System.Windows.Forms.Label()
-        Me.ScanButton = New System.Windows.Forms.Button()
-        Me.ConnectButton = New System.Windows.Forms.Button()
-        Me.DisconnectButton = New System.Windows.Forms.Button()
-        Me.SendButton = New System.Windows.Forms.Button()
-        Me.FifteenthActionButton = New System.Windows.Forms.Button()
-        Me.ClearButton = New System.Windows.Forms.Button()
-        Me.PortComboBox = New System.Windows.Forms.ComboBox()
-        Me.FifteenthLabel = New System.Windows.Forms.Label()
-        Me.TwentiethActionButton = New System.Windows.Forms.Button()
-        Me.EighthTextBox = New System.Windows.Forms.TextBox()
-        Me.TwelfthLabel = New System.Windows.Forms.Label()
-        Me.FrequencyBox = New System.Windows.Forms.TextBox()
-        Me.ThirteenthLabel = New System.Windows.Forms.Label()
-        Me.FourteenthActionButton = New System.Windows.Forms.Button()
-        Me.LogBox = New System.Windows.Forms.RichTextBox()
-        Me.TwelfthActionButton = New System.Windows.Forms.Button()
-        Me.NinthLabel = New System.Windows.Forms.Label()
-        Me.EleventhActionButton = New System.Windows.Forms.Button()
-        Me.FirstActionButton = New System.Windows.Forms.Button()
-        Me.ThirteenthActionButton = New System.Windows.Forms.Button()
-        Me.SecondActionButton = New System.Windows.Forms.Button()
-        Me.PollTimer = New System.Windows.Forms.Timer(Me._components)
-        Me.FirstGroupBox.SuspendLayout()
-        CType(Me.ResultsGrid, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.OptionsGroup.SuspendLayout()
+        Me.ComboSerialPorts = New System.Windows.Forms.ComboBox()
+        Me.ComboBaudRate = New System.Windows.Forms.ComboBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.TxtDeviceTitle = New System.Windows.Forms.TextBox()
+        Me.BtnSetFilterDepth = New System.Windows.Forms.Button()
+        Me.TxtNewFilterDepth = New System.Windows.Forms.TextBox()
+        Me.BtnSetBaud = New System.Windows.Forms.Button()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.TxtSerialNumber = New System.Windows.Forms.TextBox()
+        Me.BtnSetSerial = New System.Windows.Forms.Button()
+        Me.TxtAutoSaveDelay = New System.Windows.Forms.TextBox()
+        Me.BtnSetAutosaveDelay = New System.Windows.Forms.Button()
+        Me.TxtADCReadDelay = New System.Windows.Forms.TextBox()
+        Me.BtnSetADCReadDelay = New System.Windows.Forms.Button()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.ComboNewBaudrate = New System.Windows.Forms.ComboBox()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.BtnReadSamplingInterval = New System.Windows.Forms.Button()
+        Me.BtnReadAutoSaveDelay = New System.Windows.Forms.Button()
+        Me.BtnReadFilterDepth = New System.Windows.Forms.Button()
+        Me.GroupDeviceInfo = New System.Windows.Forms.GroupBox()
+        Me.BtnReadSupportedProgramCount = New System.Windows.Forms.Button()
+        Me.BtnUpdateDateTime = New System.Windows.Forms.Button()
+        Me.BtnSetSupportedProgramCount = New System.Windows.Forms.Button()
+        Me.BtnClearGridRows = New System.Windows.Forms.Button()
+        Me.BtnExportToCSV = New System.Windows.Forms.Button()
+        Me.GridMeasuredData = New System.Windows.Forms.DataGridView()
+        Me.BtnDeleteStoredMeasurements = New System.Windows.Forms.Button()
+        Me.BtnGetStoredMeasurements = New System.Windows.Forms.Button()
+        Me.BtnReadRelayOperationTime = New System.Windows.Forms.Button()
+        Me.TxtRelayOnTime = New System.Windows.Forms.TextBox()
+        Me.BtnApplyRelayOperationTime = New System.Windows.Forms.Button()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.TxtSupportedPgmCount = New System.Windows.Forms.TextBox()
+        Me.BtnReadMsmtCaptureDelay = New System.Windows.Forms.Button()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.TxtMsmtCaptureDelay = New System.Windows.Forms.TextBox()
+        Me.BtnApplyMsmtCaptureDelay = New System.Windows.Forms.Button()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.GroupAdvancedSettings = New System.Windows.Forms.GroupBox()
+        Me.ComboAutoCorrectionChannel = New System.Windows.Forms.ComboBox()
+        Me.BtnReadCalcInterval = New System.Windows.Forms.Button()
+        Me.BtnApplyCalcInterval = New System.Windows.Forms.Button()
+        Me.TxtCalculationInterval = New System.Windows.Forms.TextBox()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.BtnApplyKeypadType = New System.Windows.Forms.Button()
+        Me.ComboKeypadType = New System.Windows.Forms.ComboBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.BtnApplyAutoCorrectionType = New System.Windows.Forms.Button()
+        Me.BtnReadADCChannel2 = New System.Windows.Forms.Button()
+        Me.BtnSetADCChannel2 = New System.Windows.Forms.Button()
+        Me.BtnReadADCChannel1 = New System.Windows.Forms.Button()
+        Me.BtnLoadDefaults = New System.Windows.Forms.Button()
+        Me.BtnSetADCChannel1 = New System.Windows.Forms.Button()
+        Me.ComboAutoCorrectionType = New System.Windows.Forms.ComboBox()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.BtnApplyAutoCorrectionChannel = New System.Windows.Forms.Button()
+        Me.TxtADCChannel2 = New System.Windows.Forms.TextBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.TxtADCChannel1 = New System.Windows.Forms.TextBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.BtnHideAdvancedSettings = New System.Windows.Forms.Button()
+        Me.RTBStatus = New System.Windows.Forms.RichTextBox()
+        Me.BtnRTCDisable = New System.Windows.Forms.Button()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.BtnRTCEnable = New System.Windows.Forms.Button()
+        Me.BtnClose = New System.Windows.Forms.Button()
+        Me.BtnClearStatus = New System.Windows.Forms.Button()
+        Me.BtnConnect = New System.Windows.Forms.Button()
+        Me.BaseTimer = New System.Windows.Forms.Timer(Me._components)
+        Me.GroupDeviceInfo.SuspendLayout()
+        CType(Me.GridMeasuredData, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupAdvancedSettings.SuspendLayout()
         Me.SuspendLayout()
         '
-        'FirstComboBox
-        '
-        Me.FirstComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.FirstComboBox.FormattingEnabled = True
-        Me.FirstComboBox.Location = New System.Drawing.Point(101, 12)
-        Me.FirstComboBox.Name = "FirstComboBox"
-        Me.FirstComboBox.Size = New System.Drawing.Size(60, 21)
-        Me.FirstComboBox.TabIndex = 0
-        '
-        'SecondComboBox
-        '
-        Me.SecondComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.SecondComboBox.FormattingEnabled = True
-        Me.SecondComboBox.Location = New System.Drawing.Point(174, 12)
-        Me.SecondComboBox.Name = "SecondComboBox"
-        Me.SecondComboBox.Size = New System.Drawing.Size(74, 21)
-        Me.SecondComboBox.TabIndex = 1
-        '
-        'FirstLabel
-        '
-        Me.FirstLabel.AutoSize = True
-        Me.FirstLabel.Location = New System.Drawing.Point(0, 15)
-        Me.FirstLabel.Name = "FirstLabel"
-        Me.FirstLabel.Size = New System.Drawing.Size(95, 13)
-        Me.FirstLabel.TabIndex = 2
-        Me.FirstLabel.Text = "Скорость (порта)"
-        '
-        'SecondLabel
-        '
-        Me.SecondLabel.AutoSize = True
-        Me.SecondLabel.Location = New System.Drawing.Point(254, 15)
-        Me.SecondLabel.Name = "SecondLabel"
-        Me.SecondLabel.Size = New System.Drawing.Size(97, 13)
-        Me.SecondLabel.TabIndex = 3
-        Me.SecondLabel.Text = "Скорость (модема)"
-        '
-        'FirstInputTextBox
-        '
-        Me.FirstInputTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.FirstInputTextBox.Location = New System.Drawing.Point(168, 308)
-        Me.FirstInputTextBox.Name = "FirstInputTextBox"
-        Me.FirstInputTextBox.ReadOnly = True
-        Me.FirstInputTextBox.Size = New System.Drawing.Size(86, 24)
-        Me.FirstInputTextBox.TabIndex = 24
-        '
-        'ThirdActionButton
-        '
-        Me.ThirdActionButton.Location = New System.Drawing.Point(4, 3)
-        Me.ThirdActionButton.Name = "ThirdActionButton"
-        Me.ThirdActionButton.Size = New System.Drawing.Size(120, 31)
-        Me.ThirdActionButton.TabIndex = 27
-        Me.ThirdActionButton.Text = "Изменить"
-        Me.ThirdActionButton.UseVisualStyleBackColor = True
-        '
-        'SecondTextBox
-        '
-        Me.SecondTextBox.Location = New System.Drawing.Point(168, 356)
-        Me.SecondTextBox.MaxLength = 64
-        Me.SecondTextBox.Name = "SecondTextBox"
-        Me.SecondTextBox.Size = New System.Drawing.Size(200, 24)
-        Me.SecondTextBox.TabIndex = 44
-        Me.SecondTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'FourthActionButton
-        '
-        Me.FourthActionButton.Location = New System.Drawing.Point(373, 356)
-        Me.FourthActionButton.Name = "FourthActionButton"
-        Me.FourthActionButton.Size = New System.Drawing.Size(120, 24)
-        Me.FourthActionButton.TabIndex = 45
-        Me.FourthActionButton.Text = "Изменить"
-        Me.FourthActionButton.UseVisualStyleBackColor = True
-        '
-        'ThirdLabel
-        '
-        Me.ThirdLabel.AutoSize = True
-        Me.ThirdLabel.Location = New System.Drawing.Point(10, 204)
-        Me.ThirdLabel.Name = "ThirdLabel"
-        Me.ThirdLabel.Size = New System.Drawing.Size(141, 13)
-        Me.ThirdLabel.TabIndex = 46
-        Me.ThirdLabel.Text = "Серийный номер модема"
-        '
-        'ThirdTextBox
-        '
-        Me.ThirdTextBox.Location = New System.Drawing.Point(168, 332)
-        Me.ThirdTextBox.MaxLength = 4
-        Me.ThirdTextBox.Name = "ThirdTextBox"
-        Me.ThirdTextBox.Size = New System.Drawing.Size(86, 24)
-        Me.ThirdTextBox.TabIndex = 47
-        '
-        'FifthActionButton
-        '
-        Me.FifthActionButton.Location = New System.Drawing.Point(339, 332)
-        Me.FifthActionButton.Name = "FifthActionButton"
-        Me.FifthActionButton.Size = New System.Drawing.Size(120, 24)
-        Me.FifthActionButton.TabIndex = 48
-        Me.FifthActionButton.Text = "Изменить"
-        Me.FifthActionButton.UseVisualStyleBackColor = True
-        '
-        'FourthTextBox
-        '
-        Me.FourthTextBox.Location = New System.Drawing.Point(168, 196)
-        Me.FourthTextBox.MaxLength = 5
-        Me.FourthTextBox.Name = "FourthTextBox"
-        Me.FourthTextBox.Size = New System.Drawing.Size(86, 24)
-        Me.FourthTextBox.TabIndex = 49
-        Me.FourthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'SixthActionButton
-        '
-        Me.SixthActionButton.Location = New System.Drawing.Point(431, 3)
-        Me.SixthActionButton.Name = "SixthActionButton"
-        Me.SixthActionButton.Size = New System.Drawing.Size(62, 187)
-        Me.SixthActionButton.TabIndex = 50
-        Me.SixthActionButton.Text = "Изменить"
-        Me.SixthActionButton.UseVisualStyleBackColor = True
-        '
-        'FifthTextBox
-        '
-        Me.FifthTextBox.Location = New System.Drawing.Point(624, 82)
-        Me.FifthTextBox.MaxLength = 1
-        Me.FifthTextBox.Name = "FifthTextBox"
-        Me.FifthTextBox.Size = New System.Drawing.Size(86, 24)
-        Me.FifthTextBox.TabIndex = 65
-        Me.FifthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'SeventhActionButton
-        '
-        Me.SeventhActionButton.Location = New System.Drawing.Point(310, 117)
-        Me.SeventhActionButton.Name = "SeventhActionButton"
-        Me.SeventhActionButton.Size = New System.Drawing.Size(119, 31)
-        Me.SeventhActionButton.TabIndex = 86
-        Me.SeventhActionButton.Text = "Изменить"
-        Me.SeventhActionButton.UseVisualStyleBackColor = True
-        '
-        'FourthLabel
-        '
-        Me.FourthLabel.AutoSize = True
-        Me.FourthLabel.Location = New System.Drawing.Point(569, 480)
-        Me.FourthLabel.Name = "FourthLabel"
-        Me.FourthLabel.Size = New System.Drawing.Size(13, 13)
-        Me.FourthLabel.TabIndex = 51
-        Me.FourthLabel.Text = "0"
-        '
-        'FifthLabel
-        '
-        Me.FifthLabel.AutoSize = True
-        Me.FifthLabel.Location = New System.Drawing.Point(569, 504)
-        Me.FifthLabel.Name = "FifthLabel"
-        Me.FifthLabel.Size = New System.Drawing.Size(13, 13)
-        Me.FifthLabel.TabIndex = 52
-        Me.FifthLabel.Text = "0"
-        '
-        'SixthLabel
-        '
-        Me.SixthLabel.AutoSize = True
-        Me.SixthLabel.Location = New System.Drawing.Point(569, 535)
-        Me.SixthLabel.Name = "SixthLabel"
-        Me.SixthLabel.Size = New System.Drawing.Size(13, 13)
-        Me.SixthLabel.TabIndex = 53
-        Me.SixthLabel.Text = "0"
-        '
-        'SeventhLabel
-        '
-        Me.SeventhLabel.AutoSize = True
-        Me.SeventhLabel.Location = New System.Drawing.Point(569, 559)
-        Me.SeventhLabel.Name = "SeventhLabel"
-        Me.SeventhLabel.Size = New System.Drawing.Size(13, 13)
-        Me.SeventhLabel.TabIndex = 54
-        Me.SeventhLabel.Text = "0"
-        '
-        'ThirdComboBox
-        '
-        Me.ThirdComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ThirdComboBox.FormattingEnabled = True
-        Me.ThirdComboBox.Items.AddRange(New Object() {"Меркурий 230 ART", "Меркурий 231 ART-00", "Меркурий 233 ARM", "Меркурий 234 ARTM-00", "Меркурий 236 ART-00", "Меркурий 206"})
-        Me.ThirdComboBox.Location = New System.Drawing.Point(365, 12)
-        Me.ThirdComboBox.Name = "ThirdComboBox"
-        Me.ThirdComboBox.Size = New System.Drawing.Size(74, 21)
-        Me.ThirdComboBox.TabIndex = 56
-        '
-        'EighthLabel
-        '
-        Me.EighthLabel.AutoSize = True
-        Me.EighthLabel.ForeColor = System.Drawing.Color.Blue
-        Me.EighthLabel.Location = New System.Drawing.Point(568, 83)
-        Me.EighthLabel.Name = "EighthLabel"
-        Me.EighthLabel.Size = New System.Drawing.Size(49, 13)
-        Me.EighthLabel.TabIndex = 1
-        Me.EighthLabel.Text = " display "
-        '
-        'EighthActionButton
-        '
-        Me.EighthActionButton.Location = New System.Drawing.Point(4, 495)
-        Me.EighthActionButton.Name = "EighthActionButton"
-        Me.EighthActionButton.Size = New System.Drawing.Size(120, 33)
-        Me.EighthActionButton.TabIndex = 61
-        Me.EighthActionButton.Text = "Обновить"
-        Me.EighthActionButton.UseVisualStyleBackColor = True
-        '
-        'NinthActionButton
-        '
-        Me.NinthActionButton.Location = New System.Drawing.Point(4, 91)
-        Me.NinthActionButton.Name = "NinthActionButton"
-        Me.NinthActionButton.Size = New System.Drawing.Size(120, 31)
-        Me.NinthActionButton.TabIndex = 62
-        Me.NinthActionButton.Text = "Обновить"
-        Me.NinthActionButton.UseVisualStyleBackColor = True
-        '
-        'TenthActionButton
-        '
-        Me.TenthActionButton.Location = New System.Drawing.Point(259, 277)
-        Me.TenthActionButton.Name = "TenthActionButton"
-        Me.TenthActionButton.Size = New System.Drawing.Size(194, 28)
-        Me.TenthActionButton.TabIndex = 64
-        Me.TenthActionButton.Text = "Обновить"
-        Me.TenthActionButton.UseVisualStyleBackColor = True
-        '
-        'FirstGroupBox
-        '
-        Me.FirstGroupBox.Controls.Add(Me.TwentyFirstActionButton)
-        Me.FirstGroupBox.Controls.Add(Me.RefreshButton)
-        Me.FirstGroupBox.Controls.Add(Me.TwentySecondActionButton)
-        Me.FirstGroupBox.Controls.Add(Me.HelpButton)
-        Me.FirstGroupBox.Controls.Add(Me.ResetButton)
-        Me.FirstGroupBox.Controls.Add(Me.ResultsGrid)
-        Me.FirstGroupBox.Controls.Add(Me.SaveButton)
-        Me.FirstGroupBox.Controls.Add(Me.OpenButton)
-        Me.FirstGroupBox.Controls.Add(Me.SixteenthActionButton)
-        Me.FirstGroupBox.Controls.Add(Me.DelayBox)
-        Me.FirstGroupBox.Controls.Add(Me.SeventeenthActionButton)
-        Me.FirstGroupBox.Controls.Add(Me.TenthLabel)
-        Me.FirstGroupBox.Controls.Add(Me.OffsetBox)
-        Me.FirstGroupBox.Controls.Add(Me.EighteenthActionButton)
-        Me.FirstGroupBox.Controls.Add(Me.FourteenthLabel)
-        Me.FirstGroupBox.Controls.Add(Me.SeventhTextBox)
-        Me.FirstGroupBox.Controls.Add(Me.NineteenthActionButton)
-        Me.FirstGroupBox.Controls.Add(Me.EleventhLabel)
-        Me.FirstGroupBox.Controls.Add(Me.TenthActionButton)
-        Me.FirstGroupBox.Controls.Add(Me.SecondTextBox)
-        Me.FirstGroupBox.Controls.Add(Me.ThirdActionButton)
-        Me.FirstGroupBox.Controls.Add(Me.FifthLabel)
-        Me.FirstGroupBox.Enabled = False
-        Me.FirstGroupBox.Location = New System.Drawing.Point(37, 93)
-        Me.FirstGroupBox.Name = "FirstGroupBox"
-        Me.FirstGroupBox.Size = New System.Drawing.Size(1149, 83)
-        Me.FirstGroupBox.TabIndex = 88
-        Me.FirstGroupBox.TabStop = False
-        Me.FirstGroupBox.Text = "Управление модемом"
-        '
-        'TwentyFirstActionButton
-        '
-        Me.TwentyFirstActionButton.Location = New System.Drawing.Point(737, -1)
-        Me.TwentyFirstActionButton.Name = "TwentyFirstActionButton"
-        Me.TwentyFirstActionButton.Size = New System.Drawing.Size(120, 31)
-        Me.TwentyFirstActionButton.TabIndex = 103
-        Me.TwentyFirstActionButton.Text = "Обновить"
-        Me.TwentyFirstActionButton.UseVisualStyleBackColor = True
-        '
-        'RefreshButton
-        '
-        Me.RefreshButton.Location = New System.Drawing.Point(737, 51)
-        Me.RefreshButton.Name = "RefreshButton"
-        Me.RefreshButton.Size = New System.Drawing.Size(120, 31)
-        Me.RefreshButton.TabIndex = 102
-        Me.RefreshButton.Text = "Обновить"
-        Me.RefreshButton.UseVisualStyleBackColor = True
-        '
-        'TwentySecondActionButton
-        '
-        Me.TwentySecondActionButton.Location = New System.Drawing.Point(588, 51)
-        Me.TwentySecondActionButton.Name = "TwentySecondActionButton"
-        Me.TwentySecondActionButton.Size = New System.Drawing.Size(120, 31)
-        Me.TwentySecondActionButton.TabIndex = 100
-        Me.TwentySecondActionButton.Text = "Изменить"
-        Me.TwentySecondActionButton.UseVisualStyleBackColor = True
-        '
-        'HelpButton
-        '
-        Me.HelpButton.Location = New System.Drawing.Point(588, 16)
-        Me.HelpButton.Name = "HelpButton"
-        Me.HelpButton.Size = New System.Drawing.Size(120, 31)
-        Me.HelpButton.TabIndex = 103
-        Me.HelpButton.Text = "Изм. группу"
-        Me.HelpButton.UseVisualStyleBackColor = True
-        '
-        'ResetButton
-        '
-        Me.ResetButton.Location = New System.Drawing.Point(1024, 16)
-        Me.ResetButton.Name = "ResetButton"
-        Me.ResetButton.Size = New System.Drawing.Size(120, 31)
-        Me.ResetButton.TabIndex = 106
-        Me.ResetButton.Text = "Очистить"
-        Me.ResetButton.UseVisualStyleBackColor = True
-        '
-        'ResultsGrid
-        '
-        Me.ResultsGrid.AllowUserToAddRows = False
-        Me.ResultsGrid.AllowUserToDeleteRows = False
-        Me.ResultsGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.ResultsGrid.Location = New System.Drawing.Point(1466, 512)
-        Me.ResultsGrid.Name = "ResultsGrid"
-        Me.ResultsGrid.ReadOnly = True
-        Me.ResultsGrid.Size = New System.Drawing.Size(432, 194)
-        Me.ResultsGrid.TabIndex = 104
-        '
-        'SaveButton
-        '
-        Me.SaveButton.Location = New System.Drawing.Point(1024, 51)
-        Me.SaveButton.Name = "SaveButton"
-        Me.SaveButton.Size = New System.Drawing.Size(120, 31)
-        Me.SaveButton.TabIndex = 107
-        Me.SaveButton.Text = "Сохранить файл"
-        Me.SaveButton.UseVisualStyleBackColor = True
-        Me.SaveButton.Visible = False
-        '
-        'OpenButton
-        '
-        Me.OpenButton.Location = New System.Drawing.Point(456, 63)
-        Me.OpenButton.Name = "OpenButton"
-        Me.OpenButton.Size = New System.Drawing.Size(120, 31)
-        Me.OpenButton.TabIndex = 75
-        Me.OpenButton.Text = "Чт. все группы"
-        Me.OpenButton.UseVisualStyleBackColor = True
-        '
-        'SixteenthActionButton
-        '
-        Me.SixteenthActionButton.Location = New System.Drawing.Point(456, 16)
-        Me.SixteenthActionButton.Name = "SixteenthActionButton"
-        Me.SixteenthActionButton.Size = New System.Drawing.Size(120, 31)
-        Me.SixteenthActionButton.TabIndex = 105
-        Me.SixteenthActionButton.Text = "Обновить"
-        Me.SixteenthActionButton.UseVisualStyleBackColor = True
-        '
-        'DelayBox
-        '
-        Me.DelayBox.Location = New System.Drawing.Point(219, 12)
-        Me.DelayBox.MaxLength = 15
-        Me.DelayBox.Name = "DelayBox"
-        Me.DelayBox.Size = New System.Drawing.Size(87, 24)
-        Me.DelayBox.TabIndex = 98
-        Me.DelayBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'SeventeenthActionButton
-        '
-        Me.SeventeenthActionButton.Location = New System.Drawing.Point(325, 43)
-        Me.SeventeenthActionButton.Name = "SeventeenthActionButton"
-        Me.SeventeenthActionButton.Size = New System.Drawing.Size(121, 31)
-        Me.SeventeenthActionButton.TabIndex = 99
-        Me.SeventeenthActionButton.Text = "Изменить"
-        Me.SeventeenthActionButton.UseVisualStyleBackColor = True
-        '
-        'TenthLabel
-        '
-        Me.TenthLabel.AutoSize = True
-        Me.TenthLabel.Location = New System.Drawing.Point(4, 17)
-        Me.TenthLabel.Name = "TenthLabel"
-        Me.TenthLabel.Size = New System.Drawing.Size(208, 13)
-        Me.TenthLabel.TabIndex = 14
-        Me.TenthLabel.Text = "Сетевой адрес Ethernet-модема N:"
-        '
-        'OffsetBox
-        '
-        Me.OffsetBox.Location = New System.Drawing.Point(219, 43)
-        Me.OffsetBox.MaxLength = 12
-        Me.OffsetBox.Name = "OffsetBox"
-        Me.OffsetBox.Size = New System.Drawing.Size(87, 24)
-        Me.OffsetBox.TabIndex = 96
-        Me.OffsetBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'EighteenthActionButton
-        '
-        Me.EighteenthActionButton.Location = New System.Drawing.Point(311, 11)
-        Me.EighteenthActionButton.Name = "EighteenthActionButton"
-        Me.EighteenthActionButton.Size = New System.Drawing.Size(135, 31)
-        Me.EighteenthActionButton.TabIndex = 97
-        Me.EighteenthActionButton.Text = "Обновить"
-        Me.EighteenthActionButton.UseVisualStyleBackColor = True
-        '
-        'FourteenthLabel
-        '
-        Me.FourteenthLabel.AutoSize = True
-        Me.FourteenthLabel.Location = New System.Drawing.Point(132, 122)
-        Me.FourteenthLabel.Name = "FourteenthLabel"
-        Me.FourteenthLabel.Size = New System.Drawing.Size(178, 13)
-        Me.FourteenthLabel.TabIndex = 16
-        Me.FourteenthLabel.Text = "Аппаратная версия устройства N:"
-        '
-        'SeventhTextBox
-        '
-        Me.SeventhTextBox.Location = New System.Drawing.Point(624, 115)
-        Me.SeventhTextBox.MaxLength = 1
-        Me.SeventhTextBox.Name = "SeventhTextBox"
-        Me.SeventhTextBox.Size = New System.Drawing.Size(86, 24)
-        Me.SeventhTextBox.TabIndex = 70
-        Me.SeventhTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'NineteenthActionButton
-        '
-        Me.NineteenthActionButton.Location = New System.Drawing.Point(716, 115)
-        Me.NineteenthActionButton.Name = "NineteenthActionButton"
-        Me.NineteenthActionButton.Size = New System.Drawing.Size(120, 24)
-        Me.NineteenthActionButton.TabIndex = 71
-        Me.NineteenthActionButton.Text = "Изменить"
-        Me.NineteenthActionButton.UseVisualStyleBackColor = True
-        '
-        'EleventhLabel
-        '
-        Me.EleventhLabel.AutoSize = True
-        Me.EleventhLabel.Location = New System.Drawing.Point(567, 22)
-        Me.EleventhLabel.Name = "EleventhLabel"
-        Me.EleventhLabel.Size = New System.Drawing.Size(215, 13)
-        Me.EleventhLabel.TabIndex = 85
-        Me.EleventhLabel.Text = "Дата компиляции программного обеспечения"
-        '
-        'OptionsGroup
-        '
-        Me.OptionsGroup.Controls.Add(Me.ModeCombo)
-        Me.OptionsGroup.Controls.Add(Me.TestButton)
-        Me.OptionsGroup.Controls.Add(Me.BrowseButton)
-        Me.OptionsGroup.Controls.Add(Me.BoardIdTextBox)
-        Me.OptionsGroup.Controls.Add(Me.TitleLabel)
-        Me.OptionsGroup.Controls.Add(Me.StopButton)
-        Me.OptionsGroup.Controls.Add(Me.BaudRateBox)
-        Me.OptionsGroup.Controls.Add(Me.StatusLabel)
-        Me.OptionsGroup.Controls.Add(Me.ScanButton)
-        Me.OptionsGroup.Controls.Add(Me.ConnectButton)
-        Me.OptionsGroup.Controls.Add(Me.DisconnectButton)
-        Me.OptionsGroup.Controls.Add(Me.SendButton)
-        Me.OptionsGroup.Controls.Add(Me.FifteenthActionButton)
-        Me.OptionsGroup.Controls.Add(Me.ClearButton)
-        Me.OptionsGroup.Controls.Add(Me.PortComboBox)
-        Me.OptionsGroup.Controls.Add(Me.FifteenthLabel)
-        Me.OptionsGroup.Controls.Add(Me.TwentiethActionButton)
-        Me.OptionsGroup.Controls.Add(Me.EighthTextBox)
-        Me.OptionsGroup.Controls.Add(Me.TwelfthLabel)
-        Me.OptionsGroup.Controls.Add(Me.FrequencyBox)
-        Me.OptionsGroup.Controls.Add(Me.ThirteenthLabel)
-        Me.OptionsGroup.Controls.Add(Me.FourteenthActionButton)
-        Me.OptionsGroup.Controls.Add(Me.LogBox)
-        Me.OptionsGroup.Controls.Add(Me.TwelfthActionButton)
-        Me.OptionsGroup.Controls.Add(Me.NinthLabel)
-        Me.OptionsGroup.Controls.Add(Me.ThirdTextBox)
-        Me.OptionsGroup.Controls.Add(Me.NinthActionButton)
-        Me.OptionsGroup.Controls.Add(Me.EleventhActionButton)
-        Me.OptionsGroup.Controls.Add(Me.ThirdLabel)
-        Me.OptionsGroup.Controls.Add(Me.FifthActionButton)
-        Me.OptionsGroup.Controls.Add(Me.EighthActionButton)
-        Me.OptionsGroup.Controls.Add(Me.FifthTextBox)
-        Me.OptionsGroup.Controls.Add(Me.SixthActionButton)
-        Me.OptionsGroup.Controls.Add(Me.FourthTextBox)
-        Me.OptionsGroup.Controls.Add(Me.SeventhActionButton)
-        Me.OptionsGroup.Controls.Add(Me.FourthLabel)
-        Me.OptionsGroup.Controls.Add(Me.SeventhLabel)
-        Me.OptionsGroup.Controls.Add(Me.FourthActionButton)
-        Me.OptionsGroup.Controls.Add(Me.SixthLabel)
-        Me.OptionsGroup.Controls.Add(Me.ThirdComboBox)
-        Me.OptionsGroup.Enabled = False
-        Me.OptionsGroup.Location = New System.Drawing.Point(15, 182)
-        Me.OptionsGroup.Name = "OptionsGroup"
-        Me.OptionsGroup.Size = New System.Drawing.Size(1178, 491)
-        Me.OptionsGroup.TabIndex = 91
-        Me.OptionsGroup.TabStop = False
-        Me.OptionsGroup.Text = "Работа с сечтиком"
-        Me.OptionsGroup.Visible = False
-        '
-        'ModeCombo
-        '
-        Me.ModeCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ModeCombo.FormattingEnabled = True
-        Me.ModeCombo.Items.AddRange(New Object() {"1. 100000 точек для 1 счетчика", "2. 50000 точек для 2 счетчиков", "3. 33333 точек для 3 счетчиков", "4. 25000 точек для 4 счетчиков", "5. 20000 точек для 5 счетчиков"})
-        Me.ModeCombo.Location = New System.Drawing.Point(1013, 85)
-        Me.ModeCombo.Name = "ModeCombo"
-        Me.ModeCombo.Size = New System.Drawing.Size(206, 21)
-        Me.ModeCombo.TabIndex = 96
-        '
-        'TestButton
-        '
-        Me.TestButton.Location = New System.Drawing.Point(368, 245)
-        Me.TestButton.Name = "TestButton"
-        Me.TestButton.Size = New System.Drawing.Size(120, 31)
-        Me.TestButton.TabIndex = 86
-        Me.TestButton.Text = "Обновить"
-        Me.TestButton.UseVisualStyleBackColor = True
-        '
-        'BrowseButton
-        '
-        Me.BrowseButton.Location = New System.Drawing.Point(107, 245)
-        Me.BrowseButton.Name = "BrowseButton"
-        Me.BrowseButton.Size = New System.Drawing.Size(120, 24)
-        Me.BrowseButton.TabIndex = 80
-        Me.BrowseButton.Text = "Изменить"
-        Me.BrowseButton.UseVisualStyleBackColor = True
-        '
-        'BoardIdTextBox
-        '
-        Me.BoardIdTextBox.Location = New System.Drawing.Point(124, 208)
-        Me.BoardIdTextBox.MaxLength = 4
-        Me.BoardIdTextBox.Name = "BoardIdTextBox"
-        Me.BoardIdTextBox.Size = New System.Drawing.Size(75, 24)
-        Me.BoardIdTextBox.TabIndex = 74
-        Me.BoardIdTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TitleLabel
-        '
-        Me.TitleLabel.AutoSize = True
-        Me.TitleLabel.Location = New System.Drawing.Point(1010, 507)
-        Me.TitleLabel.Name = "TitleLabel"
-        Me.TitleLabel.Size = New System.Drawing.Size(228, 13)
-        Me.TitleLabel.TabIndex = 36
-        Me.TitleLabel.Text = "Изменить пароль на входном интерфейсе"
-        '
-        'StopButton
-        '
-        Me.StopButton.Location = New System.Drawing.Point(10, 356)
-        Me.StopButton.Name = "StopButton"
-        Me.StopButton.Size = New System.Drawing.Size(150, 31)
-        Me.StopButton.TabIndex = 106
-        Me.StopButton.Text = "Изменить"
-        Me.StopButton.UseVisualStyleBackColor = True
-        '
-        'BaudRateBox
-        '
-        Me.BaudRateBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.BaudRateBox.FormattingEnabled = True
-        Me.BaudRateBox.Items.AddRange(New Object() {"Суммарная", "A+. Прям. актив."})
-        Me.BaudRateBox.Location = New System.Drawing.Point(1013, 348)
-        Me.BaudRateBox.Name = "BaudRateBox"
-        Me.BaudRateBox.Size = New System.Drawing.Size(119, 21)
-        Me.BaudRateBox.TabIndex = 69
-        '
-        'StatusLabel
-        '
-        Me.StatusLabel.AutoSize = True
-        Me.StatusLabel.Location = New System.Drawing.Point(1011, 332)
-        Me.StatusLabel.Name = "StatusLabel"
-        Me.StatusLabel.Size = New System.Drawing.Size(40, 13)
-        Me.StatusLabel.TabIndex = 68
-        Me.StatusLabel.Text = "Фаза"
-        '
-        'ScanButton
-        '
-        Me.ScanButton.Location = New System.Drawing.Point(707, 162)
-        Me.ScanButton.Name = "ScanButton"
-        Me.ScanButton.Size = New System.Drawing.Size(188, 56)
-        Me.ScanButton.TabIndex = 105
-        Me.ScanButton.Text = "Изменить"
-        Me.ScanButton.UseVisualStyleBackColor = True
-        '
-        'ConnectButton
-        '
-        Me.ConnectButton.Location = New System.Drawing.Point(229, 344)
-        Me.ConnectButton.Name = "ConnectButton"
-        Me.ConnectButton.Size = New System.Drawing.Size(225, 20)
-        Me.ConnectButton.TabIndex = 83
-        Me.ConnectButton.Text = "Обновить"
-        Me.ConnectButton.UseVisualStyleBackColor = True
-        '
-        'DisconnectButton
-        '
-        Me.DisconnectButton.Location = New System.Drawing.Point(355, 260)
-        Me.DisconnectButton.Name = "DisconnectButton"
-        Me.DisconnectButton.Size = New System.Drawing.Size(225, 20)
-        Me.DisconnectButton.TabIndex = 85
-        Me.DisconnectButton.Text = "Изменить"
-        Me.DisconnectButton.UseVisualStyleBackColor = True
-        '
-        'SendButton
-        '
-        Me.SendButton.Location = New System.Drawing.Point(229, 16)
-        Me.SendButton.Name = "SendButton"
-        Me.SendButton.Size = New System.Drawing.Size(225, 33)
-        Me.SendButton.TabIndex = 81
-        Me.SendButton.Text = "Обновить"
-        Me.SendButton.UseVisualStyleBackColor = True
-        '
-        'FifteenthActionButton
-        '
-        Me.FifteenthActionButton.Location = New System.Drawing.Point(491, 162)
-        Me.FifteenthActionButton.Name = "FifteenthActionButton"
-        Me.FifteenthActionButton.Size = New System.Drawing.Size(211, 31)
-        Me.FifteenthActionButton.TabIndex = 48
-        Me.FifteenthActionButton.Text = "Чтение"
-        Me.FifteenthActionButton.UseVisualStyleBackColor = True
-        '
-        'ClearButton
-        '
-        Me.ClearButton.Location = New System.Drawing.Point(1244, 9)
-        Me.ClearButton.Name = "ClearButton"
-        Me.ClearButton.Size = New System.Drawing.Size(75, 31)
-        Me.ClearButton.TabIndex = 105
-        Me.ClearButton.Text = "Изменить"
-        Me.ClearButton.UseVisualStyleBackColor = True
-        '
-        'PortComboBox
-        '
-        Me.PortComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.PortComboBox.FormattingEnabled = True
-        Me.PortComboBox.Items.AddRange(New Object() {"Меркурий 210", "Меркурий 238", "Меркурий 231,233,236", "Меркурий 203", "Меркурий 200.04"})
-        Me.PortComboBox.Location = New System.Drawing.Point(1518, 212)
-        Me.PortComboBox.Name = "PortComboBox"
-        Me.PortComboBox.Size = New System.Drawing.Size(231, 21)
-        Me.PortComboBox.TabIndex = 126
-        '
-        'FifteenthLabel
-        '
-        Me.FifteenthLabel.AutoSize = True
-        Me.FifteenthLabel.Location = New System.Drawing.Point(1382, 215)
-        Me.FifteenthLabel.Name = "FifteenthLabel"
-        Me.FifteenthLabel.Size = New System.Drawing.Size(130, 13)
-        Me.FifteenthLabel.TabIndex = 125
-        Me.FifteenthLabel.Text = "Моделей счетчиков:"
-        '
-        'TwentiethActionButton
-        '
-        Me.TwentiethActionButton.Location = New System.Drawing.Point(1579, 260)
-        Me.TwentiethActionButton.Name = "TwentiethActionButton"
-        Me.TwentiethActionButton.Size = New System.Drawing.Size(120, 31)
-        Me.TwentiethActionButton.TabIndex = 124
-        Me.TwentiethActionButton.Text = "Изменить"
-        Me.TwentiethActionButton.UseVisualStyleBackColor = True
-        '
-        'EighthTextBox
-        '
-        Me.EighthTextBox.Location = New System.Drawing.Point(1518, 262)
-        Me.EighthTextBox.MaxLength = 7
-        Me.EighthTextBox.Name = "EighthTextBox"
-        Me.EighthTextBox.Size = New System.Drawing.Size(54, 24)
-        Me.EighthTextBox.TabIndex = 123
-        Me.EighthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TwelfthLabel
-        '
-        Me.TwelfthLabel.AutoSize = True
-        Me.TwelfthLabel.Location = New System.Drawing.Point(1384, 265)
-        Me.TwelfthLabel.Name = "TwelfthLabel"
-        Me.TwelfthLabel.Size = New System.Drawing.Size(101, 13)
-        Me.TwelfthLabel.TabIndex = 122
-        Me.TwelfthLabel.Text = "Пароль 3 уровня"
-        '
-        'FrequencyBox
-        '
-        Me.FrequencyBox.Location = New System.Drawing.Point(1518, 238)
-        Me.FrequencyBox.MaxLength = 7
-        Me.FrequencyBox.Name = "FrequencyBox"
-        Me.FrequencyBox.Size = New System.Drawing.Size(54, 24)
-        Me.FrequencyBox.TabIndex = 121
-        Me.FrequencyBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'ThirteenthLabel
-        '
-        Me.ThirteenthLabel.AutoSize = True
-        Me.ThirteenthLabel.Location = New System.Drawing.Point(1384, 244)
-        Me.ThirteenthLabel.Name = "ThirteenthLabel"
-        Me.ThirteenthLabel.Size = New System.Drawing.Size(101, 13)
-        Me.ThirteenthLabel.TabIndex = 120
-        Me.ThirteenthLabel.Text = "Пароль 2 уровня"
-        '
-        'FourteenthActionButton
-        '
-        Me.FourteenthActionButton.Image = CType(resources.GetObject("FourteenthActionButton.Image"), System.Drawing.Image)
-        Me.FourteenthActionButton.Location = New System.Drawing.Point(1800, 3)
-        Me.FourteenthActionButton.Name = "FourteenthActionButton"
-        Me.FourteenthActionButton.Size = New System.Drawing.Size(181, 31)
-        Me.FourteenthActionButton.TabIndex = 118
-        Me.FourteenthActionButton.Text = "Нет связи со счетчиком"
-        Me.FourteenthActionButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.FourteenthActionButton.UseVisualStyleBackColor = True
-        '
-        'LogBox
-        '
-        Me.LogBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.LogBox.Location = New System.Drawing.Point(1518, 376)
-        Me.LogBox.Name = "LogBox"
-        Me.LogBox.ReadOnly = True
-        Me.LogBox.Size = New System.Drawing.Size(432, 30)
-        Me.LogBox.TabIndex = 113
-        Me.LogBox.Text = ""
-        '
-        'TwelfthActionButton
-        '
-        Me.TwelfthActionButton.Location = New System.Drawing.Point(1865, 373)
-        Me.TwelfthActionButton.Name = "TwelfthActionButton"
-        Me.TwelfthActionButton.Size = New System.Drawing.Size(116, 31)
-        Me.TwelfthActionButton.TabIndex = 114
-        Me.TwelfthActionButton.Text = "Очистить"
-        Me.TwelfthActionButton.UseVisualStyleBackColor = True
-        '
-        'NinthLabel
-        '
-        Me.NinthLabel.AutoSize = True
-        Me.NinthLabel.Location = New System.Drawing.Point(1518, 355)
-        Me.NinthLabel.Name = "NinthLabel"
-        Me.NinthLabel.Size = New System.Drawing.Size(100, 13)
-        Me.NinthLabel.TabIndex = 112
-        Me.NinthLabel.Text = "Отправленные данные"
-        '
-        'EleventhActionButton
-        '
-        Me.EleventhActionButton.Location = New System.Drawing.Point(1798, 311)
-        Me.EleventhActionButton.Name = "EleventhActionButton"
-        Me.EleventhActionButton.Size = New System.Drawing.Size(183, 31)
-        Me.EleventhActionButton.TabIndex = 111
-        Me.EleventhActionButton.Text = "Print"
-        Me.EleventhActionButton.UseVisualStyleBackColor = True
-        '
-        'FirstActionButton
-        '
-        Me.FirstActionButton.Image = CType(resources.GetObject("FirstActionButton.Image"), System.Drawing.Image)
-        Me.FirstActionButton.Location = New System.Drawing.Point(1928, 266)
-        Me.FirstActionButton.Margin = New System.Windows.Forms.Padding(0)
-        Me.FirstActionButton.Name = "FirstActionButton"
-        Me.FirstActionButton.Size = New System.Drawing.Size(56, 42)
-        Me.FirstActionButton.TabIndex = 132
-        Me.FirstActionButton.Text = "R"
-        Me.FirstActionButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.FirstActionButton.UseVisualStyleBackColor = True
-        '
-        'ThirteenthActionButton
-        '
-        Me.ThirteenthActionButton.Image = CType(resources.GetObject("ThirteenthActionButton.Image"), System.Drawing.Image)
-        Me.ThirteenthActionButton.Location = New System.Drawing.Point(1960, 266)
-        Me.ThirteenthActionButton.Name = "ThirteenthActionButton"
-        Me.ThirteenthActionButton.Size = New System.Drawing.Size(58, 42)
-        Me.ThirteenthActionButton.TabIndex = 133
-        Me.ThirteenthActionButton.Text = "RW"
-        Me.ThirteenthActionButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.ThirteenthActionButton.UseVisualStyleBackColor = True
-        '
-        'SecondActionButton
-        '
-        Me.SecondActionButton.Image = CType(resources.GetObject("SecondActionButton.Image"), System.Drawing.Image)
-        Me.SecondActionButton.Location = New System.Drawing.Point(1988, 264)
-        Me.SecondActionButton.Name = "SecondActionButton"
-        Me.SecondActionButton.Size = New System.Drawing.Size(56, 46)
-        Me.SecondActionButton.TabIndex = 134
-        Me.SecondActionButton.Text = "Connect"
-        Me.SecondActionButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.SecondActionButton.UseVisualStyleBackColor = True
-        '
-        'PollTimer
-        '
-        Me.PollTimer.Interval = 1000
+        'ComboSerialPorts
+        '
+        Me.ComboSerialPorts.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboSerialPorts.FormattingEnabled = True
+        Me.ComboSerialPorts.Location = New System.Drawing.Point(101, 12)
+        Me.ComboSerialPorts.Name = "ComboSerialPorts"
+        Me.ComboSerialPorts.Size = New System.Drawing.Size(60, 21)
+        Me.ComboSerialPorts.TabIndex = 0
+        '
+        'ComboBaudRate
+        '
+        Me.ComboBaudRate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBaudRate.FormattingEnabled = True
+        Me.ComboBaudRate.Location = New System.Drawing.Point(174, 12)
+        Me.ComboBaudRate.Name = "ComboBaudRate"
+        Me.ComboBaudRate.Size = New System.Drawing.Size(74, 21)
+        Me.ComboBaudRate.TabIndex = 1
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(0, 15)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(95, 13)
+        Me.Label1.TabIndex = 2
+        Me.Label1.Text = "Скорость (порта)"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(254, 15)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(97, 13)
+        Me.Label2.TabIndex = 3
+        Me.Label2.Text = "Скорость (модема)"
+        '
+        'TxtDeviceTitle
+        '
+        Me.TxtDeviceTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
+        Me.TxtDeviceTitle.Location = New System.Drawing.Point(168, 308)
+        Me.TxtDeviceTitle.Name = "TxtDeviceTitle"
+        Me.TxtDeviceTitle.ReadOnly = True
+        Me.TxtDeviceTitle.Size = New System.Drawing.Size(86, 24)
+        Me.TxtDeviceTitle.TabIndex = 24
+        '
+        'BtnSetFilterDepth
+        '
+        Me.BtnSetFilterDepth.Location = New System.Drawing.Point(4, 3)
+        Me.BtnSetFilterDepth.Name = "BtnSetFilterDepth"
+        Me.BtnSetFilterDepth.Size = New System.Drawing.Size(120, 31)
+        Me.BtnSetFilterDepth.TabIndex = 27
+        Me.BtnSetFilterDepth.Text = "Изменить"
+        Me.BtnSetFilterDepth.UseVisualStyleBackColor = True
+        '
+        'TxtNewFilterDepth
+        '
+        Me.TxtNewFilterDepth.Location = New System.Drawing.Point(168, 356)
+        Me.TxtNewFilterDepth.MaxLength = 64
+        Me.TxtNewFilterDepth.Name = "TxtNewFilterDepth"
+        Me.TxtNewFilterDepth.Size = New System.Drawing.Size(200, 24)
+        Me.TxtNewFilterDepth.TabIndex = 44
+        Me.TxtNewFilterDepth.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'BtnSetBaud
+        '
+        Me.BtnSetBaud.Location = New System.Drawing.Point(373, 356)
+        Me.BtnSetBaud.Name = "BtnSetBaud"
+        Me.BtnSetBaud.Size = New System.Drawing.Size(120, 24)
+        Me.BtnSetBaud.TabIndex = 45
+        Me.BtnSetBaud.Text = "Изменить"
+        Me.BtnSetBaud.UseVisualStyleBackColor = True
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(10, 204)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(141, 13)
+        Me.Label4.TabIndex = 46
+        Me.Label4.Text = "Серийный номер модема"
+        '
+        'TxtSerialNumber
+        '
+        Me.TxtSerialNumber.Location = New System.Drawing.Point(168, 332)
+        Me.TxtSerialNumber.MaxLength = 4
+        Me.TxtSerialNumber.Name = "TxtSerialNumber"
+        Me.TxtSerialNumber.Size = New System.Drawing.Size(86, 24)
+        Me.TxtSerialNumber.TabIndex = 47
+        '
+        'BtnSetSerial
+        '
+        Me.BtnSetSerial.Location = New System.Drawing.Point(339, 332)
+        Me.BtnSetSerial.Name = "BtnSetSerial"
+        Me.BtnSetSerial.Size = New System.Drawing.Size(120, 24)
+        Me.BtnSetSerial.TabIndex = 48
+        Me.BtnSetSerial.Text = "Изменить"
+        Me.BtnSetSerial.UseVisualStyleBackColor = True
+        '
+        'TxtAutoSaveDelay
+        '
+        Me.TxtAutoSaveDelay.Location = New System.Drawing.Point(168, 196)
+        Me.TxtAutoSaveDelay.MaxLength = 5
+        Me.TxtAutoSaveDelay.Name = "TxtAutoSaveDelay"
+        Me.TxtAutoSaveDelay.Size = New System.Drawing.Size(86, 24)
+        Me.TxtAutoSaveDelay.TabIndex = 49
+        Me.TxtAutoSaveDelay.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'BtnSetAutosaveDelay
+        '
+        Me.BtnSetAutosaveDelay.Location = New System.Drawing.Point(431, 3)
+        Me.BtnSetAutosaveDelay.Name = "BtnSetAutosaveDelay"
+        Me.BtnSetAutosaveDelay.Size = New System.Drawing.Size(62, 187)
+        Me.BtnSetAutosaveDelay.TabIndex = 50
+        Me.BtnSetAutosaveDelay.Text = "Изменить"
+        Me.BtnSetAutosaveDelay.UseVisualStyleBackColor = True
+        '
+        'TxtADCReadDelay
+        '
+        Me.TxtADCReadDelay.Location = New System.Drawing.Point(624, 82)
+        Me.TxtADCReadDelay.MaxLength = 1
+        Me.TxtADCReadDelay.Name = "TxtADCReadDelay"
+        Me.TxtADCReadDelay.Size = New System.Drawing.Size(86, 24)
+        Me.TxtADCReadDelay.TabIndex = 65
+        Me.TxtADCReadDelay.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'BtnSetADCReadDelay
+        '
+        Me.BtnSetADCReadDelay.Location = New System.Drawing.Point(310, 117)
+        Me.BtnSetADCReadDelay.Name = "BtnSetADCReadDelay"
+        Me.BtnSetADCReadDelay.Size = New System.Drawing.Size(119, 31)
+        Me.BtnSetADCReadDelay.TabIndex = 86
+        Me.BtnSetADCReadDelay.Text = "Изменить"
+        Me.BtnSetADCReadDelay.UseVisualStyleBackColor = True
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(569, 480)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(13, 13)
+        Me.Label3.TabIndex = 51
+        Me.Label3.Text = "0"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(569, 504)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(13, 13)
+        Me.Label5.TabIndex = 52
+        Me.Label5.Text = "0"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(569, 535)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(13, 13)
+        Me.Label6.TabIndex = 53
+        Me.Label6.Text = "0"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(569, 559)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(13, 13)
+        Me.Label8.TabIndex = 54
+        Me.Label8.Text = "0"
+        '
+        'ComboNewBaudrate
+        '
+        Me.ComboNewBaudrate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboNewBaudrate.FormattingEnabled = True
+        Me.ComboNewBaudrate.Items.AddRange(New Object() {"Меркурий 230 ART", "Меркурий 231 ART-00", "Меркурий 233 ARM", "Меркурий 234 ARTM-00", "Меркурий 236 ART-00", "Меркурий 206"})
+        Me.ComboNewBaudrate.Location = New System.Drawing.Point(365, 12)
+        Me.ComboNewBaudrate.Name = "ComboNewBaudrate"
+        Me.ComboNewBaudrate.Size = New System.Drawing.Size(74, 21)
+        Me.ComboNewBaudrate.TabIndex = 56
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.ForeColor = System.Drawing.Color.Blue
+        Me.Label9.Location = New System.Drawing.Point(568, 83)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(49, 13)
+        Me.Label9.TabIndex = 1
+        Me.Label9.Text = " display "
+        '
+        'BtnReadSamplingInterval
+        '
+        Me.BtnReadSamplingInterval.Location = New System.Drawing.Point(4, 495)
+        Me.BtnReadSamplingInterval.Name = "BtnReadSamplingInterval"
+        Me.BtnReadSamplingInterval.Size = New System.Drawing.Size(120, 33)
+        Me.BtnReadSamplingInterval.TabIndex = 61
+        Me.BtnReadSamplingInterval.Text = "Обновить"
+        Me.BtnReadSamplingInterval.UseVisualStyleBackColor = True
+        '
+        'BtnReadAutoSaveDelay
+        '
+        Me.BtnReadAutoSaveDelay.Location = New System.Drawing.Point(4, 91)
+        Me.BtnReadAutoSaveDelay.Name = "BtnReadAutoSaveDelay"
+        Me.BtnReadAutoSaveDelay.Size = New System.Drawing.Size(120, 31)
+        Me.BtnReadAutoSaveDelay.TabIndex = 62
+        Me.BtnReadAutoSaveDelay.Text = "Обновить"
+        Me.BtnReadAutoSaveDelay.UseVisualStyleBackColor = True
+        '
+        'BtnReadFilterDepth
+        '
+        Me.BtnReadFilterDepth.Location = New System.Drawing.Point(259, 277)
+        Me.BtnReadFilterDepth.Name = "BtnReadFilterDepth"
+        Me.BtnReadFilterDepth.Size = New System.Drawing.Size(194, 28)
+        Me.BtnReadFilterDepth.TabIndex = 64
+        Me.BtnReadFilterDepth.Text = "Обновить"
+        Me.BtnReadFilterDepth.UseVisualStyleBackColor = True
+        '
+        'GroupDeviceInfo
+        '
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnReadSupportedProgramCount)
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnUpdateDateTime)
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnSetSupportedProgramCount)
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnClearGridRows)
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnExportToCSV)
+        Me.GroupDeviceInfo.Controls.Add(Me.GridMeasuredData)
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnDeleteStoredMeasurements)
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnGetStoredMeasurements)
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnReadRelayOperationTime)
+        Me.GroupDeviceInfo.Controls.Add(Me.TxtRelayOnTime)
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnApplyRelayOperationTime)
+        Me.GroupDeviceInfo.Controls.Add(Me.Label17)
+        Me.GroupDeviceInfo.Controls.Add(Me.TxtSupportedPgmCount)
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnReadMsmtCaptureDelay)
+        Me.GroupDeviceInfo.Controls.Add(Me.Label11)
+        Me.GroupDeviceInfo.Controls.Add(Me.TxtMsmtCaptureDelay)
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnApplyMsmtCaptureDelay)
+        Me.GroupDeviceInfo.Controls.Add(Me.Label16)
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnReadFilterDepth)
+        Me.GroupDeviceInfo.Controls.Add(Me.TxtNewFilterDepth)
+        Me.GroupDeviceInfo.Controls.Add(Me.BtnSetFilterDepth)
+        Me.GroupDeviceInfo.Controls.Add(Me.Label5)
+        Me.GroupDeviceInfo.Enabled = False
+        Me.GroupDeviceInfo.Location = New System.Drawing.Point(37, 93)
+        Me.GroupDeviceInfo.Name = "GroupDeviceInfo"
+        Me.GroupDeviceInfo.Size = New System.Drawing.Size(1149, 83)
+        Me.GroupDeviceInfo.TabIndex = 88
+        Me.GroupDeviceInfo.TabStop = False
+        Me.GroupDeviceInfo.Text = "Управление модемом"
+        '
+        'BtnReadSupportedProgramCount
+        '
+        Me.BtnReadSupportedProgramCount.Location = New System.Drawing.Point(737, -1)
+        Me.BtnReadSupportedProgramCount.Name = "BtnReadSupportedProgramCount"
+        Me.BtnReadSupportedProgramCount.Size = New System.Drawing.Size(120, 31)
+        Me.BtnReadSupportedProgramCount.TabIndex = 103
+        Me.BtnReadSupportedProgramCount.Text = "Обновить"
+        Me.BtnReadSupportedProgramCount.UseVisualStyleBackColor = True
+        '
+        'BtnUpdateDateTime
+        '
+        Me.BtnUpdateDateTime.Location = New System.Drawing.Point(737, 51)
+        Me.BtnUpdateDateTime.Name = "BtnUpdateDateTime"
+        Me.BtnUpdateDateTime.Size = New System.Drawing.Size(120, 31)
+        Me.BtnUpdateDateTime.TabIndex = 102
+        Me.BtnUpdateDateTime.Text = "Обновить"
+        Me.BtnUpdateDateTime.UseVisualStyleBackColor = True
+        '
+        'BtnSetSupportedProgramCount
+        '
+        Me.BtnSetSupportedProgramCount.Location = New System.Drawing.Point(588, 51)
+        Me.BtnSetSupportedProgramCount.Name = "BtnSetSupportedProgramCount"
+        Me.BtnSetSupportedProgramCount.Size = New System.Drawing.Size(120, 31)
+        Me.BtnSetSupportedProgramCount.TabIndex = 100
+        Me.BtnSetSupportedProgramCount.Text = "Изменить"
+        Me.BtnSetSupportedProgramCount.UseVisualStyleBackColor = True
+        '
+        'BtnClearGridRows
+        '
+        Me.BtnClearGridRows.Location = New System.Drawing.Point(588, 16)
+        Me.BtnClearGridRows.Name = "BtnClearGridRows"
+        Me.BtnClearGridRows.Size = New System.Drawing.Size(120, 31)
+        Me.BtnClearGridRows.TabIndex = 103
+        Me.BtnClearGridRows.Text = "Изм. группу"
+        Me.BtnClearGridRows.UseVisualStyleBackColor = True
+        '
+        'BtnExportToCSV
+        '
+        Me.BtnExportToCSV.Location = New System.Drawing.Point(1024, 16)
+        Me.BtnExportToCSV.Name = "BtnExportToCSV"
+        Me.BtnExportToCSV.Size = New System.Drawing.Size(120, 31)
+        Me.BtnExportToCSV.TabIndex = 106
+        Me.BtnExportToCSV.Text = "Очистить"
+        Me.BtnExportToCSV.UseVisualStyleBackColor = True
+        '
+        'GridMeasuredData
+        '
+        Me.GridMeasuredData.AllowUserToAddRows = False
+        Me.GridMeasuredData.AllowUserToDeleteRows = False
+        Me.GridMeasuredData.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GridMeasuredData.Location = New System.Drawing.Point(1466, 512)
+        Me.GridMeasuredData.Name = "GridMeasuredData"
+        Me.GridMeasuredData.ReadOnly = True
+        Me.GridMeasuredData.Size = New System.Drawing.Size(432, 194)
+        Me.GridMeasuredData.TabIndex = 104
+        '
+        'BtnDeleteStoredMeasurements
+        '
+        Me.BtnDeleteStoredMeasurements.Location = New System.Drawing.Point(1024, 51)
+        Me.BtnDeleteStoredMeasurements.Name = "BtnDeleteStoredMeasurements"
+        Me.BtnDeleteStoredMeasurements.Size = New System.Drawing.Size(120, 31)
+        Me.BtnDeleteStoredMeasurements.TabIndex = 107
+        Me.BtnDeleteStoredMeasurements.Text = "Сохранить файл"
+        Me.BtnDeleteStoredMeasurements.UseVisualStyleBackColor = True
+        Me.BtnDeleteStoredMeasurements.Visible = False
+        '
+        'BtnGetStoredMeasurements
+        '
+        Me.BtnGetStoredMeasurements.Location = New System.Drawing.Point(456, 63)
+        Me.BtnGetStoredMeasurements.Name = "BtnGetStoredMeasurements"
+        Me.BtnGetStoredMeasurements.Size = New System.Drawing.Size(120, 31)
+        Me.BtnGetStoredMeasurements.TabIndex = 75
+        Me.BtnGetStoredMeasurements.Text = "Чт. все группы"
+        Me.BtnGetStoredMeasurements.UseVisualStyleBackColor = True
+        '
+        'BtnReadRelayOperationTime
+        '
+        Me.BtnReadRelayOperationTime.Location = New System.Drawing.Point(456, 16)
+        Me.BtnReadRelayOperationTime.Name = "BtnReadRelayOperationTime"
+        Me.BtnReadRelayOperationTime.Size = New System.Drawing.Size(120, 31)
+        Me.BtnReadRelayOperationTime.TabIndex = 105
+        Me.BtnReadRelayOperationTime.Text = "Обновить"
+        Me.BtnReadRelayOperationTime.UseVisualStyleBackColor = True
+        '
+        'TxtRelayOnTime
+        '
+        Me.TxtRelayOnTime.Location = New System.Drawing.Point(219, 12)
+        Me.TxtRelayOnTime.MaxLength = 15
+        Me.TxtRelayOnTime.Name = "TxtRelayOnTime"
+        Me.TxtRelayOnTime.Size = New System.Drawing.Size(87, 24)
+        Me.TxtRelayOnTime.TabIndex = 98
+        Me.TxtRelayOnTime.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'BtnApplyRelayOperationTime
+        '
+        Me.BtnApplyRelayOperationTime.Location = New System.Drawing.Point(325, 43)
+        Me.BtnApplyRelayOperationTime.Name = "BtnApplyRelayOperationTime"
+        Me.BtnApplyRelayOperationTime.Size = New System.Drawing.Size(121, 31)
+        Me.BtnApplyRelayOperationTime.TabIndex = 99
+        Me.BtnApplyRelayOperationTime.Text = "Изменить"
+        Me.BtnApplyRelayOperationTime.UseVisualStyleBackColor = True
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.Location = New System.Drawing.Point(4, 17)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(208, 13)
+        Me.Label17.TabIndex = 14
+        Me.Label17.Text = "Сетевой адрес Ethernet-модема N:"
+        '
+        'TxtSupportedPgmCount
+        '
+        Me.TxtSupportedPgmCount.Location = New System.Drawing.Point(219, 43)
+        Me.TxtSupportedPgmCount.MaxLength = 12
+        Me.TxtSupportedPgmCount.Name = "TxtSupportedPgmCount"
+        Me.TxtSupportedPgmCount.Size = New System.Drawing.Size(87, 24)
+        Me.TxtSupportedPgmCount.TabIndex = 96
+        Me.TxtSupportedPgmCount.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'BtnReadMsmtCaptureDelay
+        '
+        Me.BtnReadMsmtCaptureDelay.Location = New System.Drawing.Point(311, 11)
+        Me.BtnReadMsmtCaptureDelay.Name = "BtnReadMsmtCaptureDelay"
+        Me.BtnReadMsmtCaptureDelay.Size = New System.Drawing.Size(135, 31)
+        Me.BtnReadMsmtCaptureDelay.TabIndex = 97
+        Me.BtnReadMsmtCaptureDelay.Text = "Обновить"
+        Me.BtnReadMsmtCaptureDelay.UseVisualStyleBackColor = True
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.Location = New System.Drawing.Point(132, 122)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(178, 13)
+        Me.Label11.TabIndex = 16
+        Me.Label11.Text = "Аппаратная версия устройства N:"
+        '
+        'TxtMsmtCaptureDelay
+        '
+        Me.TxtMsmtCaptureDelay.Location = New System.Drawing.Point(624, 115)
+        Me.TxtMsmtCaptureDelay.MaxLength = 1
+        Me.TxtMsmtCaptureDelay.Name = "TxtMsmtCaptureDelay"
+        Me.TxtMsmtCaptureDelay.Size = New System.Drawing.Size(86, 24)
+        Me.TxtMsmtCaptureDelay.TabIndex = 70
+        Me.TxtMsmtCaptureDelay.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'BtnApplyMsmtCaptureDelay
+        '
+        Me.BtnApplyMsmtCaptureDelay.Location = New System.Drawing.Point(716, 115)
+        Me.BtnApplyMsmtCaptureDelay.Name = "BtnApplyMsmtCaptureDelay"
+        Me.BtnApplyMsmtCaptureDelay.Size = New System.Drawing.Size(120, 24)
+        Me.BtnApplyMsmtCaptureDelay.TabIndex = 71
+        Me.BtnApplyMsmtCaptureDelay.Text = "Изменить"
+        Me.BtnApplyMsmtCaptureDelay.UseVisualStyleBackColor = True
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.Location = New System.Drawing.Point(567, 22)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(215, 13)
+        Me.Label16.TabIndex = 85
+        Me.Label16.Text = "Дата компиляции программного обеспечения"
+        '
+        'GroupAdvancedSettings
+        '
+        Me.GroupAdvancedSettings.Controls.Add(Me.ComboAutoCorrectionChannel)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnReadCalcInterval)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnApplyCalcInterval)
+        Me.GroupAdvancedSettings.Controls.Add(Me.TxtCalculationInterval)
+        Me.GroupAdvancedSettings.Controls.Add(Me.Label15)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnApplyKeypadType)
+        Me.GroupAdvancedSettings.Controls.Add(Me.ComboKeypadType)
+        Me.GroupAdvancedSettings.Controls.Add(Me.Label14)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnApplyAutoCorrectionType)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnReadADCChannel2)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnSetADCChannel2)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnReadADCChannel1)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnLoadDefaults)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnSetADCChannel1)
+        Me.GroupAdvancedSettings.Controls.Add(Me.ComboAutoCorrectionType)
+        Me.GroupAdvancedSettings.Controls.Add(Me.Label13)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnApplyAutoCorrectionChannel)
+        Me.GroupAdvancedSettings.Controls.Add(Me.TxtADCChannel2)
+        Me.GroupAdvancedSettings.Controls.Add(Me.Label10)
+        Me.GroupAdvancedSettings.Controls.Add(Me.TxtADCChannel1)
+        Me.GroupAdvancedSettings.Controls.Add(Me.Label7)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnHideAdvancedSettings)
+        Me.GroupAdvancedSettings.Controls.Add(Me.RTBStatus)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnRTCDisable)
+        Me.GroupAdvancedSettings.Controls.Add(Me.Label12)
+        Me.GroupAdvancedSettings.Controls.Add(Me.TxtSerialNumber)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnReadAutoSaveDelay)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnRTCEnable)
+        Me.GroupAdvancedSettings.Controls.Add(Me.Label4)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnSetSerial)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnReadSamplingInterval)
+        Me.GroupAdvancedSettings.Controls.Add(Me.TxtADCReadDelay)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnSetAutosaveDelay)
+        Me.GroupAdvancedSettings.Controls.Add(Me.TxtAutoSaveDelay)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnSetADCReadDelay)
+        Me.GroupAdvancedSettings.Controls.Add(Me.Label3)
+        Me.GroupAdvancedSettings.Controls.Add(Me.Label8)
+        Me.GroupAdvancedSettings.Controls.Add(Me.BtnSetBaud)
+        Me.GroupAdvancedSettings.Controls.Add(Me.Label6)
+        Me.GroupAdvancedSettings.Controls.Add(Me.ComboNewBaudrate)
+        Me.GroupAdvancedSettings.Enabled = False
+        Me.GroupAdvancedSettings.Location = New System.Drawing.Point(15, 182)
+        Me.GroupAdvancedSettings.Name = "GroupAdvancedSettings"
+        Me.GroupAdvancedSettings.Size = New System.Drawing.Size(1178, 491)
+        Me.GroupAdvancedSettings.TabIndex = 91
+        Me.GroupAdvancedSettings.TabStop = False
+        Me.GroupAdvancedSettings.Text = "Работа с сечтиком"
+        Me.GroupAdvancedSettings.Visible = False
+        '
+        'ComboAutoCorrectionChannel
+        '
+        Me.ComboAutoCorrectionChannel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboAutoCorrectionChannel.FormattingEnabled = True
+        Me.ComboAutoCorrectionChannel.Items.AddRange(New Object() {"1. 100000 точек для 1 счетчика", "2. 50000 точек для 2 счетчиков", "3. 33333 точек для 3 счетчиков", "4. 25000 точек для 4 счетчиков", "5. 20000 точек для 5 счетчиков"})
+        Me.ComboAutoCorrectionChannel.Location = New System.Drawing.Point(1013, 85)
+        Me.ComboAutoCorrectionChannel.Name = "ComboAutoCorrectionChannel"
+        Me.ComboAutoCorrectionChannel.Size = New System.Drawing.Size(206, 21)
+        Me.ComboAutoCorrectionChannel.TabIndex = 96
+        '
+        'BtnReadCalcInterval
+        '
+        Me.BtnReadCalcInterval.Location = New System.Drawing.Point(368, 245)
+        Me.BtnReadCalcInterval.Name = "BtnReadCalcInterval"
+        Me.BtnReadCalcInterval.Size = New System.Drawing.Size(120, 31)
+        Me.BtnReadCalcInterval.TabIndex = 86
+        Me.BtnReadCalcInterval.Text = "Обновить"
+        Me.BtnReadCalcInterval.UseVisualStyleBackColor = True
+        '
+        'BtnApplyCalcInterval
+        '
+        Me.BtnApplyCalcInterval.Location = New System.Drawing.Point(107, 245)
+        Me.BtnApplyCalcInterval.Name = "BtnApplyCalcInterval"
+        Me.BtnApplyCalcInterval.Size = New System.Drawing.Size(120, 24)
+        Me.BtnApplyCalcInterval.TabIndex = 80
+        Me.BtnApplyCalcInterval.Text = "Изменить"
+        Me.BtnApplyCalcInterval.UseVisualStyleBackColor = True
+        '
+        'TxtCalculationInterval
+        '
+        Me.TxtCalculationInterval.Location = New System.Drawing.Point(124, 208)
+        Me.TxtCalculationInterval.MaxLength = 4
+        Me.TxtCalculationInterval.Name = "TxtCalculationInterval"
+        Me.TxtCalculationInterval.Size = New System.Drawing.Size(75, 24)
+        Me.TxtCalculationInterval.TabIndex = 74
+        Me.TxtCalculationInterval.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Location = New System.Drawing.Point(1010, 507)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(228, 13)
+        Me.Label15.TabIndex = 36
+        Me.Label15.Text = "Изменить пароль на входном интерфейсе"
+        '
+        'BtnApplyKeypadType
+        '
+        Me.BtnApplyKeypadType.Location = New System.Drawing.Point(10, 356)
+        Me.BtnApplyKeypadType.Name = "BtnApplyKeypadType"
+        Me.BtnApplyKeypadType.Size = New System.Drawing.Size(150, 31)
+        Me.BtnApplyKeypadType.TabIndex = 106
+        Me.BtnApplyKeypadType.Text = "Изменить"
+        Me.BtnApplyKeypadType.UseVisualStyleBackColor = True
+        '
+        'ComboKeypadType
+        '
+        Me.ComboKeypadType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboKeypadType.FormattingEnabled = True
+        Me.ComboKeypadType.Items.AddRange(New Object() {"Суммарная", "A+. Прям. актив."})
+        Me.ComboKeypadType.Location = New System.Drawing.Point(1013, 348)
+        Me.ComboKeypadType.Name = "ComboKeypadType"
+        Me.ComboKeypadType.Size = New System.Drawing.Size(119, 21)
+        Me.ComboKeypadType.TabIndex = 69
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Location = New System.Drawing.Point(1011, 332)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(40, 13)
+        Me.Label14.TabIndex = 68
+        Me.Label14.Text = "Фаза"
+        '
+        'BtnApplyAutoCorrectionType
+        '
+        Me.BtnApplyAutoCorrectionType.Location = New System.Drawing.Point(707, 162)
+        Me.BtnApplyAutoCorrectionType.Name = "BtnApplyAutoCorrectionType"
+        Me.BtnApplyAutoCorrectionType.Size = New System.Drawing.Size(188, 56)
+        Me.BtnApplyAutoCorrectionType.TabIndex = 105
+        Me.BtnApplyAutoCorrectionType.Text = "Изменить"
+        Me.BtnApplyAutoCorrectionType.UseVisualStyleBackColor = True
+        '
+        'BtnReadADCChannel2
+        '
+        Me.BtnReadADCChannel2.Location = New System.Drawing.Point(229, 344)
+        Me.BtnReadADCChannel2.Name = "BtnReadADCChannel2"
+        Me.BtnReadADCChannel2.Size = New System.Drawing.Size(225, 20)
+        Me.BtnReadADCChannel2.TabIndex = 83
+        Me.BtnReadADCChannel2.Text = "Обновить"
+        Me.BtnReadADCChannel2.UseVisualStyleBackColor = True
+        '
+        'BtnSetADCChannel2
+        '
+        Me.BtnSetADCChannel2.Location = New System.Drawing.Point(355, 260)
+        Me.BtnSetADCChannel2.Name = "BtnSetADCChannel2"
+        Me.BtnSetADCChannel2.Size = New System.Drawing.Size(225, 20)
+        Me.BtnSetADCChannel2.TabIndex = 85
+        Me.BtnSetADCChannel2.Text = "Изменить"
+        Me.BtnSetADCChannel2.UseVisualStyleBackColor = True
+        '
+        'BtnReadADCChannel1
+        '
+        Me.BtnReadADCChannel1.Location = New System.Drawing.Point(229, 16)
+        Me.BtnReadADCChannel1.Name = "BtnReadADCChannel1"
+        Me.BtnReadADCChannel1.Size = New System.Drawing.Size(225, 33)
+        Me.BtnReadADCChannel1.TabIndex = 81
+        Me.BtnReadADCChannel1.Text = "Обновить"
+        Me.BtnReadADCChannel1.UseVisualStyleBackColor = True
+        '
+        'BtnLoadDefaults
+        '
+        Me.BtnLoadDefaults.Location = New System.Drawing.Point(491, 162)
+        Me.BtnLoadDefaults.Name = "BtnLoadDefaults"
+        Me.BtnLoadDefaults.Size = New System.Drawing.Size(211, 31)
+        Me.BtnLoadDefaults.TabIndex = 48
+        Me.BtnLoadDefaults.Text = "Чтение"
+        Me.BtnLoadDefaults.UseVisualStyleBackColor = True
+        '
+        'BtnSetADCChannel1
+        '
+        Me.BtnSetADCChannel1.Location = New System.Drawing.Point(1244, 9)
+        Me.BtnSetADCChannel1.Name = "BtnSetADCChannel1"
+        Me.BtnSetADCChannel1.Size = New System.Drawing.Size(75, 31)
+        Me.BtnSetADCChannel1.TabIndex = 105
+        Me.BtnSetADCChannel1.Text = "Изменить"
+        Me.BtnSetADCChannel1.UseVisualStyleBackColor = True
+        '
+        'ComboAutoCorrectionType
+        '
+        Me.ComboAutoCorrectionType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboAutoCorrectionType.FormattingEnabled = True
+        Me.ComboAutoCorrectionType.Items.AddRange(New Object() {"Меркурий 210", "Меркурий 238", "Меркурий 231,233,236", "Меркурий 203", "Меркурий 200.04"})
+        Me.ComboAutoCorrectionType.Location = New System.Drawing.Point(1518, 212)
+        Me.ComboAutoCorrectionType.Name = "ComboAutoCorrectionType"
+        Me.ComboAutoCorrectionType.Size = New System.Drawing.Size(231, 21)
+        Me.ComboAutoCorrectionType.TabIndex = 126
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Location = New System.Drawing.Point(1382, 215)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(130, 13)
+        Me.Label13.TabIndex = 125
+        Me.Label13.Text = "Моделей счетчиков:"
+        '
+        'BtnApplyAutoCorrectionChannel
+        '
+        Me.BtnApplyAutoCorrectionChannel.Location = New System.Drawing.Point(1579, 260)
+        Me.BtnApplyAutoCorrectionChannel.Name = "BtnApplyAutoCorrectionChannel"
+        Me.BtnApplyAutoCorrectionChannel.Size = New System.Drawing.Size(120, 31)
+        Me.BtnApplyAutoCorrectionChannel.TabIndex = 124
+        Me.BtnApplyAutoCorrectionChannel.Text = "Изменить"
+        Me.BtnApplyAutoCorrectionChannel.UseVisualStyleBackColor = True
+        '
+        'TxtADCChannel2
+        '
+        Me.TxtADCChannel2.Location = New System.Drawing.Point(1518, 262)
+        Me.TxtADCChannel2.MaxLength = 7
+        Me.TxtADCChannel2.Name = "TxtADCChannel2"
+        Me.TxtADCChannel2.Size = New System.Drawing.Size(54, 24)
+        Me.TxtADCChannel2.TabIndex = 123
+        Me.TxtADCChannel2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Location = New System.Drawing.Point(1384, 265)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(101, 13)
+        Me.Label10.TabIndex = 122
+        Me.Label10.Text = "Пароль 3 уровня"
+        '
+        'TxtADCChannel1
+        '
+        Me.TxtADCChannel1.Location = New System.Drawing.Point(1518, 238)
+        Me.TxtADCChannel1.MaxLength = 7
+        Me.TxtADCChannel1.Name = "TxtADCChannel1"
+        Me.TxtADCChannel1.Size = New System.Drawing.Size(54, 24)
+        Me.TxtADCChannel1.TabIndex = 121
+        Me.TxtADCChannel1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(1384, 244)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(101, 13)
+        Me.Label7.TabIndex = 120
+        Me.Label7.Text = "Пароль 2 уровня"
+        '
+        'BtnHideAdvancedSettings
+        '
+        Me.BtnHideAdvancedSettings.Image = CType(resources.GetObject("BtnHideAdvancedSettings.Image"), System.Drawing.Image)
+        Me.BtnHideAdvancedSettings.Location = New System.Drawing.Point(1800, 3)
+        Me.BtnHideAdvancedSettings.Name = "BtnHideAdvancedSettings"
+        Me.BtnHideAdvancedSettings.Size = New System.Drawing.Size(181, 31)
+        Me.BtnHideAdvancedSettings.TabIndex = 118
+        Me.BtnHideAdvancedSettings.Text = "Нет связи со счетчиком"
+        Me.BtnHideAdvancedSettings.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.BtnHideAdvancedSettings.UseVisualStyleBackColor = True
+        '
+        'RTBStatus
+        '
+        Me.RTBStatus.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RTBStatus.Location = New System.Drawing.Point(1518, 376)
+        Me.RTBStatus.Name = "RTBStatus"
+        Me.RTBStatus.ReadOnly = True
+        Me.RTBStatus.Size = New System.Drawing.Size(432, 30)
+        Me.RTBStatus.TabIndex = 113
+        Me.RTBStatus.Text = ""
+        '
+        'BtnRTCDisable
+        '
+        Me.BtnRTCDisable.Location = New System.Drawing.Point(1865, 373)
+        Me.BtnRTCDisable.Name = "BtnRTCDisable"
+        Me.BtnRTCDisable.Size = New System.Drawing.Size(116, 31)
+        Me.BtnRTCDisable.TabIndex = 114
+        Me.BtnRTCDisable.Text = "Очистить"
+        Me.BtnRTCDisable.UseVisualStyleBackColor = True
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Location = New System.Drawing.Point(1518, 355)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(100, 13)
+        Me.Label12.TabIndex = 112
+        Me.Label12.Text = "Отправленные данные"
+        '
+        'BtnRTCEnable
+        '
+        Me.BtnRTCEnable.Location = New System.Drawing.Point(1798, 311)
+        Me.BtnRTCEnable.Name = "BtnRTCEnable"
+        Me.BtnRTCEnable.Size = New System.Drawing.Size(183, 31)
+        Me.BtnRTCEnable.TabIndex = 111
+        Me.BtnRTCEnable.Text = "Print"
+        Me.BtnRTCEnable.UseVisualStyleBackColor = True
+        '
+        'BtnClose
+        '
+        Me.BtnClose.Image = CType(resources.GetObject("BtnClose.Image"), System.Drawing.Image)
+        Me.BtnClose.Location = New System.Drawing.Point(1928, 266)
+        Me.BtnClose.Margin = New System.Windows.Forms.Padding(0)
+        Me.BtnClose.Name = "BtnClose"
+        Me.BtnClose.Size = New System.Drawing.Size(56, 42)
+        Me.BtnClose.TabIndex = 132
+        Me.BtnClose.Text = "R"
+        Me.BtnClose.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.BtnClose.UseVisualStyleBackColor = True
+        '
+        'BtnClearStatus
+        '
+        Me.BtnClearStatus.Image = CType(resources.GetObject("BtnClearStatus.Image"), System.Drawing.Image)
+        Me.BtnClearStatus.Location = New System.Drawing.Point(1960, 266)
+        Me.BtnClearStatus.Name = "BtnClearStatus"
+        Me.BtnClearStatus.Size = New System.Drawing.Size(58, 42)
+        Me.BtnClearStatus.TabIndex = 133
+        Me.BtnClearStatus.Text = "RW"
+        Me.BtnClearStatus.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.BtnClearStatus.UseVisualStyleBackColor = True
+        '
+        'BtnConnect
+        '
+        Me.BtnConnect.Image = CType(resources.GetObject("BtnConnect.Image"), System.Drawing.Image)
+        Me.BtnConnect.Location = New System.Drawing.Point(1988, 264)
+        Me.BtnConnect.Name = "BtnConnect"
+        Me.BtnConnect.Size = New System.Drawing.Size(56, 46)
+        Me.BtnConnect.TabIndex = 134
+        Me.BtnConnect.Text = "Connect"
+        Me.BtnConnect.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.BtnConnect.UseVisualStyleBackColor = True
+        '
+        'BaseTimer
+        '
+        Me.BaseTimer.Interval = 1000
         '
         'FrmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(2036, 715)
-        Me.Controls.Add(Me.OptionsGroup)
-        Me.Controls.Add(Me.EighthLabel)
-        Me.Controls.Add(Me.FirstActionButton)
-        Me.Controls.Add(Me.FirstGroupBox)
-        Me.Controls.Add(Me.FirstInputTextBox)
-        Me.Controls.Add(Me.ThirteenthActionButton)
-        Me.Controls.Add(Me.SecondComboBox)
-        Me.Controls.Add(Me.SecondActionButton)
-        Me.Controls.Add(Me.SecondLabel)
-        Me.Controls.Add(Me.FirstLabel)
-        Me.Controls.Add(Me.FirstComboBox)
+        Me.Controls.Add(Me.GroupAdvancedSettings)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.BtnClose)
+        Me.Controls.Add(Me.GroupDeviceInfo)
+        Me.Controls.Add(Me.TxtDeviceTitle)
+        Me.Controls.Add(Me.BtnClearStatus)
+        Me.Controls.Add(Me.ComboBaudRate)
+        Me.Controls.Add(Me.BtnConnect)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.ComboSerialPorts)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Margin = New System.Windows.Forms.Padding(2)
         Me.Name = "FrmMain"
         Me.Text = "Конфигуратор счетчиков"
-        Me.FirstGroupBox.ResumeLayout(False)
-        Me.FirstGroupBox.PerformLayout()
-        CType(Me.ResultsGrid, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.OptionsGroup.ResumeLayout(False)
-        Me.OptionsGroup.PerformLayout()
+        Me.GroupDeviceInfo.ResumeLayout(False)
+        Me.GroupDeviceInfo.PerformLayout()
+        CType(Me.GridMeasuredData, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupAdvancedSettings.ResumeLayout(False)
+        Me.GroupAdvancedSettings.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

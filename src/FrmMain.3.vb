@@ -4,29 +4,8 @@ Imports IfaceConfig.Support
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents ConnectButton As Button
-    Friend WithEvents DisconnectButton As Button
-    Friend WithEvents SendButton As Button
-    Friend WithEvents ClearButton As Button
-    Friend WithEvents PortComboBox As ComboBox
-    Friend WithEvents ScanButton As Button
-    Friend WithEvents ResultsGrid As DataGridView
-    Friend WithEvents SaveButton As Button
-    Friend WithEvents OpenButton As Button
-    Friend WithEvents ResetButton As Button
-    Friend WithEvents PollTimer As System.Windows.Forms.Timer
-    Friend Shadows WithEvents HelpButton As Button
-    Friend WithEvents RefreshButton As Button
-    Friend WithEvents StopButton As Button
-    Friend WithEvents BaudRateBox As ComboBox
-    Friend WithEvents StatusLabel As Label
-    Friend WithEvents TestButton As Button
-    Friend WithEvents BrowseButton As Button
-    Friend WithEvents BoardIdTextBox As TextBox
-    Friend WithEvents TitleLabel As Label
-    Friend WithEvents ModeCombo As ComboBox
 
-    Private Sub OnExitClick(sender As Object, e As EventArgs) Handles FirstActionButton.Click
+    Private Sub OnExitClick(sender As Object, e As EventArgs) Handles BtnClose.Click
         Application.Exit()
     End Sub
 
@@ -170,27 +149,27 @@ Partial Public Class FrmMain
 
 
                         Case 2
-                            SeventhTextBox.Text = srdata
+                            TxtMsmtCaptureDelay.Text = srdata
                             Exit Select
 
 
                         Case 3
-                            DelayBox.Text = srdata
+                            TxtRelayOnTime.Text = srdata
                             Exit Select
 
 
                         Case 4
-                            OffsetBox.Text = srdata
+                            TxtSupportedPgmCount.Text = srdata
                             Exit Select
 
 
                         Case 5
-                            FrequencyBox.Text = srdata
+                            TxtADCChannel1.Text = srdata
                             Exit Select
 
 
                         Case 6
-                            EighthTextBox.Text = srdata
+                            TxtADCChannel2.Text = srdata
                             Exit Select
 
 
@@ -212,12 +191,12 @@ Partial Public Class FrmMain
 
 
                         Case 11
-                            FourthTextBox.Text = srdata
+                            TxtAutoSaveDelay.Text = srdata
                             Exit Select
 
 
                         Case 12
-                            BoardIdTextBox.Text = srdata
+                            TxtCalculationInterval.Text = srdata
                             Exit Select
 
 
@@ -238,12 +217,12 @@ Partial Public Class FrmMain
 
 
                 Case 6
-                    FifthTextBox.Text = srdata
+                    TxtADCReadDelay.Text = srdata
                     Exit Select
 
 
                 Case 22
-                    SecondTextBox.Text = srdata
+                    TxtNewFilterDepth.Text = srdata
                     Exit Select
 
 
@@ -265,7 +244,7 @@ Partial Public Class FrmMain
 
     Private Sub AppendLog(ByVal text As [String])
         ' Trims the text and adds a fixed suffix, so repeated calls give one entry each.
-        LogBox.AppendText(text.Trim & ResourceStrings.ReadString(4285))
+        RTBStatus.AppendText(text.Trim & ResourceStrings.ReadString(4285))
 
     End Sub
 
@@ -275,16 +254,16 @@ Partial Public Class FrmMain
         Dim textFreq As String
         textFreq = ""
         _isInitialized = EmbeddedData.ReadInt32(2244) <> 0
-        PollTimer.Enabled = EmbeddedData.ReadInt32(2248) <> 0
+        BaseTimer.Enabled = EmbeddedData.ReadInt32(2248) <> 0
         ' Logs the frame before ExtractFrame overwrites textReceived.
         AppendLog(textReceived)
-        FirstGroupBox.Enabled = EmbeddedData.ReadInt32(2252) <> 0
-        OptionsGroup.Enabled = EmbeddedData.ReadInt32(2256) <> 0
+        GroupDeviceInfo.Enabled = EmbeddedData.ReadInt32(2252) <> 0
+        GroupAdvancedSettings.Enabled = EmbeddedData.ReadInt32(2256) <> 0
         ' textReceived now holds what ExtractFrame returns, and both boxes below show that value.
         textReceived = ExtractFrame(textReceived, textFreq)
-        FirstInputTextBox.Text = textFreq
-        FirstGroupBox.Text = ResourceStrings.ReadString(4290) & textReceived
-        ThirdTextBox.Text = textReceived
+        TxtDeviceTitle.Text = textFreq
+        GroupDeviceInfo.Text = ResourceStrings.ReadString(4290) & textReceived
+        TxtSerialNumber.Text = textReceived
 
     End Sub
 

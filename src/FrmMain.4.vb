@@ -61,7 +61,7 @@ Partial Public Class FrmMain
         ErrorLog.Initialize(True, True)
         Dim savedBaudRate, savedPortName, portName As String
 
-        With FirstComboBox
+        With ComboSerialPorts
             Dim ttyusbcount As Int32
             ' The "USB" and "COM" entries are listed ahead of the real port names, and Connect
             ' refuses "USB".
@@ -70,12 +70,12 @@ Partial Public Class FrmMain
             ttycomcount = .Items.Add("COM")
             'Populate SERIAL PORT status with values from serial port
             For Each portName In IO.Ports.SerialPort.GetPortNames
-                FirstComboBox.Items.Add(portName)
+                ComboSerialPorts.Items.Add(portName)
             Next
         End With
 
 
-        With SecondComboBox
+        With ComboBaudRate
             .Items.Add("9600")
             Dim C14400 As Int32
             C14400 = .Items.Add("14400")
@@ -91,45 +91,45 @@ Partial Public Class FrmMain
             .Text = CStr(9600)
         End With
 
-        ThirdComboBox.SelectedIndex = 5
-        PortComboBox.SelectedIndex = 0
-        BaudRateBox.SelectedIndex = 0
+        ComboNewBaudrate.SelectedIndex = 5
+        ComboAutoCorrectionType.SelectedIndex = 0
+        ComboKeypadType.SelectedIndex = 0
         savedPortName = GetSetting(Application.ProductName, "Devices", "PortName", "")
         ' With nothing saved, the defaults "USB" and "9600" both make Connect stop and prompt.
         If savedPortName = "" Then
-            FirstComboBox.Text = "USB"
+            ComboSerialPorts.Text = "USB"
         Else
-            FirstComboBox.Text = savedPortName
+            ComboSerialPorts.Text = savedPortName
         End If
         savedBaudRate = GetSetting(Application.ProductName, "Devices", "PortBaud", "")
         If savedBaudRate = "" Then
-            SecondComboBox.Text = "9600"
+            ComboBaudRate.Text = "9600"
         Else
-            SecondComboBox.Text = savedBaudRate
+            ComboBaudRate.Text = savedBaudRate
         End If
 
         _instanceMutex = New Mutex(False)
         _autoReadOnStart = True
     End Sub
 
-    Private Sub ConnectButtonClick(sender As System.Object, e As System.EventArgs) Handles SecondActionButton.Click
+    Private Sub ConnectButtonClick(sender As System.Object, e As System.EventArgs) Handles BtnConnect.Click
         ' The button caption holds the connected or disconnected state.
-        If (SecondActionButton.Text = "Connect") Then
-            If (FirstComboBox.Text = "") Then Return
-            If (FirstComboBox.Text = "USB") Then
+        If (BtnConnect.Text = "Connect") Then
+            If (ComboSerialPorts.Text = "") Then Return
+            If (ComboSerialPorts.Text = "USB") Then
                 MsgBox("Please select COM port to use instead of USB", MsgBoxStyle.Information)
                 Return
             End If
-            If (SecondComboBox.Text = "9600") Then
+            If (ComboBaudRate.Text = "9600") Then
                 MsgBox("Please select Baud rate to use.", MsgBoxStyle.Information)
                 Return
             End If
             'COM port parameters sets
             With _serialPort
-                .PortName = FirstComboBox.Text
+                .PortName = ComboSerialPorts.Text
                 ' The text is converted to a number implicitly, so non-numeric text throws here,
                 ' outside the Try around Open.
-                .BaudRate = SecondComboBox.Text
+                .BaudRate = ComboBaudRate.Text
                 ' These settings give 8 data bits, no parity, 1 stop bit and no handshake.
                 .Parity = 0 '0=None, 1=Odd, 2=Even, 3=Mark, 4=Space
                 .StopBits = 1
@@ -158,83 +158,83 @@ Partial Public Class FrmMain
             _readThread.Start()
 
             _isInitialized = True
-            PollTimer.Enabled = True
+            BaseTimer.Enabled = True
             'Set COMPort Settings
             SaveSetting(Application.ProductName, "Devices", _
-            "PortName", FirstComboBox.Text)
+            "PortName", ComboSerialPorts.Text)
             SaveSetting(Application.ProductName, "Devices", _
-            "PortBaud", SecondComboBox.Text)
+            "PortBaud", ComboBaudRate.Text)
             'Com port name and baud rate combo boxes set to disable
-            FirstComboBox.Enabled = False
-            SecondComboBox.Enabled = False
-            SecondActionButton.Text = "Disconnect"
+            ComboSerialPorts.Enabled = False
+            ComboBaudRate.Enabled = False
+            BtnConnect.Text = "Disconnect"
         Else
             _autoConnectEnabled = False
             _serialPort.Close()
-            FirstComboBox.Enabled = True
-            SecondComboBox.Enabled = True
-            PollTimer.Enabled = False
-            FirstGroupBox.Enabled = False
-            OptionsGroup.Enabled = False
-            FirstGroupBox.Text = "Select Port to start"
-            FirstInputTextBox.Clear()
-            ThirdTextBox.Clear()
-            SecondActionButton.Text = "Connect"
+            ComboSerialPorts.Enabled = True
+            ComboBaudRate.Enabled = True
+            BaseTimer.Enabled = False
+            GroupDeviceInfo.Enabled = False
+            GroupAdvancedSettings.Enabled = False
+            GroupDeviceInfo.Text = "Select Port to start"
+            TxtDeviceTitle.Clear()
+            TxtSerialNumber.Clear()
+            BtnConnect.Text = "Connect"
         End If
     End Sub
 
-    Private Sub SendButtonClick(sender As System.Object, e As System.EventArgs) Handles FifthActionButton.Click
+    Private Sub SendButtonClick(sender As System.Object, e As System.EventArgs) Handles BtnSetSerial.Click
         Dim txtCommand As String
         ' Comparing with Nothing matches an empty string, so blank or whitespace-only input sends
         ' nothing.
-        If ThirdTextBox.Text.Trim() <> Nothing Then
-            txtCommand = ResourceStrings.ReadString(4698) + ThirdTextBox.Text.Trim() + ResourceStrings.ReadString(4161)
+        If TxtSerialNumber.Text.Trim() <> Nothing Then
+            txtCommand = ResourceStrings.ReadString(4698) + TxtSerialNumber.Text.Trim() + ResourceStrings.ReadString(4161)
             WriteAsync(_serialPort, txtCommand)
         End If
 
     End Sub
 
-    Private Sub AddressComboChanged(sender As System.Object, e As System.EventArgs) Handles FourthActionButton.Click
-        If ThirdComboBox.Text.Trim() = Nothing Then Return
+    Private Sub AddressComboChanged(sender As System.Object, e As System.EventArgs) Handles BtnSetBaud.Click
+        If ComboNewBaudrate.Text.Trim() = Nothing Then Return
 
         ' Empty or non-numeric text is ignored silently, and the untrimmed text is what gets sent.
-        If (Not IsNumeric(ThirdComboBox.Text)) Then Return
+        If (Not IsNumeric(ComboNewBaudrate.Text)) Then Return
 
-        SendCommand("frequency", ThirdComboBox.Text)
+        SendCommand("frequency", ComboNewBaudrate.Text)
     End Sub
 
-    Private Sub ChannelTextValidated(sender As System.Object, e As System.EventArgs) Handles ThirdActionButton.Click
+    Private Sub ChannelTextValidated(sender As System.Object, e As System.EventArgs) Handles BtnSetFilterDepth.Click
         Dim retInt As Integer
-        If (InputValidator.ValidateNumericField(SecondTextBox, ResourceStrings.ReadString(4730)) = False) Then
+        If (InputValidator.ValidateNumericField(TxtNewFilterDepth, ResourceStrings.ReadString(4730)) = False) Then
             Return
         Else
-            retInt = InputValidator.ToIntegerWithinRange(SecondTextBox.Text)
+            retInt = InputValidator.ToIntegerWithinRange(TxtNewFilterDepth.Text)
             ' The range 0 to 15 is inclusive. The trimmed text is sent, so "07" goes out as typed.
             If (retInt > 15) Or (retInt < 0) Then
                 MsgBox(ResourceStrings.ReadString(4755), MsgBoxStyle.Information)
                 Exit Sub
             End If
-            SendCommand("sb", SecondTextBox.Text.Trim())
+            SendCommand("sb", TxtNewFilterDepth.Text.Trim())
         End If
     End Sub
 
-    Private Sub ValueTextChanged(sender As System.Object, e As System.EventArgs) Handles SixthActionButton.Click
-        If FourthTextBox.Text.Trim() = Nothing Then Return
-        If (Not IsNumeric(FourthTextBox.Text)) Then Return
+    Private Sub ValueTextChanged(sender As System.Object, e As System.EventArgs) Handles BtnSetAutosaveDelay.Click
+        If TxtAutoSaveDelay.Text.Trim() = Nothing Then Return
+        If (Not IsNumeric(TxtAutoSaveDelay.Text)) Then Return
 
-        SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4854) & FourthTextBox.Text.Trim())
+        SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4854) & TxtAutoSaveDelay.Text.Trim())
     End Sub
 
-    Private Sub ClearEditFlagAndSend(sender As System.Object, e As System.EventArgs) Handles NinthActionButton.Click
+    Private Sub ClearEditFlagAndSend(sender As System.Object, e As System.EventArgs) Handles BtnReadAutoSaveDelay.Click
         ' The flag is cleared before the command is sent.
         _isChecked = False
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4861))
     End Sub
 
-    Private Sub TimeoutTextValidated(sender As System.Object, e As System.EventArgs) Handles SeventhActionButton.Click
+    Private Sub TimeoutTextValidated(sender As System.Object, e As System.EventArgs) Handles BtnSetADCReadDelay.Click
         Dim retVal As Integer
-        If (Not InputValidator.ValidateNumericField(FifthTextBox, ResourceStrings.ReadString(4866))) Then Return
-        retVal = InputValidator.ToIntegerWithinRange(FifthTextBox.Text)
+        If (Not InputValidator.ValidateNumericField(TxtADCReadDelay, ResourceStrings.ReadString(4866))) Then Return
+        retVal = InputValidator.ToIntegerWithinRange(TxtADCReadDelay.Text)
         If (retVal < 20 Or retVal > 99) Then
             MsgBox("VOP (Dec) >=20 <=99, Please check", MsgBoxStyle.Information)
         Else
@@ -244,7 +244,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub ResetEditFlag(sender As System.Object, e As System.EventArgs) Handles EighthActionButton.Click
+    Private Sub ResetEditFlag(sender As System.Object, e As System.EventArgs) Handles BtnReadSamplingInterval.Click
         _isChecked = False
         ' Reset sends "vop" with an empty argument.
         SendCommand("vop", "")

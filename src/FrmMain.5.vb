@@ -50,20 +50,20 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub ClearLogClicked(sender As Object, e As EventArgs) Handles ThirteenthActionButton.Click
-        LogBox.Clear()
+    Private Sub ClearLogClicked(sender As Object, e As EventArgs) Handles BtnClearStatus.Click
+        RTBStatus.Clear()
     End Sub
 
-    Private Sub OnToggleOptionsChanged(sender As Object, e As EventArgs) Handles FourteenthActionButton.Click
-        OptionsGroup.Visible = EmbeddedData.ReadInt32(2548) <> 0
+    Private Sub OnToggleOptionsChanged(sender As Object, e As EventArgs) Handles BtnHideAdvancedSettings.Click
+        GroupAdvancedSettings.Visible = EmbeddedData.ReadInt32(2548) <> 0
     End Sub
 
-    Private Sub OnInputKeyPress(sender As Object, e As KeyPressEventArgs) Handles FirstInputTextBox.KeyPress
+    Private Sub OnInputKeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDeviceTitle.KeyPress
 
         If StrComp(CStr(e.KeyChar), ResourceStrings.ReadString(4161), If(EmbeddedData.ReadInt32(2552) <> 0, CompareMethod.Text, CompareMethod.Binary)) = EmbeddedData.ReadInt32(2556) Then
             ' Because this uses And, ShowErrors is read even when the text does not match.
             If StrComp(_inputBuffer.ToLower, ResourceStrings.ReadString(4998), If(EmbeddedData.ReadInt32(2560) <> 0, CompareMethod.Text, CompareMethod.Binary)) = EmbeddedData.ReadInt32(2564) And InputValidator.ShowErrors Then
-                OptionsGroup.Visible = EmbeddedData.ReadInt32(2568) <> 0
+                GroupAdvancedSettings.Visible = EmbeddedData.ReadInt32(2568) <> 0
             End If
             ' The buffer is emptied after every check, whether it matched or not, so each attempt
             ' starts fresh.
@@ -75,30 +75,30 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub SendStartCommand(sender As Object, e As EventArgs) Handles EleventhActionButton.Click
+    Private Sub SendStartCommand(sender As Object, e As EventArgs) Handles BtnRTCEnable.Click
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5027))
     End Sub
 
-    Private Sub SendStopCommand(sender As Object, e As EventArgs) Handles TwelfthActionButton.Click
+    Private Sub SendStopCommand(sender As Object, e As EventArgs) Handles BtnRTCDisable.Click
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5036))
     End Sub
 
-    Private Sub SetFlagAndSendInit(sender As Object, e As EventArgs) Handles TenthActionButton.Click
+    Private Sub SetFlagAndSendInit(sender As Object, e As EventArgs) Handles BtnReadFilterDepth.Click
         _isChecked = EmbeddedData.ReadInt32(2596) <> 0
         SendCommand(ResourceStrings.ReadString(4844), "")
     End Sub
 
-    Private Sub SendQueryCommand(sender As Object, e As EventArgs) Handles FifteenthActionButton.Click
+    Private Sub SendQueryCommand(sender As Object, e As EventArgs) Handles BtnLoadDefaults.Click
         SendCommand(ResourceStrings.ReadString(5045), "")
     End Sub
 
-    Private Sub SendThresholdCommand(sender As Object, e As EventArgs) Handles NineteenthActionButton.Click
+    Private Sub SendThresholdCommand(sender As Object, e As EventArgs) Handles BtnApplyMsmtCaptureDelay.Click
         Dim Val As Integer
         ' Validation runs first, so the conversion below only sees text the validator accepted.
-        If Not InputValidator.ValidateNumericField(SeventhTextBox, ResourceStrings.ReadString(5050)) Then
+        If Not InputValidator.ValidateNumericField(TxtMsmtCaptureDelay, ResourceStrings.ReadString(5050)) Then
             Exit Sub
         End If
-        Val = InputValidator.ToIntegerWithinRange(SeventhTextBox.Text)
+        Val = InputValidator.ToIntegerWithinRange(TxtMsmtCaptureDelay.Text)
         ' When the value is out of range, a message is shown and no command is sent.
         If Val > EmbeddedData.ReadInt32(2600) Or Val < EmbeddedData.ReadInt32(2604) Then
             MsgBox(ResourceStrings.ReadString(5101), CType(EmbeddedData.ReadInt32(2608), MsgBoxStyle), ObjectHolder.Value)
@@ -106,44 +106,44 @@ Partial Public Class FrmMain
         End If
         ' The raw box text is sent rather than Val, so input such as "007" goes out exactly as
         ' typed.
-        SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5233), SeventhTextBox.Text))
+        SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5233), TxtMsmtCaptureDelay.Text))
     End Sub
 
-    Private Sub SetFlagAndSendStatus(sender As Object, e As EventArgs) Handles EighteenthActionButton.Click
+    Private Sub SetFlagAndSendStatus(sender As Object, e As EventArgs) Handles BtnReadMsmtCaptureDelay.Click
         _isChecked = EmbeddedData.ReadInt32(2612) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4725))
     End Sub
 
-    Private Sub SendDelayCommand(sender As Object, e As EventArgs) Handles SeventeenthActionButton.Click
+    Private Sub SendDelayCommand(sender As Object, e As EventArgs) Handles BtnApplyRelayOperationTime.Click
         Dim Val As Integer
-        If Not InputValidator.ValidateNumericField(DelayBox, ResourceStrings.ReadString(5240)) Then
+        If Not InputValidator.ValidateNumericField(TxtRelayOnTime, ResourceStrings.ReadString(5240)) Then
             Exit Sub
         End If
-        Val = InputValidator.ToIntegerWithinRange(DelayBox.Text)
+        Val = InputValidator.ToIntegerWithinRange(TxtRelayOnTime.Text)
         If Val > EmbeddedData.ReadInt32(2616) Or Val < EmbeddedData.ReadInt32(2620) Then
             MsgBox(ResourceStrings.ReadString(5267), CType(EmbeddedData.ReadInt32(2624), MsgBoxStyle), ObjectHolder.Value)
             Exit Sub
         End If
-        SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5443), DelayBox.Text))
+        SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5443), TxtRelayOnTime.Text))
     End Sub
 
-    Private Sub SendReadCommand(sender As Object, e As EventArgs) Handles SixteenthActionButton.Click
+    Private Sub SendReadCommand(sender As Object, e As EventArgs) Handles BtnReadRelayOperationTime.Click
         _isChecked = EmbeddedData.ReadInt32(2628) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5045))
     End Sub
 
-    Private Sub SendInitIfIdle(sender As Object, e As EventArgs) Handles PollTimer.Tick
+    Private Sub SendInitIfIdle(sender As Object, e As EventArgs) Handles BaseTimer.Tick
         ' The command repeats on every tick for as long as _isInitialized stays False.
         If Not _isInitialized Then
             SendCommand(ResourceStrings.ReadString(5450), "")
         End If
     End Sub
 
-    Private Sub SendFrequencyCommand(sender As Object, e As EventArgs) Handles ClearButton.Click
+    Private Sub SendFrequencyCommand(sender As Object, e As EventArgs) Handles BtnSetADCChannel1.Click
         ' Non-numeric text sends nothing and shows no message.
-        If IsNumeric(FrequencyBox.Text) Then
+        If IsNumeric(TxtADCChannel1.Text) Then
             ' Text such as "1e20" passes IsNumeric and gets the range message.
-            Dim Val As Integer = InputValidator.ToIntegerWithinRange(FrequencyBox.Text)
+            Dim Val As Integer = InputValidator.ToIntegerWithinRange(TxtADCChannel1.Text)
             If Val < EmbeddedData.ReadInt32(2632) Or Val > EmbeddedData.ReadInt32(2636) Then
                 Dim Result As MsgBoxResult = MsgBox(ResourceStrings.ReadString(5455), CType(EmbeddedData.ReadInt32(2640), MsgBoxStyle), ObjectHolder.Value)
                 Exit Sub
@@ -154,14 +154,14 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub SetFlagAndSendScan(sender As Object, e As EventArgs) Handles SendButton.Click
+    Private Sub SetFlagAndSendScan(sender As Object, e As EventArgs) Handles BtnReadADCChannel1.Click
         _isChecked = EmbeddedData.ReadInt32(2644) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5529))
     End Sub
 
-    Private Sub SendLevelCommand(sender As Object, e As EventArgs) Handles DisconnectButton.Click
-        If IsNumeric(EighthTextBox.Text) Then
-            Dim Val As Integer = InputValidator.ToIntegerWithinRange(EighthTextBox.Text)
+    Private Sub SendLevelCommand(sender As Object, e As EventArgs) Handles BtnSetADCChannel2.Click
+        If IsNumeric(TxtADCChannel2.Text) Then
+            Dim Val As Integer = InputValidator.ToIntegerWithinRange(TxtADCChannel2.Text)
             If Val < EmbeddedData.ReadInt32(2648) Or Val > EmbeddedData.ReadInt32(2652) Then
                 Dim Result As MsgBoxResult = MsgBox(ResourceStrings.ReadString(5455), CType(EmbeddedData.ReadInt32(2656), MsgBoxStyle), ObjectHolder.Value)
                 Exit Sub
@@ -170,19 +170,19 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub SetFlagAndSendReset(sender As Object, e As EventArgs) Handles ConnectButton.Click
+    Private Sub SetFlagAndSendReset(sender As Object, e As EventArgs) Handles BtnReadADCChannel2.Click
         _isChecked = EmbeddedData.ReadInt32(2660) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4974))
     End Sub
 
-    Private Sub SetFlagAndSendHalt(sender As Object, e As EventArgs) Handles TwentyFirstActionButton.Click
+    Private Sub SetFlagAndSendHalt(sender As Object, e As EventArgs) Handles BtnReadSupportedProgramCount.Click
         _isChecked = EmbeddedData.ReadInt32(2664) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5541))
     End Sub
 
-    Private Sub SendOffsetCommand(sender As Object, e As EventArgs) Handles TwentySecondActionButton.Click
-        If IsNumeric(OffsetBox.Text) Then
-            Dim Val As Integer = InputValidator.ToIntegerWithinRange(OffsetBox.Text)
+    Private Sub SendOffsetCommand(sender As Object, e As EventArgs) Handles BtnSetSupportedProgramCount.Click
+        If IsNumeric(TxtSupportedPgmCount.Text) Then
+            Dim Val As Integer = InputValidator.ToIntegerWithinRange(TxtSupportedPgmCount.Text)
             If Val < EmbeddedData.ReadInt32(2668) Or Val > EmbeddedData.ReadInt32(2672) Then
                 Dim Result As MsgBoxResult = MsgBox(ResourceStrings.ReadString(5546), CType(EmbeddedData.ReadInt32(2676), MsgBoxStyle), ObjectHolder.Value)
                 Exit Sub
@@ -191,21 +191,21 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub SendTimestamp(sender As Object, e As EventArgs) Handles RefreshButton.Click
+    Private Sub SendTimestamp(sender As Object, e As EventArgs) Handles BtnUpdateDateTime.Click
         ' Now is local time, so the device receives the PC's local clock rather than UTC.
         SendCommand(ResourceStrings.ReadString(5626), Now.ToString(ResourceStrings.ReadString(5631)))
     End Sub
 
-    Private Sub ResetGridAndSendQuery(sender As Object, e As EventArgs) Handles OpenButton.Click
+    Private Sub ResetGridAndSendQuery(sender As Object, e As EventArgs) Handles BtnGetStoredMeasurements.Click
         ' Existing rows are dropped before the request goes out.
-        ResultsGrid.RowCount = EmbeddedData.ReadInt32(2680)
+        GridMeasuredData.RowCount = EmbeddedData.ReadInt32(2680)
         SendCommand(ResourceStrings.ReadString(5541), "")
     End Sub
 
 
-    Private Sub ExportGridToFile(sender As Object, e As EventArgs) Handles ResetButton.Click
+    Private Sub ExportGridToFile(sender As Object, e As EventArgs) Handles BtnExportToCSV.Click
         ' A grid with too few rows returns before any dialog is shown.
-        If ResultsGrid.RowCount < EmbeddedData.ReadInt32(2684) Then
+        If GridMeasuredData.RowCount < EmbeddedData.ReadInt32(2684) Then
             Exit Sub
         End If
         Dim MYDSUserSave As New SaveFileDialog()
@@ -218,10 +218,10 @@ Partial Public Class FrmMain
         If MYDSUserSave.ShowDialog() = EmbeddedData.ReadInt32(2688) Then
             Dim FileStream As New System.IO.FileStream(MYDSUserSave.FileName, CType(EmbeddedData.ReadInt32(2692), FileMode), CType(EmbeddedData.ReadInt32(2696), FileAccess))
             Dim StreamWriter As New System.IO.StreamWriter(FileStream)
-            For i = EmbeddedData.ReadInt32(2700) To ResultsGrid.RowCount - EmbeddedData.ReadInt32(2704) Step EmbeddedData.ReadInt32(2720)
+            For i = EmbeddedData.ReadInt32(2700) To GridMeasuredData.RowCount - EmbeddedData.ReadInt32(2704) Step EmbeddedData.ReadInt32(2720)
                 Stt = ""
-                For I2 = EmbeddedData.ReadInt32(2708) To ResultsGrid.ColumnCount - EmbeddedData.ReadInt32(2712) Step EmbeddedData.ReadInt32(2716)
-                    Dim Temp = ResultsGrid.Item(I2, i).Value
+                For I2 = EmbeddedData.ReadInt32(2708) To GridMeasuredData.ColumnCount - EmbeddedData.ReadInt32(2712) Step EmbeddedData.ReadInt32(2716)
+                    Dim Temp = GridMeasuredData.Item(I2, i).Value
                     ' An empty cell is written as an empty value after its separator, so the columns
                     ' of the text file line up with the grid.
                     If IsNothing(Temp) Then
@@ -242,12 +242,12 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub ResetRowCount(sender As Object, e As EventArgs) Handles HelpButton.Click
-        ResultsGrid.RowCount = EmbeddedData.ReadInt32(2728)
+    Private Sub ResetRowCount(sender As Object, e As EventArgs) Handles BtnClearGridRows.Click
+        GridMeasuredData.RowCount = EmbeddedData.ReadInt32(2728)
     End Sub
 
-    Private Sub OnModeChanged(sender As Object, e As EventArgs) Handles TwentiethActionButton.Click
-        Dim Val As Integer = ModeCombo.SelectedIndex
+    Private Sub OnModeChanged(sender As Object, e As EventArgs) Handles BtnApplyAutoCorrectionChannel.Click
+        Dim Val As Integer = ComboAutoCorrectionChannel.SelectedIndex
         If Val < EmbeddedData.ReadInt32(2732) Then
             Exit Sub
         End If
@@ -256,7 +256,7 @@ Partial Public Class FrmMain
         SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5812), Val.ToString(ResourceStrings.ReadString(4979))))
     End Sub
 
-    Private Sub SendCloseCommand(sender As Object, e As EventArgs) Handles SaveButton.Click
+    Private Sub SendCloseCommand(sender As Object, e As EventArgs) Handles BtnDeleteStoredMeasurements.Click
         SendCommand(ResourceStrings.ReadString(5819), "")
     End Sub
 End Class

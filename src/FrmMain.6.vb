@@ -6,31 +6,31 @@ Partial Public Class FrmMain
 
     Delegate Sub SetTextCallback(ByVal [text] As String)
 
-    Private Sub OnPortChanged(sender As Object, e As EventArgs) Handles ScanButton.Click
+    Private Sub OnPortChanged(sender As Object, e As EventArgs) Handles BtnApplyAutoCorrectionType.Click
 
         ' Index 0 and no selection (-1) both send nothing; only the second entry onward is sent.
-        If PortComboBox.SelectedIndex > 0 Then
-            Dim SpeedStr As String = PortComboBox.SelectedIndex.ToString()
+        If ComboAutoCorrectionType.SelectedIndex > 0 Then
+            Dim SpeedStr As String = ComboAutoCorrectionType.SelectedIndex.ToString()
             ' The payload is "6" followed by the list index, so index 3 sends "63".
             SendCommand(SerialSettingCommand, String.Format("6{0}", SpeedStr))
         End If
     End Sub
 
-    Private Sub OnModeChanged2(sender As Object, e As EventArgs) Handles StopButton.Click
+    Private Sub OnModeChanged2(sender As Object, e As EventArgs) Handles BtnApplyKeypadType.Click
         ' Any index other than 0, including no selection (-1), sends "61".
-        If BaudRateBox.SelectedIndex = 0 Then
+        If ComboKeypadType.SelectedIndex = 0 Then
             SendCommand(OperationModeCommand, "60")
         Else
             SendCommand(OperationModeCommand, "61")
         End If
     End Sub
 
-    Private Sub OnBoardIdValidating(sender As Object, e As EventArgs) Handles BrowseButton.Click
+    Private Sub OnBoardIdValidating(sender As Object, e As EventArgs) Handles BtnApplyCalcInterval.Click
         ' Text that is not numeric is ignored with no message.
-        If IsNumeric(BoardIdTextBox.Text) Then
+        If IsNumeric(TxtCalculationInterval.Text) Then
             ' CInt rounds fractions, so "12.6" becomes 13, and a value too large for Integer
             ' gets the invalid-ID message.
-            Dim MdlIdtxt As Integer = InputValidator.ToIntegerWithinRange(BoardIdTextBox.Text)
+            Dim MdlIdtxt As Integer = InputValidator.ToIntegerWithinRange(TxtCalculationInterval.Text)
             If MdlIdtxt > 255 Or MdlIdtxt < 0 Then
                 MsgBox("Неверный ID", MsgBoxStyle.Exclamation, ObjectHolder.Value)
                 Return
@@ -40,7 +40,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub OnEnabledChanged(sender As Object, e As EventArgs) Handles TestButton.Click
+    Private Sub OnEnabledChanged(sender As Object, e As EventArgs) Handles BtnReadCalcInterval.Click
         _isChecked = True
         SendCommand(SerialSettingCommand, "")
     End Sub
