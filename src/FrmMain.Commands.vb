@@ -50,15 +50,15 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub ClearLogClicked(sender As Object, e As EventArgs) Handles BtnClearStatus.Click
+    Private Sub BtnClearStatus_Click(sender As Object, e As EventArgs) Handles BtnClearStatus.Click
         RTBStatus.Clear()
     End Sub
 
-    Private Sub OnToggleOptionsChanged(sender As Object, e As EventArgs) Handles BtnHideAdvancedSettings.Click
+    Private Sub BtnHideAdvancedSettings_Click(sender As Object, e As EventArgs) Handles BtnHideAdvancedSettings.Click
         GroupAdvancedSettings.Visible = EmbeddedData.ReadInt32(2548) <> 0
     End Sub
 
-    Private Sub OnInputKeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDeviceTitle.KeyPress
+    Private Sub TxtDeviceTitle_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDeviceTitle.KeyPress
 
         If StrComp(CStr(e.KeyChar), ResourceStrings.ReadString(4161), If(EmbeddedData.ReadInt32(2552) <> 0, CompareMethod.Text, CompareMethod.Binary)) = EmbeddedData.ReadInt32(2556) Then
             ' Because this uses And, ShowErrors is read even when the text does not match.
@@ -75,24 +75,24 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub SendStartCommand(sender As Object, e As EventArgs) Handles BtnRTCEnable.Click
+    Private Sub BtnRTCEnable_Click(sender As Object, e As EventArgs) Handles BtnRTCEnable.Click
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5027))
     End Sub
 
-    Private Sub SendStopCommand(sender As Object, e As EventArgs) Handles BtnRTCDisable.Click
+    Private Sub BtnRTCDisable_Click(sender As Object, e As EventArgs) Handles BtnRTCDisable.Click
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5036))
     End Sub
 
-    Private Sub SetFlagAndSendInit(sender As Object, e As EventArgs) Handles BtnReadFilterDepth.Click
+    Private Sub BtnReadFilterDepth_Click(sender As Object, e As EventArgs) Handles BtnReadFilterDepth.Click
         _isChecked = EmbeddedData.ReadInt32(2596) <> 0
         SendCommand(ResourceStrings.ReadString(4844), "")
     End Sub
 
-    Private Sub SendQueryCommand(sender As Object, e As EventArgs) Handles BtnLoadDefaults.Click
+    Private Sub BtnLoadDefaults_Click(sender As Object, e As EventArgs) Handles BtnLoadDefaults.Click
         SendCommand(ResourceStrings.ReadString(5045), "")
     End Sub
 
-    Private Sub SendThresholdCommand(sender As Object, e As EventArgs) Handles BtnApplyMsmtCaptureDelay.Click
+    Private Sub BtnApplyMsmtCaptureDelay_Click(sender As Object, e As EventArgs) Handles BtnApplyMsmtCaptureDelay.Click
         Dim Val As Integer
         ' Validation runs first, so the conversion below only sees text the validator accepted.
         If Not InputValidator.ValidateNumericField(TxtMsmtCaptureDelay, ResourceStrings.ReadString(5050)) Then
@@ -109,12 +109,12 @@ Partial Public Class FrmMain
         SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5233), TxtMsmtCaptureDelay.Text))
     End Sub
 
-    Private Sub SetFlagAndSendStatus(sender As Object, e As EventArgs) Handles BtnReadMsmtCaptureDelay.Click
+    Private Sub BtnReadMsmtCaptureDelay_Click(sender As Object, e As EventArgs) Handles BtnReadMsmtCaptureDelay.Click
         _isChecked = EmbeddedData.ReadInt32(2612) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4725))
     End Sub
 
-    Private Sub SendDelayCommand(sender As Object, e As EventArgs) Handles BtnApplyRelayOperationTime.Click
+    Private Sub BtnApplyRelayOperationTime_Click(sender As Object, e As EventArgs) Handles BtnApplyRelayOperationTime.Click
         Dim Val As Integer
         If Not InputValidator.ValidateNumericField(TxtRelayOnTime, ResourceStrings.ReadString(5240)) Then
             Exit Sub
@@ -127,19 +127,19 @@ Partial Public Class FrmMain
         SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5443), TxtRelayOnTime.Text))
     End Sub
 
-    Private Sub SendReadCommand(sender As Object, e As EventArgs) Handles BtnReadRelayOperationTime.Click
+    Private Sub BtnReadRelayOperationTime_Click(sender As Object, e As EventArgs) Handles BtnReadRelayOperationTime.Click
         _isChecked = EmbeddedData.ReadInt32(2628) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5045))
     End Sub
 
-    Private Sub SendInitIfIdle(sender As Object, e As EventArgs) Handles BaseTimer.Tick
+    Private Sub BaseTimer_Tick(sender As Object, e As EventArgs) Handles BaseTimer.Tick
         ' The command repeats on every tick for as long as _isInitialized stays False.
         If Not _isInitialized Then
             SendCommand(ResourceStrings.ReadString(5450), "")
         End If
     End Sub
 
-    Private Sub SendFrequencyCommand(sender As Object, e As EventArgs) Handles BtnSetADCChannel1.Click
+    Private Sub BtnSetADCChannel1_Click(sender As Object, e As EventArgs) Handles BtnSetADCChannel1.Click
         ' Non-numeric text sends nothing and shows no message.
         If IsNumeric(TxtADCChannel1.Text) Then
             ' Text such as "1e20" passes IsNumeric and gets the range message.
@@ -154,12 +154,12 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub SetFlagAndSendScan(sender As Object, e As EventArgs) Handles BtnReadADCChannel1.Click
+    Private Sub BtnReadADCChannel1_Click(sender As Object, e As EventArgs) Handles BtnReadADCChannel1.Click
         _isChecked = EmbeddedData.ReadInt32(2644) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5529))
     End Sub
 
-    Private Sub SendLevelCommand(sender As Object, e As EventArgs) Handles BtnSetADCChannel2.Click
+    Private Sub BtnSetADCChannel2_Click(sender As Object, e As EventArgs) Handles BtnSetADCChannel2.Click
         If IsNumeric(TxtADCChannel2.Text) Then
             Dim Val As Integer = InputValidator.ToIntegerWithinRange(TxtADCChannel2.Text)
             If Val < EmbeddedData.ReadInt32(2648) Or Val > EmbeddedData.ReadInt32(2652) Then
@@ -170,17 +170,17 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub SetFlagAndSendReset(sender As Object, e As EventArgs) Handles BtnReadADCChannel2.Click
+    Private Sub BtnReadADCChannel2_Click(sender As Object, e As EventArgs) Handles BtnReadADCChannel2.Click
         _isChecked = EmbeddedData.ReadInt32(2660) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4974))
     End Sub
 
-    Private Sub SetFlagAndSendHalt(sender As Object, e As EventArgs) Handles BtnReadSupportedProgramCount.Click
+    Private Sub BtnReadSupportedProgramCount_Click(sender As Object, e As EventArgs) Handles BtnReadSupportedProgramCount.Click
         _isChecked = EmbeddedData.ReadInt32(2664) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5541))
     End Sub
 
-    Private Sub SendOffsetCommand(sender As Object, e As EventArgs) Handles BtnSetSupportedProgramCount.Click
+    Private Sub BtnSetSupportedProgramCount_Click(sender As Object, e As EventArgs) Handles BtnSetSupportedProgramCount.Click
         If IsNumeric(TxtSupportedPgmCount.Text) Then
             Dim Val As Integer = InputValidator.ToIntegerWithinRange(TxtSupportedPgmCount.Text)
             If Val < EmbeddedData.ReadInt32(2668) Or Val > EmbeddedData.ReadInt32(2672) Then
@@ -191,19 +191,19 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub SendTimestamp(sender As Object, e As EventArgs) Handles BtnUpdateDateTime.Click
+    Private Sub BtnUpdateDateTime_Click(sender As Object, e As EventArgs) Handles BtnUpdateDateTime.Click
         ' Now is local time, so the device receives the PC's local clock rather than UTC.
         SendCommand(ResourceStrings.ReadString(5626), Now.ToString(ResourceStrings.ReadString(5631)))
     End Sub
 
-    Private Sub ResetGridAndSendQuery(sender As Object, e As EventArgs) Handles BtnGetStoredMeasurements.Click
+    Private Sub BtnGetStoredMeasurements_Click(sender As Object, e As EventArgs) Handles BtnGetStoredMeasurements.Click
         ' Existing rows are dropped before the request goes out.
         GridMeasuredData.RowCount = EmbeddedData.ReadInt32(2680)
         SendCommand(ResourceStrings.ReadString(5541), "")
     End Sub
 
 
-    Private Sub ExportGridToFile(sender As Object, e As EventArgs) Handles BtnExportToCSV.Click
+    Private Sub BtnExportToCSV_Click(sender As Object, e As EventArgs) Handles BtnExportToCSV.Click
         ' A grid with too few rows returns before any dialog is shown.
         If GridMeasuredData.RowCount < EmbeddedData.ReadInt32(2684) Then
             Exit Sub
@@ -242,11 +242,11 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub ResetRowCount(sender As Object, e As EventArgs) Handles BtnClearGridRows.Click
+    Private Sub BtnClearGridRows_Click(sender As Object, e As EventArgs) Handles BtnClearGridRows.Click
         GridMeasuredData.RowCount = EmbeddedData.ReadInt32(2728)
     End Sub
 
-    Private Sub OnModeChanged(sender As Object, e As EventArgs) Handles BtnApplyAutoCorrectionChannel.Click
+    Private Sub BtnApplyAutoCorrectionChannel_Click(sender As Object, e As EventArgs) Handles BtnApplyAutoCorrectionChannel.Click
         Dim Val As Integer = ComboAutoCorrectionChannel.SelectedIndex
         If Val < EmbeddedData.ReadInt32(2732) Then
             Exit Sub
@@ -256,7 +256,7 @@ Partial Public Class FrmMain
         SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5812), Val.ToString(ResourceStrings.ReadString(4979))))
     End Sub
 
-    Private Sub SendCloseCommand(sender As Object, e As EventArgs) Handles BtnDeleteStoredMeasurements.Click
+    Private Sub BtnDeleteStoredMeasurements_Click(sender As Object, e As EventArgs) Handles BtnDeleteStoredMeasurements.Click
         SendCommand(ResourceStrings.ReadString(5819), "")
     End Sub
 End Class

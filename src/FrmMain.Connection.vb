@@ -34,7 +34,7 @@ Partial Public Class FrmMain
         End If
     End Function
 
-    Private Sub OnMainFormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmMain_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The flag is cleared before the port is closed, the same order Disconnect uses.
         _autoConnectEnabled = False
         If _serialPort.IsOpen = True Then
@@ -56,7 +56,7 @@ Partial Public Class FrmMain
         ErrorLog.Close()
     End Sub
 
-    Private Sub LoadPortSettings(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The log is started first so that later failures can be recorded.
         ErrorLog.Initialize(True, True)
         Dim savedBaudRate, savedPortName, portName As String
@@ -112,7 +112,7 @@ Partial Public Class FrmMain
         _autoReadOnStart = True
     End Sub
 
-    Private Sub ConnectButtonClick(sender As System.Object, e As System.EventArgs) Handles BtnConnect.Click
+    Private Sub BtnConnect_Click(sender As System.Object, e As System.EventArgs) Handles BtnConnect.Click
         ' The button caption holds the connected or disconnected state.
         If (BtnConnect.Text = "Connect") Then
             If (ComboSerialPorts.Text = "") Then Return
@@ -183,7 +183,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub SendButtonClick(sender As System.Object, e As System.EventArgs) Handles BtnSetSerial.Click
+    Private Sub BtnSetSerial_Click(sender As System.Object, e As System.EventArgs) Handles BtnSetSerial.Click
         Dim txtCommand As String
         ' Comparing with Nothing matches an empty string, so blank or whitespace-only input sends
         ' nothing.
@@ -194,7 +194,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub AddressComboChanged(sender As System.Object, e As System.EventArgs) Handles BtnSetBaud.Click
+    Private Sub BtnSetBaud_Click(sender As System.Object, e As System.EventArgs) Handles BtnSetBaud.Click
         If ComboNewBaudrate.Text.Trim() = Nothing Then Return
 
         ' Empty or non-numeric text is ignored silently, and the untrimmed text is what gets sent.
@@ -203,7 +203,7 @@ Partial Public Class FrmMain
         SendCommand("frequency", ComboNewBaudrate.Text)
     End Sub
 
-    Private Sub ChannelTextValidated(sender As System.Object, e As System.EventArgs) Handles BtnSetFilterDepth.Click
+    Private Sub BtnSetFilterDepth_Click(sender As System.Object, e As System.EventArgs) Handles BtnSetFilterDepth.Click
         Dim retInt As Integer
         If (InputValidator.ValidateNumericField(TxtNewFilterDepth, ResourceStrings.ReadString(4730)) = False) Then
             Return
@@ -218,20 +218,20 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub ValueTextChanged(sender As System.Object, e As System.EventArgs) Handles BtnSetAutosaveDelay.Click
+    Private Sub BtnSetAutosaveDelay_Click(sender As System.Object, e As System.EventArgs) Handles BtnSetAutosaveDelay.Click
         If TxtAutoSaveDelay.Text.Trim() = Nothing Then Return
         If (Not IsNumeric(TxtAutoSaveDelay.Text)) Then Return
 
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4854) & TxtAutoSaveDelay.Text.Trim())
     End Sub
 
-    Private Sub ClearEditFlagAndSend(sender As System.Object, e As System.EventArgs) Handles BtnReadAutoSaveDelay.Click
+    Private Sub BtnReadAutoSaveDelay_Click(sender As System.Object, e As System.EventArgs) Handles BtnReadAutoSaveDelay.Click
         ' The flag is cleared before the command is sent.
         _isChecked = False
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4861))
     End Sub
 
-    Private Sub TimeoutTextValidated(sender As System.Object, e As System.EventArgs) Handles BtnSetADCReadDelay.Click
+    Private Sub BtnSetADCReadDelay_Click(sender As System.Object, e As System.EventArgs) Handles BtnSetADCReadDelay.Click
         Dim retVal As Integer
         If (Not InputValidator.ValidateNumericField(TxtADCReadDelay, ResourceStrings.ReadString(4866))) Then Return
         retVal = InputValidator.ToIntegerWithinRange(TxtADCReadDelay.Text)
@@ -244,7 +244,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub ResetEditFlag(sender As System.Object, e As System.EventArgs) Handles BtnReadSamplingInterval.Click
+    Private Sub BtnReadSamplingInterval_Click(sender As System.Object, e As System.EventArgs) Handles BtnReadSamplingInterval.Click
         _isChecked = False
         ' Reset sends "vop" with an empty argument.
         SendCommand("vop", "")

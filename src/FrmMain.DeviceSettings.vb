@@ -6,7 +6,7 @@ Partial Public Class FrmMain
 
     Delegate Sub SetTextCallback(ByVal [text] As String)
 
-    Private Sub OnPortChanged(sender As Object, e As EventArgs) Handles BtnApplyAutoCorrectionType.Click
+    Private Sub BtnApplyAutoCorrectionType_Click(sender As Object, e As EventArgs) Handles BtnApplyAutoCorrectionType.Click
 
         ' Index 0 and no selection (-1) both send nothing; only the second entry onward is sent.
         If ComboAutoCorrectionType.SelectedIndex > 0 Then
@@ -16,7 +16,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub OnModeChanged2(sender As Object, e As EventArgs) Handles BtnApplyKeypadType.Click
+    Private Sub BtnApplyKeypadType_Click(sender As Object, e As EventArgs) Handles BtnApplyKeypadType.Click
         ' Any index other than 0, including no selection (-1), sends "61".
         If ComboKeypadType.SelectedIndex = 0 Then
             SendCommand(OperationModeCommand, "60")
@@ -25,7 +25,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub OnBoardIdValidating(sender As Object, e As EventArgs) Handles BtnApplyCalcInterval.Click
+    Private Sub BtnApplyCalcInterval_Click(sender As Object, e As EventArgs) Handles BtnApplyCalcInterval.Click
         ' Text that is not numeric is ignored with no message.
         If IsNumeric(TxtCalculationInterval.Text) Then
             ' CInt rounds fractions, so "12.6" becomes 13, and a value too large for Integer
@@ -40,7 +40,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub OnEnabledChanged(sender As Object, e As EventArgs) Handles BtnReadCalcInterval.Click
+    Private Sub BtnReadCalcInterval_Click(sender As Object, e As EventArgs) Handles BtnReadCalcInterval.Click
         _isChecked = True
         SendCommand(SerialSettingCommand, "")
     End Sub
