@@ -84,7 +84,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub BtnReadFilterDepth_Click(sender As Object, e As EventArgs) Handles BtnReadFilterDepth.Click
-        _isChecked = EmbeddedData.ReadInt32(2596) <> 0
+        _parseReplies = EmbeddedData.ReadInt32(2596) <> 0
         SendCommand(ResourceStrings.ReadString(4844), "")
     End Sub
 
@@ -110,7 +110,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub BtnReadMsmtCaptureDelay_Click(sender As Object, e As EventArgs) Handles BtnReadMsmtCaptureDelay.Click
-        _isChecked = EmbeddedData.ReadInt32(2612) <> 0
+        _parseReplies = EmbeddedData.ReadInt32(2612) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4725))
     End Sub
 
@@ -128,7 +128,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub BtnReadRelayOperationTime_Click(sender As Object, e As EventArgs) Handles BtnReadRelayOperationTime.Click
-        _isChecked = EmbeddedData.ReadInt32(2628) <> 0
+        _parseReplies = EmbeddedData.ReadInt32(2628) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5045))
     End Sub
 
@@ -155,7 +155,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub BtnReadADCChannel1_Click(sender As Object, e As EventArgs) Handles BtnReadADCChannel1.Click
-        _isChecked = EmbeddedData.ReadInt32(2644) <> 0
+        _parseReplies = EmbeddedData.ReadInt32(2644) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5529))
     End Sub
 
@@ -171,12 +171,12 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub BtnReadADCChannel2_Click(sender As Object, e As EventArgs) Handles BtnReadADCChannel2.Click
-        _isChecked = EmbeddedData.ReadInt32(2660) <> 0
+        _parseReplies = EmbeddedData.ReadInt32(2660) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4974))
     End Sub
 
     Private Sub BtnReadSupportedProgramCount_Click(sender As Object, e As EventArgs) Handles BtnReadSupportedProgramCount.Click
-        _isChecked = EmbeddedData.ReadInt32(2664) <> 0
+        _parseReplies = EmbeddedData.ReadInt32(2664) <> 0
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(5541))
     End Sub
 
@@ -208,31 +208,31 @@ Partial Public Class FrmMain
         If GridMeasuredData.RowCount < EmbeddedData.ReadInt32(2684) Then
             Exit Sub
         End If
-        Dim MYDSUserSave As New SaveFileDialog()
-        Dim Stt As String
-        With MYDSUserSave
+        Dim SaveDialog As New SaveFileDialog()
+        Dim RowText As String
+        With SaveDialog
             .Filter = ResourceStrings.ReadString(5660)
             .Title = ResourceStrings.ReadString(5717)
             .DefaultExt = ResourceStrings.ReadString(5770)
         End With
-        If MYDSUserSave.ShowDialog() = EmbeddedData.ReadInt32(2688) Then
-            Dim FileStream As New System.IO.FileStream(MYDSUserSave.FileName, CType(EmbeddedData.ReadInt32(2692), FileMode), CType(EmbeddedData.ReadInt32(2696), FileAccess))
+        If SaveDialog.ShowDialog() = EmbeddedData.ReadInt32(2688) Then
+            Dim FileStream As New System.IO.FileStream(SaveDialog.FileName, CType(EmbeddedData.ReadInt32(2692), FileMode), CType(EmbeddedData.ReadInt32(2696), FileAccess))
             Dim StreamWriter As New System.IO.StreamWriter(FileStream)
             For i = EmbeddedData.ReadInt32(2700) To GridMeasuredData.RowCount - EmbeddedData.ReadInt32(2704) Step EmbeddedData.ReadInt32(2720)
-                Stt = ""
+                RowText = ""
                 For I2 = EmbeddedData.ReadInt32(2708) To GridMeasuredData.ColumnCount - EmbeddedData.ReadInt32(2712) Step EmbeddedData.ReadInt32(2716)
-                    Dim Temp = GridMeasuredData.Item(I2, i).Value
+                    Dim CellValue = GridMeasuredData.Item(I2, i).Value
                     ' An empty cell is written as an empty value after its separator, so the columns
                     ' of the text file line up with the grid.
-                    If IsNothing(Temp) Then
-                        Temp = ""
+                    If IsNothing(CellValue) Then
+                        CellValue = ""
                     End If
                     ' The separator goes before each value, so every written line starts with it.
-                    Stt = StringConcat3.Concat(Stt, ResourceStrings.ReadString(4305), Temp.ToString)
+                    RowText = StringConcat3.Concat(RowText, ResourceStrings.ReadString(4305), CellValue.ToString)
                 Next
                 ' WriteLine adds its own line break after this closing string.
-                Stt = StringConcat2.Concat(Stt, ResourceStrings.ReadString(4285))
-                StreamWriter.WriteLine(Stt)
+                RowText = StringConcat2.Concat(RowText, ResourceStrings.ReadString(4285))
+                StreamWriter.WriteLine(RowText)
             Next
             ' Closing the writer flushes its buffered text first. Closing the stream again
             ' afterwards has no further effect.

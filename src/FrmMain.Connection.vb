@@ -5,27 +5,27 @@ Partial Public Class FrmMain
     Inherits Form
 
     Private Function ExtractFrame(rcvBuffer As String, ByRef msg As String) As String
-        Dim Loc As Integer
-        Dim False_Item As Integer
+        Dim BufferLength As Integer
+        Dim Position As Integer
         Dim c As String
 
-        Loc = Len(rcvBuffer)
+        BufferLength = Len(rcvBuffer)
         msg = ""
         ExtractFrame = ""
 
         '   > extract start of the frame
-        If Loc > 20 Then
+        If BufferLength > 20 Then
             ' Each character is checked in turn. Those before the first resource 4305 marker are
             ' appended to msg.
-            For False_Item = 1 To Loc
-                c = Mid(rcvBuffer, False_Item, 1)
+            For Position = 1 To BufferLength
+                c = Mid(rcvBuffer, Position, 1)
                 If (c <> ResourceStrings.ReadString(4305)) Then
                     msg = msg + c
                 Else
-                    ' The start index works out to False_Item, so this returns everything after
+                    ' The start index works out to Position, so this returns everything after
                     ' the marker. For example, with a length of 50 and the marker at 40, this is
                     ' Substring(40, 10).
-                    ExtractFrame = rcvBuffer.Substring(rcvBuffer.Length - (Loc - False_Item), Loc - False_Item)
+                    ExtractFrame = rcvBuffer.Substring(rcvBuffer.Length - (BufferLength - Position), BufferLength - Position)
                     Exit For
                 End If
             Next
@@ -36,7 +36,7 @@ Partial Public Class FrmMain
 
     Private Sub FrmMain_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The flag is cleared before the port is closed, the same order Disconnect uses.
-        _autoConnectEnabled = False
+        _readLoopEnabled = False
         If _serialPort.IsOpen = True Then
             _serialPort.DiscardInBuffer()
             _serialPort.DiscardOutBuffer()
@@ -108,7 +108,7 @@ Partial Public Class FrmMain
             ComboBaudRate.Text = savedBaudRate
         End If
 
-        _instanceMutex = New Mutex(False)
+        _receivedDataMutex = New Mutex(False)
         _autoReadOnStart = True
     End Sub
 
@@ -149,7 +149,7 @@ Partial Public Class FrmMain
                 ' On failure the caption stays "Connect" and nothing is saved.
                 Return
             End Try
-            _autoConnectEnabled = True
+            _readLoopEnabled = True
             'AutoUpdate Thread started
             _readThread = New Thread(AddressOf ReceiveLoop)
             ' As a background thread, the reader does not keep the process alive after the form
@@ -169,7 +169,7 @@ Partial Public Class FrmMain
             ComboBaudRate.Enabled = False
             BtnConnect.Text = "Disconnect"
         Else
-            _autoConnectEnabled = False
+            _readLoopEnabled = False
             _serialPort.Close()
             ComboSerialPorts.Enabled = True
             ComboBaudRate.Enabled = True
@@ -227,7 +227,7 @@ Partial Public Class FrmMain
 
     Private Sub BtnReadAutoSaveDelay_Click(sender As System.Object, e As System.EventArgs) Handles BtnReadAutoSaveDelay.Click
         ' The flag is cleared before the command is sent.
-        _isChecked = False
+        _parseReplies = False
         SendCommand(ResourceStrings.ReadString(4849), ResourceStrings.ReadString(4861))
     End Sub
 
@@ -245,7 +245,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub BtnReadSamplingInterval_Click(sender As System.Object, e As System.EventArgs) Handles BtnReadSamplingInterval.Click
-        _isChecked = False
+        _parseReplies = False
         ' Reset sends "vop" with an empty argument.
         SendCommand("vop", "")
     End Sub

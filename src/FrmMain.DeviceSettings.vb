@@ -10,9 +10,9 @@ Partial Public Class FrmMain
 
         ' Index 0 and no selection (-1) both send nothing; only the second entry onward is sent.
         If ComboAutoCorrectionType.SelectedIndex > 0 Then
-            Dim SpeedStr As String = ComboAutoCorrectionType.SelectedIndex.ToString()
+            Dim IndexText As String = ComboAutoCorrectionType.SelectedIndex.ToString()
             ' The payload is "6" followed by the list index, so index 3 sends "63".
-            SendCommand(SerialSettingCommand, String.Format("6{0}", SpeedStr))
+            SendCommand(SerialSettingCommand, String.Format("6{0}", IndexText))
         End If
     End Sub
 
@@ -41,7 +41,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub BtnReadCalcInterval_Click(sender As Object, e As EventArgs) Handles BtnReadCalcInterval.Click
-        _isChecked = True
+        _parseReplies = True
         SendCommand(SerialSettingCommand, "")
     End Sub
 End Class

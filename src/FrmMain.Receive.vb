@@ -11,26 +11,26 @@ Partial Public Class FrmMain
 
     Private Sub ReceiveLoop()
         Dim RxBuffer As [String] = ""
-        ' Runs until _autoConnectEnabled is cleared, either from outside or by a failed port read
+        ' Runs until _readLoopEnabled is cleared, either from outside or by a failed port read
         ' below.
-        While _autoConnectEnabled
+        While _readLoopEnabled
             Try
                 If _serialPort.BytesToRead > EmbeddedData.ReadInt32(2076) Then RxBuffer = _serialPort.ReadExisting() Else RxBuffer = ""
             Catch
                 ' A read error replaces the loop flag with a stored setting, so one failure can
                 ' end the loop.
-                _autoConnectEnabled = EmbeddedData.ReadInt32(2080) <> 0
+                _readLoopEnabled = EmbeddedData.ReadInt32(2080) <> 0
                 RxBuffer = ""
             End Try
             ' _receivedData is shared, so every path between WaitOne and the next Continue While
             ' must call ReleaseMutex exactly once.
-            _instanceMutex.WaitOne()
+            _receivedDataMutex.WaitOne()
             _receivedData = _receivedData & RxBuffer
 
             ' Too little buffered data: release the lock and sleep, so the port is not polled in a
             ' busy loop.
             If (_receivedData.Length < EmbeddedData.ReadInt32(2084)) Then
-                _instanceMutex.ReleaseMutex()
+                _receivedDataMutex.ReleaseMutex()
                 System.Threading.Thread.Sleep(EmbeddedData.ReadInt32(2088))
                 Continue While
             End If
@@ -39,7 +39,7 @@ Partial Public Class FrmMain
             ' arrives.
             indexEOT = CShort(_receivedData.IndexOf(ResourceStrings.ReadString(4161)))
             If indexEOT < EmbeddedData.ReadInt32(2092) Then
-                _instanceMutex.ReleaseMutex()
+                _receivedDataMutex.ReleaseMutex()
                 System.Threading.Thread.Sleep(EmbeddedData.ReadInt32(2212))
                 Continue While
             End If
@@ -53,12 +53,12 @@ Partial Public Class FrmMain
 
                 ' A frame that cannot be cut is left in the buffer, and the lock is still released
                 ' before retrying.
-                _instanceMutex.ReleaseMutex()
+                _receivedDataMutex.ReleaseMutex()
                 Continue While
             End Try
             ' The lock is dropped before Invoke, so the UI thread never waits on it while the
             ' receive thread waits on the UI.
-            _instanceMutex.ReleaseMutex()
+            _receivedDataMutex.ReleaseMutex()
             If sbEOT.Length < EmbeddedData.ReadInt32(2112) Then
                 Continue While
             End If
@@ -106,8 +106,8 @@ Partial Public Class FrmMain
         msg = ""
         srdata = ""
         textReceived = textReceived.Trim
-        ' Parses frames only while _isChecked is set. Otherwise the raw text is logged.
-        If _isChecked Then
+        ' Parses frames only while _parseReplies is set. Otherwise the raw text is logged.
+        If _parseReplies Then
 
             ' A frame too short for its fields, or whose leading field is not a number, is logged
             ' unparsed instead of throwing back into the receive thread.
@@ -232,9 +232,9 @@ Partial Public Class FrmMain
 
             End Select
 
-            ' Resets _isChecked from a stored setting after each parsed frame, which can switch
+            ' Resets _parseReplies from a stored setting after each parsed frame, which can switch
             ' parsing off for the frames that follow.
-            _isChecked = EmbeddedData.ReadInt32(2240) <> 0
+            _parseReplies = EmbeddedData.ReadInt32(2240) <> 0
         Else
             AppendLog(textReceived)
 
@@ -251,8 +251,8 @@ Partial Public Class FrmMain
     Private Sub HandleConnected(ByVal textReceived As String)
 
 
-        Dim textFreq As String
-        textFreq = ""
+        Dim deviceTitle As String
+        deviceTitle = ""
         _isInitialized = EmbeddedData.ReadInt32(2244) <> 0
         BaseTimer.Enabled = EmbeddedData.ReadInt32(2248) <> 0
         ' Logs the frame before ExtractFrame overwrites textReceived.
@@ -260,8 +260,8 @@ Partial Public Class FrmMain
         GroupDeviceInfo.Enabled = EmbeddedData.ReadInt32(2252) <> 0
         GroupAdvancedSettings.Enabled = EmbeddedData.ReadInt32(2256) <> 0
         ' textReceived now holds what ExtractFrame returns, and both boxes below show that value.
-        textReceived = ExtractFrame(textReceived, textFreq)
-        TxtDeviceTitle.Text = textFreq
+        textReceived = ExtractFrame(textReceived, deviceTitle)
+        TxtDeviceTitle.Text = deviceTitle
         GroupDeviceInfo.Text = ResourceStrings.ReadString(4290) & textReceived
         TxtSerialNumber.Text = textReceived
 

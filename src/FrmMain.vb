@@ -97,16 +97,16 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' A Mutex is owned by the thread that acquired it, and only that thread may release it.
     ''' </summary>
-    Private _instanceMutex As Mutex
+    Private _receivedDataMutex As Mutex
     ''' <summary>
     ''' Field initializers run before InitializeComponent in the constructor, so these flags are
     ''' set before any control exists. Any nonzero Int32 at the given offset counts as True, and
     ''' zero as False.
     ''' </summary>
-    Private _autoConnectEnabled As Boolean = ResourceAccessors.EmbeddedData.ReadInt32(2760) <> 0
+    Private _readLoopEnabled As Boolean = ResourceAccessors.EmbeddedData.ReadInt32(2760) <> 0
     Private _autoReadOnStart As Boolean = ResourceAccessors.EmbeddedData.ReadInt32(2764) <> 0
     Private _lastStatusText As String = ""
-    Private _isChecked As Boolean = ResourceAccessors.EmbeddedData.ReadInt32(2768) <> 0
+    Private _parseReplies As Boolean = ResourceAccessors.EmbeddedData.ReadInt32(2768) <> 0
     ''' <summary>
     ''' Starts as Nothing, unlike _receivedData. VB string concatenation with &amp; treats
     ''' Nothing as an empty string, but calling a member on it throws.

@@ -6,18 +6,18 @@ Module InputValidator
     ''' Returns True when the field passes the check (numeric), False when it is blank or not
     ''' numeric; on failure focus returns to the field.
     ''' </summary>
-    Public Function ValidateNumericField(ByRef Conttrol As TextBox, ErrorMessage As String) As Boolean
+    Public Function ValidateNumericField(ByRef Field As TextBox, ErrorMessage As String) As Boolean
         ' Nothing compares equal to an empty string here, so whitespace-only text counts as
         ' missing.
-        If Conttrol.Text.Trim = Nothing Then
+        If Field.Text.Trim = Nothing Then
             MsgBox("Отсутствует " & ErrorMessage, _
                   MsgBoxStyle.Exclamation, ObjectHolder.Value)
-            Conttrol.Focus()
+            Field.Focus()
             Return False
-        ElseIf IsNumeric(Conttrol.Text) = False Then
+        ElseIf IsNumeric(Field.Text) = False Then
             MsgBox(ErrorMessage & " не число", _
                   MsgBoxStyle.Exclamation, ObjectHolder.Value)
-            Conttrol.Focus()
+            Field.Focus()
             Return False
         Else
             Return True
@@ -44,16 +44,16 @@ Module InputValidator
         Return Value
     End Function
     ''' <summary>
-    ''' Returns the text before the first CR and puts the rest in Prefix; "OK" &amp; Cr &amp; "12"
-    ''' returns "OK" with Prefix "12".
+    ''' Returns the text before the first CR and puts the rest in Rest; "OK" &amp; Cr &amp; "12"
+    ''' returns "OK" with Rest "12".
     ''' </summary>
-    Public Function GetAfterMarker(ByVal Response As String, ByRef Prefix As String) As String
+    Public Function GetAfterMarker(ByVal Response As String, ByRef Rest As String) As String
         Dim Pos As Integer = Response.IndexOf(ControlChars.Cr)
         If Pos < 0 Then
-            Prefix = ""
+            Rest = ""
             Return "ERR"
         End If
-        Prefix = Response.Substring(Pos + 1, Response.Length - Pos - 1)
+        Rest = Response.Substring(Pos + 1, Response.Length - Pos - 1)
         Return Response.Substring(0, Pos)
     End Function
 End Module
