@@ -145,7 +145,7 @@ Partial Public Class FrmMain
             ' Text such as "1e20" passes IsNumeric and gets the range message.
             Dim Val As Integer = InputValidator.ToIntegerWithinRange(TxtADCChannel1.Text)
             If Val < EmbeddedData.ReadInt32(2632) Or Val > EmbeddedData.ReadInt32(2636) Then
-                Dim Result As MsgBoxResult = MsgBox(ResourceStrings.ReadString(5455), CType(EmbeddedData.ReadInt32(2640), MsgBoxStyle), ObjectHolder.Value)
+                MsgBox(ResourceStrings.ReadString(5455), CType(EmbeddedData.ReadInt32(2640), MsgBoxStyle), ObjectHolder.Value)
                 Exit Sub
             End If
             ' This sends the parsed Val through a fixed format, so any text IsNumeric accepts,
@@ -163,7 +163,7 @@ Partial Public Class FrmMain
         If IsNumeric(TxtADCChannel2.Text) Then
             Dim Val As Integer = InputValidator.ToIntegerWithinRange(TxtADCChannel2.Text)
             If Val < EmbeddedData.ReadInt32(2648) Or Val > EmbeddedData.ReadInt32(2652) Then
-                Dim Result As MsgBoxResult = MsgBox(ResourceStrings.ReadString(5455), CType(EmbeddedData.ReadInt32(2656), MsgBoxStyle), ObjectHolder.Value)
+                MsgBox(ResourceStrings.ReadString(5455), CType(EmbeddedData.ReadInt32(2656), MsgBoxStyle), ObjectHolder.Value)
                 Exit Sub
             End If
             SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5534), Val.ToString(ResourceStrings.ReadString(4979))))
@@ -184,7 +184,7 @@ Partial Public Class FrmMain
         If IsNumeric(TxtSupportedPgmCount.Text) Then
             Dim Val As Integer = InputValidator.ToIntegerWithinRange(TxtSupportedPgmCount.Text)
             If Val < EmbeddedData.ReadInt32(2668) Or Val > EmbeddedData.ReadInt32(2672) Then
-                Dim Result As MsgBoxResult = MsgBox(ResourceStrings.ReadString(5546), CType(EmbeddedData.ReadInt32(2676), MsgBoxStyle), ObjectHolder.Value)
+                MsgBox(ResourceStrings.ReadString(5546), CType(EmbeddedData.ReadInt32(2676), MsgBoxStyle), ObjectHolder.Value)
                 Exit Sub
             End If
             SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5619), Val.ToString(ResourceStrings.ReadString(4979))))
@@ -238,7 +238,7 @@ Partial Public Class FrmMain
             ' afterwards has no further effect.
             StreamWriter.Close()
             FileStream.Close()
-            Dim Result As MsgBoxResult = MsgBox(ResourceStrings.ReadString(5777), CType(EmbeddedData.ReadInt32(2724), MsgBoxStyle), ObjectHolder.Value)
+            MsgBox(ResourceStrings.ReadString(5777), CType(EmbeddedData.ReadInt32(2724), MsgBoxStyle), ObjectHolder.Value)
         End If
     End Sub
 

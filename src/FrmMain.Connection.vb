@@ -22,10 +22,9 @@ Partial Public Class FrmMain
                 If (c <> ResourceStrings.ReadString(4305)) Then
                     msg = msg + c
                 Else
-                    ' The start index works out to Position, so this returns everything after
-                    ' the marker. For example, with a length of 50 and the marker at 40, this is
-                    ' Substring(40, 10).
-                    ExtractFrame = rcvBuffer.Substring(rcvBuffer.Length - (BufferLength - Position), BufferLength - Position)
+                    ' This returns everything after the marker. For example, with a length of 50
+                    ' and the marker at 40, this is Substring(40), the last 10 characters.
+                    ExtractFrame = rcvBuffer.Substring(Position)
                     Exit For
                 End If
             Next
@@ -37,7 +36,7 @@ Partial Public Class FrmMain
     Private Sub FrmMain_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The flag is cleared before the port is closed, the same order Disconnect uses.
         _readLoopEnabled = False
-        If _serialPort.IsOpen = True Then
+        If _serialPort.IsOpen Then
             _serialPort.DiscardInBuffer()
             _serialPort.DiscardOutBuffer()
             ' A failed Close is only logged, so Dispose and the log shutdown below still run and
@@ -62,12 +61,10 @@ Partial Public Class FrmMain
         Dim savedBaudRate, savedPortName, portName As String
 
         With ComboSerialPorts
-            Dim ttyusbcount As Int32
             ' The "USB" and "COM" entries are listed ahead of the real port names, and Connect
             ' refuses "USB".
-            ttyusbcount = .Items.Add("USB")
-            Dim ttycomcount As Int32
-            ttycomcount = .Items.Add("COM")
+            .Items.Add("USB")
+            .Items.Add("COM")
             'Populate SERIAL PORT status with values from serial port
             For Each portName In IO.Ports.SerialPort.GetPortNames
                 ComboSerialPorts.Items.Add(portName)
@@ -77,18 +74,14 @@ Partial Public Class FrmMain
 
         With ComboBaudRate
             .Items.Add("9600")
-            Dim C14400 As Int32
-            C14400 = .Items.Add("14400")
-            Dim C19200 As Int32
-            C19200 = .Items.Add("19200")
+            .Items.Add("14400")
+            .Items.Add("19200")
             .Items.Add("28800")
-            Dim C38400 As Int32
-            C38400 = .Items.Add("38400")
+            .Items.Add("38400")
             .Items.Add("57600")
-            Dim C115200 As Int32
-            C115200 = .Items.Add("115200")
+            .Items.Add("115200")
             ' Connect treats 9600 as "no rate chosen", so a connection is never opened at 9600.
-            .Text = CStr(9600)
+            .Text = "9600"
         End With
 
         ComboNewBaudrate.SelectedIndex = 5
@@ -131,13 +124,13 @@ Partial Public Class FrmMain
                 ' outside the Try around Open.
                 .BaudRate = ComboBaudRate.Text
                 ' These settings give 8 data bits, no parity, 1 stop bit and no handshake.
-                .Parity = 0 '0=None, 1=Odd, 2=Even, 3=Mark, 4=Space
-                .StopBits = 1
+                .Parity = IO.Ports.Parity.None
+                .StopBits = IO.Ports.StopBits.One
                 .DataBits = 8
                 .ReadBufferSize = 256
                 ' A threshold of 1 raises a receive event for every byte.
                 .ReceivedBytesThreshold = 1
-                .Handshake = 0
+                .Handshake = IO.Ports.Handshake.None
             End With
             Try
                 _serialPort.Open()

@@ -10,7 +10,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub ReceiveLoop()
-        Dim RxBuffer As [String] = ""
+        Dim RxBuffer As String = ""
         ' Runs until _readLoopEnabled is cleared, either from outside or by a failed port read
         ' below.
         While _readLoopEnabled
@@ -242,7 +242,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub AppendLog(ByVal text As [String])
+    Private Sub AppendLog(ByVal text As String)
         ' Trims the text and adds a fixed suffix, so repeated calls give one entry each.
         RTBStatus.AppendText(text.Trim & ResourceStrings.ReadString(4285))
 

@@ -40,8 +40,7 @@ Module InputValidator
     Public Function GetAfterMarker(ByVal Response As String) As String
         Dim Pos As Integer = Response.IndexOf(ControlChars.Cr)
         If Pos < 0 Then Return ""
-        Dim Value As String = Response.Substring(Pos + 1, Response.Length - Pos - 1)
-        Return Value
+        Return Response.Substring(Pos + 1, Response.Length - Pos - 1)
     End Function
     ''' <summary>
     ''' Returns the text before the first CR and puts the rest in Rest; "OK" &amp; Cr &amp; "12"
