@@ -14,7 +14,7 @@ Partial Public Class FrmMain
     Private Sub SendCommand(CMD As String, Optional Val As String = "")
         Dim Buffer As String = ResourceStrings.ReadString(4984)
         If StrComp(Val, "", If(EmbeddedData.ReadInt32(2512) <> 0, CompareMethod.Text, CompareMethod.Binary)) = EmbeddedData.ReadInt32(2516) Then
-            Buffer = StringConcat3.Concat(Buffer, CMD, ResourceStrings.ReadString(4993))
+            Buffer = String.Concat(Buffer, CMD, ResourceStrings.ReadString(4993))
         Else
             ' The five slots below must all fall inside the array's size, or the assignments
             ' throw.
@@ -24,7 +24,7 @@ Partial Public Class FrmMain
             Str(EmbeddedData.ReadInt32(2532)) = ResourceStrings.ReadString(4305)
             Str(EmbeddedData.ReadInt32(2536)) = Val
             Str(EmbeddedData.ReadInt32(2540)) = ResourceStrings.ReadString(4993)
-            Buffer = StringArrayJoiner.Join(Str)
+            Buffer = String.Concat(Str)
         End If
         WriteAsync(_serialPort, Buffer)
     End Sub
@@ -69,7 +69,7 @@ Partial Public Class FrmMain
             ' starts fresh.
             _inputBuffer = ""
         ElseIf If(StrComp(CStr(e.KeyChar), ResourceStrings.ReadString(5021), If(EmbeddedData.ReadInt32(2572) <> 0, CompareMethod.Text, CompareMethod.Binary)) < EmbeddedData.ReadInt32(2576), 1, 0) = EmbeddedData.ReadInt32(2580) And If(StrComp(CStr(e.KeyChar), ResourceStrings.ReadString(5024), If(EmbeddedData.ReadInt32(2584) <> 0, CompareMethod.Text, CompareMethod.Binary)) > EmbeddedData.ReadInt32(2588), 1, 0) = EmbeddedData.ReadInt32(2592) Then
-            _inputBuffer = StringConcat2.Concat(_inputBuffer, CStr(e.KeyChar))
+            _inputBuffer = String.Concat(_inputBuffer, CStr(e.KeyChar))
         End If
 
 
@@ -106,7 +106,7 @@ Partial Public Class FrmMain
         End If
         ' The raw box text is sent rather than Val, so input such as "007" goes out exactly as
         ' typed.
-        SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5233), TxtMsmtCaptureDelay.Text))
+        SendCommand(ResourceStrings.ReadString(4849), String.Concat(ResourceStrings.ReadString(5233), TxtMsmtCaptureDelay.Text))
     End Sub
 
     Private Sub BtnReadMsmtCaptureDelay_Click(sender As Object, e As EventArgs) Handles BtnReadMsmtCaptureDelay.Click
@@ -124,7 +124,7 @@ Partial Public Class FrmMain
             MsgBox(ResourceStrings.ReadString(5267), CType(EmbeddedData.ReadInt32(2624), MsgBoxStyle), ObjectHolder.Value)
             Exit Sub
         End If
-        SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5443), TxtRelayOnTime.Text))
+        SendCommand(ResourceStrings.ReadString(4849), String.Concat(ResourceStrings.ReadString(5443), TxtRelayOnTime.Text))
     End Sub
 
     Private Sub BtnReadRelayOperationTime_Click(sender As Object, e As EventArgs) Handles BtnReadRelayOperationTime.Click
@@ -150,7 +150,7 @@ Partial Public Class FrmMain
             End If
             ' This sends the parsed Val through a fixed format, so any text IsNumeric accepts,
             ' such as " 12" or "12.6", is normalised before sending. CInt rounds "12.6" to 13.
-            SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5522), Val.ToString(ResourceStrings.ReadString(4979))))
+            SendCommand(ResourceStrings.ReadString(4849), String.Concat(ResourceStrings.ReadString(5522), Val.ToString(ResourceStrings.ReadString(4979))))
         End If
     End Sub
 
@@ -166,7 +166,7 @@ Partial Public Class FrmMain
                 MsgBox(ResourceStrings.ReadString(5455), CType(EmbeddedData.ReadInt32(2656), MsgBoxStyle), ObjectHolder.Value)
                 Exit Sub
             End If
-            SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5534), Val.ToString(ResourceStrings.ReadString(4979))))
+            SendCommand(ResourceStrings.ReadString(4849), String.Concat(ResourceStrings.ReadString(5534), Val.ToString(ResourceStrings.ReadString(4979))))
         End If
     End Sub
 
@@ -187,7 +187,7 @@ Partial Public Class FrmMain
                 MsgBox(ResourceStrings.ReadString(5546), CType(EmbeddedData.ReadInt32(2676), MsgBoxStyle), ObjectHolder.Value)
                 Exit Sub
             End If
-            SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5619), Val.ToString(ResourceStrings.ReadString(4979))))
+            SendCommand(ResourceStrings.ReadString(4849), String.Concat(ResourceStrings.ReadString(5619), Val.ToString(ResourceStrings.ReadString(4979))))
         End If
     End Sub
 
@@ -228,10 +228,10 @@ Partial Public Class FrmMain
                         CellValue = ""
                     End If
                     ' The separator goes before each value, so every written line starts with it.
-                    RowText = StringConcat3.Concat(RowText, ResourceStrings.ReadString(4305), CellValue.ToString)
+                    RowText = String.Concat(RowText, ResourceStrings.ReadString(4305), CellValue.ToString)
                 Next
                 ' WriteLine adds its own line break after this closing string.
-                RowText = StringConcat2.Concat(RowText, ResourceStrings.ReadString(4285))
+                RowText = String.Concat(RowText, ResourceStrings.ReadString(4285))
                 StreamWriter.WriteLine(RowText)
             Next
             ' Closing the writer flushes its buffered text first. Closing the stream again
@@ -253,7 +253,7 @@ Partial Public Class FrmMain
         End If
         ' The index is sent, not the item text, so reordering the combo's items changes what the
         ' device receives.
-        SendCommand(ResourceStrings.ReadString(4849), StringConcat2.Concat(ResourceStrings.ReadString(5812), Val.ToString(ResourceStrings.ReadString(4979))))
+        SendCommand(ResourceStrings.ReadString(4849), String.Concat(ResourceStrings.ReadString(5812), Val.ToString(ResourceStrings.ReadString(4979))))
     End Sub
 
     Private Sub BtnDeleteStoredMeasurements_Click(sender As Object, e As EventArgs) Handles BtnDeleteStoredMeasurements.Click

@@ -23,24 +23,6 @@ Module ResourceAccessors
         End Function
     End Class
 
-    Friend Class StringArrayJoiner
-        Friend Shared Function Join(ByVal parts As String()) As String
-            Return String.Concat(parts)
-        End Function
-    End Class
-
-    Friend Class StringConcat2
-        Friend Shared Function Concat(ByVal a As String, ByVal b As String) As String
-            Return a & b
-        End Function
-    End Class
-
-    Friend Class StringConcat3
-        Friend Shared Function Concat(ByVal a As String, ByVal b As String, ByVal c As String) As String
-            Return a & b & c
-        End Function
-    End Class
-
     ''' <summary>
     ''' The title object handed to MsgBox; Nothing gives MsgBox's default title.
     ''' </summary>
