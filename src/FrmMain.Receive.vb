@@ -123,7 +123,6 @@ Partial Public Class FrmMain
 
 
                 Case 0
-                    Exit Select
 
 
                 Case 1
@@ -141,94 +140,75 @@ Partial Public Class FrmMain
                     Select Case val - EmbeddedData.ReadInt32(2236)
 
                         Case 0
-                            Exit Select
 
 
                         Case 1
-                            Exit Select
 
 
                         Case 2
                             TxtMsmtCaptureDelay.Text = srdata
-                            Exit Select
 
 
                         Case 3
                             TxtRelayOnTime.Text = srdata
-                            Exit Select
 
 
                         Case 4
                             TxtSupportedPgmCount.Text = srdata
-                            Exit Select
 
 
                         Case 5
                             TxtADCChannel1.Text = srdata
-                            Exit Select
 
 
                         Case 6
                             TxtADCChannel2.Text = srdata
-                            Exit Select
 
 
                         Case 7
-                            Exit Select
 
 
                         Case 8
-                            Exit Select
 
 
                         Case 9
-                            Exit Select
 
 
                         Case 10
                             AppendLog(textReceived)
-                            Exit Select
 
 
                         Case 11
                             TxtAutoSaveDelay.Text = srdata
-                            Exit Select
 
 
                         Case 12
                             TxtCalculationInterval.Text = srdata
-                            Exit Select
 
 
                         Case Else
                             AppendLog(textReceived)
-                            Exit Select
 
                     End Select
 
                 Case 2
                     AppendLog(ResourceStrings.ReadString(4206) & textReceived & ResourceStrings.ReadString(4245))
-                    Exit Select
 
 
                 Case 3
                     AppendLog(ResourceStrings.ReadString(4248) & textReceived & ResourceStrings.ReadString(4245))
-                    Exit Select
 
 
                 Case 6
                     TxtADCReadDelay.Text = srdata
-                    Exit Select
 
 
                 Case 22
                     TxtNewFilterDepth.Text = srdata
-                    Exit Select
 
 
                 Case Else
                     AppendLog(textReceived)
-                    Exit Select
 
             End Select
 
