@@ -4,7 +4,7 @@ Imports IfaceConfig.Support
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
-    Delegate Sub SetTextCallback(ByVal [text] As String)
+    Delegate Sub SetTextCallback(ByVal text As String)
 
     Private Sub BtnApplyAutoCorrectionType_Click(sender As Object, e As EventArgs) Handles BtnApplyAutoCorrectionType.Click
 

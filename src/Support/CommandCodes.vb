@@ -34,8 +34,9 @@ Module CommandCodes
     Public Const Code28 As String = "28"
     Public Const Code29 As String = "29"
     ''' <summary>
-    ''' FrmMain sends this command for port and enable requests; mode and board ID requests have
-    ''' their own commands below, so their "6x" payloads cannot be taken for a port index.
+    ''' FrmMain's BtnApplyAutoCorrectionType and BtnReadCalcInterval send this command;
+    ''' BtnApplyKeypadType and BtnApplyCalcInterval send the two below, so their "6x" payloads
+    ''' cannot be taken for ComboAutoCorrectionType's index.
     ''' </summary>
     Public Const SerialSettingCommand As String = "CMD_SRLSET"
     Public Const OperationModeCommand As String = "CMD_OPMODESET"
