@@ -239,7 +239,7 @@ Partial Public Class FrmMain
 
     Private Sub BtnReadSamplingInterval_Click(sender As System.Object, e As System.EventArgs) Handles BtnReadSamplingInterval.Click
         _parseReplies = False
-        ' Reset sends "vop" with an empty argument.
+        ' This sends "vop" with an empty argument.
         SendCommand("vop", "")
     End Sub
 
